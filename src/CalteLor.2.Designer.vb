@@ -1,0 +1,51 @@
+Partial Class CalteLor
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents XcloseBtn As System.Windows.Forms.Label
+    Friend WithEvents usernamebox As System.Windows.Forms.TextBox
+    Friend WithEvents passwordbox As System.Windows.Forms.TextBox
+    Friend WithEvents LoginPanel As System.Windows.Forms.Panel
+    Friend WithEvents LoginBtn As System.Windows.Forms.Button
+    Friend WithEvents nameLbl As System.Windows.Forms.Label
+    Friend WithEvents PrcntageLbl As System.Windows.Forms.Label
+    Friend WithEvents TotalSaveGamesLbl As System.Windows.Forms.Label
+    Friend WithEvents ProgressBar1 As System.Windows.Forms.ProgressBar
+    Friend WithEvents progressinfotxt As System.Windows.Forms.Label
+    Friend WithEvents BackgroundWorker1 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents DevModePnl As System.Windows.Forms.Panel
+    Friend WithEvents loginStatus As System.Windows.Forms.Label
+    Friend WithEvents ProgressPanel As System.Windows.Forms.Panel
+    Friend WithEvents InitialGenSBkgWkr As System.ComponentModel.BackgroundWorker
+    Friend WithEvents TotalGenGameLbl As System.Windows.Forms.Label
+    Friend WithEvents MemberLvl As System.Windows.Forms.Label
+    Friend WithEvents GameHashIDLbl As System.Windows.Forms.Label
+    Friend WithEvents GameTitlelbl As System.Windows.Forms.Label
+    Friend WithEvents GameAppLbl As System.Windows.Forms.Label
+    Friend WithEvents GameDirectoryLbl As System.Windows.Forms.Label
+    Friend WithEvents ArgumentsLbl As System.Windows.Forms.Label
+    Friend WithEvents newinstanceLbl As System.Windows.Forms.Label
+    Friend WithEvents MsgLbl As System.Windows.Forms.Label
+    Friend WithEvents RunGamePathLbl As System.Windows.Forms.Label
+    Friend WithEvents GameHashIDsCmbx As System.Windows.Forms.ComboBox
+    Friend WithEvents NoItemsLbl As System.Windows.Forms.Label
+    Friend WithEvents PCclientsNotPublicChk As System.Windows.Forms.CheckBox
+    Friend WithEvents FolderChk3 As System.Windows.Forms.CheckBox
+    Friend WithEvents FolderChk2 As System.Windows.Forms.CheckBox
+    Friend WithEvents FolderChk1 As System.Windows.Forms.CheckBox
+    Friend WithEvents GameIDLbl As System.Windows.Forms.Label
+    Friend WithEvents CaseSensitiveChk As System.Windows.Forms.CheckBox
+    Friend WithEvents LogoutBtn As System.Windows.Forms.Button
+    Friend WithEvents SettingsBtn As System.Windows.Forms.Button
+    Friend WithEvents RegisterBtn As System.Windows.Forms.Button
+    Friend WithEvents ActiveSavePathChk As System.Windows.Forms.CheckBox
+    Friend WithEvents TheServerActSaveLocLbl As System.Windows.Forms.Label
+    Friend WithEvents devchk As System.Windows.Forms.CheckBox
+    Friend WithEvents DirectStartChk As System.Windows.Forms.CheckBox
+    Public WithEvents GSsrvDbPathLbl As System.Windows.Forms.Label
+    Friend WithEvents SettingsPanel As System.Windows.Forms.Panel
+    Friend WithEvents AccSetSubBtn As System.Windows.Forms.Button
+    Friend WithEvents SaveSetSubBtn As System.Windows.Forms.Button
+    Friend WithEvents LastUserLbl As System.Windows.Forms.Label
+    Friend WithEvents FirstActFileInstChk As System.Windows.Forms.CheckBox
+    Public WithEvents FileLiknerisActive As System.Windows.Forms.CheckBox
+End Class

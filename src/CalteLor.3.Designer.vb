@@ -1,0 +1,51 @@
+Partial Class CalteLor
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Delay As System.Windows.Forms.Timer
+    Public WithEvents DelayButtons As System.Windows.Forms.CheckBox
+    Friend WithEvents LannovoLauncherV2 As System.Windows.Forms.Label
+    Public WithEvents ProgressTitle As System.Windows.Forms.Label
+    Friend WithEvents VisibleChk As System.Windows.Forms.CheckBox
+    Friend WithEvents LastPlayed As System.Windows.Forms.Label
+    Friend WithEvents RunCMDfirstChk As System.Windows.Forms.CheckBox
+    Friend WithEvents RunREGfirstChk As System.Windows.Forms.CheckBox
+    Public WithEvents DefaultThemeLbl As System.Windows.Forms.Label
+    Friend WithEvents BackgroundWorker2 As System.ComponentModel.BackgroundWorker
+    Public WithEvents rlbl As System.Windows.Forms.Label
+    Friend WithEvents BackgroundWorker3 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents GenList As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader5 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader7 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ActivateBtn As System.Windows.Forms.Button
+    Public WithEvents LicenseBox As System.Windows.Forms.ComboBox
+    Friend WithEvents LannoVoMenu As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ShowHideToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ActivateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CheckUpdatesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents NotifyIcon1 As System.Windows.Forms.NotifyIcon
+    Friend WithEvents ActivityNotifChk As System.Windows.Forms.CheckBox
+    Friend WithEvents LockScreenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents ActiveRegSaveChk As System.Windows.Forms.CheckBox
+    Friend WithEvents TheServerRegSaveLocLbl As System.Windows.Forms.Label
+    Friend WithEvents TheServerRegSaveLocLbl2 As System.Windows.Forms.Label
+    Friend WithEvents RegExportTimer As System.Windows.Forms.Timer
+    Friend WithEvents UsernameLbl As System.Windows.Forms.Label
+    Friend WithEvents PasswordLbl As System.Windows.Forms.Label
+    Friend WithEvents LoginLbl As System.Windows.Forms.Label
+    Friend WithEvents XminBtn As System.Windows.Forms.Label
+    Friend WithEvents StatusPn As System.Windows.Forms.Panel
+    Friend WithEvents PointSystemProgressLbl As System.Windows.Forms.Label
+    Friend WithEvents PointSystemPercentLbl As System.Windows.Forms.Label
+    Friend WithEvents Timer2 As System.Windows.Forms.Timer
+    Friend WithEvents SystemPointsLbl As System.Windows.Forms.Label
+    Friend WithEvents LevelLbl As System.Windows.Forms.Label
+    Friend WithEvents RankLbl As System.Windows.Forms.Label
+    Friend WithEvents ProgressBar1ForeColor As System.Windows.Forms.Panel
+    Friend WithEvents ProgressBar1BackColor As System.Windows.Forms.Panel
+End Class

@@ -1,0 +1,54 @@
+Partial Class GameList
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents SGList As System.Windows.Forms.ListView
+    Friend WithEvents DeleteBtn As System.Windows.Forms.Button
+    Friend WithEvents GameExeLocBtn As System.Windows.Forms.Button
+    Friend WithEvents NewGameBtn As System.Windows.Forms.Button
+    Friend WithEvents GameTargetBtn As System.Windows.Forms.Button
+    Friend WithEvents GameTitleTx As System.Windows.Forms.TextBox
+    Friend WithEvents AddtoListBtn As System.Windows.Forms.Button
+    Friend WithEvents RefreshBtn As System.Windows.Forms.Button
+    Friend WithEvents EditChkBx As System.Windows.Forms.CheckBox
+    Friend WithEvents GetRegDocTxb As System.Windows.Forms.TextBox
+    Friend WithEvents GetAppDataTxb As System.Windows.Forms.TextBox
+    Friend WithEvents GetLocalAppDataTxb As System.Windows.Forms.TextBox
+    Friend WithEvents GetUserSaveGamesTxb As System.Windows.Forms.TextBox
+    Friend WithEvents GetCommonAppDataTxb As System.Windows.Forms.TextBox
+    Friend WithEvents GetCommonDocumentsTxb As System.Windows.Forms.TextBox
+    Friend WithEvents GetLocalLowTxb As System.Windows.Forms.TextBox
+    Friend WithEvents GameDirectoryTx As System.Windows.Forms.TextBox
+    Friend WithEvents GameAppTx As System.Windows.Forms.TextBox
+    Friend WithEvents OriginalSavePathTx2 As System.Windows.Forms.TextBox
+    Friend WithEvents SaveFolderTx2 As System.Windows.Forms.TextBox
+    Friend WithEvents BrowseOrgSavePathBtn2 As System.Windows.Forms.Button
+    Friend WithEvents OriginalSavePathTx3 As System.Windows.Forms.TextBox
+    Friend WithEvents SaveFolderTx3 As System.Windows.Forms.TextBox
+    Friend WithEvents BrowseOrgSavePathBtn3 As System.Windows.Forms.Button
+    Friend WithEvents GroupRegBox As System.Windows.Forms.GroupBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents BatchFilePathTx As System.Windows.Forms.TextBox
+    Friend WithEvents BrowseCMDbtn As System.Windows.Forms.Button
+    Friend WithEvents RunCMDBtn As System.Windows.Forms.Button
+    Friend WithEvents SvFldrSwitch As System.Windows.Forms.CheckBox
+    Friend WithEvents SvFldrSwitch2 As System.Windows.Forms.CheckBox
+    Friend WithEvents SvFldrSwitch3 As System.Windows.Forms.CheckBox
+    Friend WithEvents SaveFolderPan2 As System.Windows.Forms.Panel
+    Friend WithEvents SaveFolderPan3 As System.Windows.Forms.Panel
+    Friend WithEvents ActiveSaveFilePan As System.Windows.Forms.Panel
+    Friend WithEvents ActiveSaveBtn As System.Windows.Forms.Button
+    Friend WithEvents BrowseActiveSaveFolderBtn As System.Windows.Forms.Button
+    Friend WithEvents ActiveSavePathTx As System.Windows.Forms.TextBox
+    Friend WithEvents RunCMDPan As System.Windows.Forms.Panel
+    Friend WithEvents ActiveSaveFileSwitch As System.Windows.Forms.CheckBox
+    Friend WithEvents RunCMDFirstChk As System.Windows.Forms.CheckBox
+    Friend WithEvents UpdateBtn As System.Windows.Forms.Button
+End Class

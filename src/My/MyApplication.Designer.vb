@@ -1,0 +1,18 @@
+Namespace My
+
+Partial Class MyApplication
+
+    Public Sub New()
+        MyBase.New(Global.Microsoft.VisualBasic.ApplicationServices.AuthenticationMode.Windows)
+        Me.IsSingleInstance = True
+        Me.EnableVisualStyles = False
+        Me.SaveMySettingsOnExit = False
+        Me.ShutdownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
+    End Sub
+
+    Protected Overrides Sub OnCreateMainForm()
+        Me.MainForm = My.Forms.CalteLor
+    End Sub
+
+End Class
+End Namespace

@@ -67,6 +67,23 @@ Namespace My
                 Me("MinuteOfMin") = value
             End Set
         End Property
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("localhost")>  _
+        Public ReadOnly Property IPSetting() As String
+            Get
+                Return CType(Me("IPSetting"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("GameSaves")>  _
+        Public ReadOnly Property MainFolder() As String
+            Get
+                Return CType(Me("MainFolder"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 

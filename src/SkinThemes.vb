@@ -11,13 +11,13 @@ Module SkinThemes
     ''' ButtonTheme or any image loaded from them.
     ''' </summary>
     Public DefaultTheme As String = CalteLor.DefaultThemeLbl.Text
-    Public RootPathTheme As String = Application.StartupPath & "\Themes\"
+    Public RootPathTheme As String = IO.Path.Combine(Application.StartupPath, "Themes") & IO.Path.DirectorySeparatorChar
     ''' <summary>
-    ''' Ends in a backslash so file names append directly. For example, startup path C:\App with
-    ''' theme Dark gives C:\App\Themes\Dark\PortratMain.png.
+    ''' Ends in the directory separator (a backslash on Windows) so file names append directly. For
+    ''' example, startup path C:\App with theme Dark gives C:\App\Themes\Dark\PortratMain.png.
     ''' </summary>
-    Public SelectedTheme As String = RootPathTheme & DefaultTheme & "\"
-    Public ButtonTheme As String = RootPathTheme & DefaultTheme & "\btns\"
+    Public SelectedTheme As String = IO.Path.Combine(RootPathTheme, DefaultTheme) & IO.Path.DirectorySeparatorChar
+    Public ButtonTheme As String = IO.Path.Combine(RootPathTheme, DefaultTheme, "btns") & IO.Path.DirectorySeparatorChar
 
     Public Sub ApplyThemes(Themes As String, ByVal portrait As Boolean)
 
@@ -267,11 +267,11 @@ Module SkinThemes
 
     ' DIRECTORIES WALLPAPERS
     Public RootPathWallpapers As String = Application.StartupPath & "\Wallpapers\"  ' root directory wallpapers
-    Public DefaultWallpapers As String = Application.StartupPath & "\Wallpapers\default\default.png"
+    Public DefaultWallpapers As String = IO.Path.Combine(Application.StartupPath, "Wallpapers", "default", "default.png")
 
     'PER PC WALL PAPERS
-    Public PerPCwallpapersPNG As String = Application.StartupPath & "\Wallpapers\PerClientPC\" & compname & ".png"
-    Public PerPCwallpapersJPG As String = Application.StartupPath & "\Wallpapers\PerClientPC\" & compname & ".jpg"
+    Public PerPCwallpapersPNG As String = IO.Path.Combine(Application.StartupPath, "Wallpapers", "PerClientPC", compname & ".png")
+    Public PerPCwallpapersJPG As String = IO.Path.Combine(Application.StartupPath, "Wallpapers", "PerClientPC", compname & ".jpg")
 
 
 

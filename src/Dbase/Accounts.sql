@@ -1,0 +1,21 @@
+-- Accounts.mdb: each player's points and progress. A row is made at the first point-system login
+-- with only USER_NAME and USERID, so every other column has a default.
+CREATE TABLE ACCOUNTS (
+  IDNUMBER INTEGER PRIMARY KEY AUTOINCREMENT,
+  USER_NAME TEXT COLLATE NOCASE NOT NULL,
+  USERID INTEGER,
+  MemberLvl INTEGER NOT NULL DEFAULT 0,
+  MyPoints DOUBLE NOT NULL DEFAULT 0,
+  MyMinuteProgress INTEGER NOT NULL DEFAULT 0,
+  MyMainProgress INTEGER NOT NULL DEFAULT 0,
+  MyLevel INTEGER NOT NULL DEFAULT 0,
+  MyRank TEXT COLLATE NOCASE NOT NULL DEFAULT 'Newbie',
+  PlayedMinutes INTEGER NOT NULL DEFAULT 0,
+  MyRanking INTEGER NOT NULL DEFAULT 0,
+  PlayedHours INTEGER NOT NULL DEFAULT 0,
+  PointSystemEnabled BOOLEAN NOT NULL DEFAULT 1,
+  GiftLv INTEGER NOT NULL DEFAULT 0,
+  DailySpinCharge INTEGER NOT NULL DEFAULT 0,
+  DailySpinCount INTEGER NOT NULL DEFAULT 0,
+  DailySpin TEXT COLLATE NOCASE
+);

@@ -1,0 +1,9 @@
+-- online.mdb: one session lock per logged-in user.
+CREATE TABLE onlines (
+  USER_NAME TEXT COLLATE NOCASE NOT NULL,
+  UserLogin BOOLEAN NOT NULL DEFAULT 0,
+  NewPC TEXT COLLATE NOCASE NOT NULL,
+  PrevPC TEXT COLLATE NOCASE NOT NULL DEFAULT 'none',
+  KickUser BOOLEAN NOT NULL DEFAULT 0,
+  LastLogin DATETIME NOT NULL
+);

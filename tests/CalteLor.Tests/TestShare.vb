@@ -10,7 +10,8 @@ Public Module TestShare
         Do Until IO.File.Exists(IO.Path.Combine(dir, "stubs", "mkshare.sh"))
             dir = IO.Path.GetDirectoryName(dir.TrimEnd("/"c))
         Loop
-        Dim p As Diagnostics.Process = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("sh", """" & IO.Path.Combine(dir, "stubs", "mkshare.sh") & """") With {.UseShellExecute = False})
+        Dim script As String = """" & IO.Path.Combine(dir, "stubs", "mkshare.sh") & """"
+        Dim p As Diagnostics.Process = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("sh", script) With {.UseShellExecute = False})
         p.WaitForExit()
         Assert.Equal(0, p.ExitCode)
     End Sub

@@ -305,7 +305,7 @@ Partial Public Class CalteLor
         CheckIfActiveFileIsRunning()
     End Sub
     ''' <summary>
-    ''' One timer serves three modes, chosen by EventUser.
+    ''' One timer serves four modes, chosen by EventUser.
     ''' </summary>
     Private Sub Delay_Tick(sender As Object, e As EventArgs) Handles Delay.Tick
         If EventUser = "Delay" Then
@@ -334,6 +334,18 @@ Partial Public Class CalteLor
             Opacity = TransCount
             If TransCount >= 0.95 Then
                 Opacity = 1
+                Delay.Stop()
+                Delay.Enabled = False
+            End If
+        End If
+        If EventUser = "fadeinSCLocker" Then
+            ' The lock screen fades in 0.1 a tick up to the wallpaper opacity (WPopacity is a
+            ' percentage), and fadeinSCL starts again for the next lock.
+            fadeinSCL += 0.1D
+            ScreenLocker.Opacity = fadeinSCL
+            If fadeinSCL >= WPopacity / 100 Then
+                ScreenLocker.Opacity = WPopacity / 100
+                fadeinSCL = 0.1D
                 Delay.Stop()
                 Delay.Enabled = False
             End If

@@ -56,7 +56,7 @@ Public Class Updater
     End Sub
 
     ' Button to start the download
-    Private Sub btnStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStart.Click
         DownloadNow()
     End Sub
 
@@ -113,7 +113,7 @@ Public Class Updater
         lblTargetPath.Text = "-"
     End Sub
 
-    Private Sub cbUseProgress_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cbUseProgress_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbUseProgress.CheckedChanged
         ' Select if the FileDownloader will gather the progress details and file size of all files combined.
         downloader.SupportsProgress = cbUseProgress.Checked
     End Sub
@@ -131,7 +131,7 @@ Public Class Updater
             ' Window style 0 hides the console, and True blocks this thread until the archiver
             ' exits. Quotes are stripped so the name stays one quoted argument, and -y answers
             ' prompts automatically.
-            Shell("cmd.exe /c 7z e -p1234567 -y """ & downloadfileLbl.Text.Replace("""", "") & """", 0, True)
+            Shell("""" & z7 & """ e -p1234567 -y """ & IO.Path.Combine(downloader.LocalDirectory, downloader.CurrentFile.Name).Replace("""", "") & """", 0, True)
         Else
             MsgBox("7z.exe is missing,... cannot extract lincense!")
         End If

@@ -365,4 +365,32 @@ Partial Public Class CalteLor
         End If
     End Sub
 
+    Private Sub StorePn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles StorePn.Click, ShopLbl.Click
+        PointItemShop.Show()
+    End Sub
+
+    Private Sub BagPn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BagPn.Click, BagLbl.Click
+        Bag.Show()
+    End Sub
+
+    Private Sub TopPn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TopPn.Click, TOPLbl.Click
+        TopPlayers.Show()
+    End Sub
+
+    Private Sub DailySpinPn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DailySpinPn.Click, SPINLbl.Click
+        DailySpin.Show()
+    End Sub
+
+    Private Sub GuidePan_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles GuidePan.Click, GuideLbl.Click
+        UserGuide.Show()
+    End Sub
+
+    Private Sub GameMenuPn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles GameMenuPn.Click, GameMenuLbl.Click
+        Process.Start(RunGameMenu)
+    End Sub
+
+    Private Sub StatusPn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles StatusPn.Click
+        MyProfile.Show()
+    End Sub
+
 End Class

@@ -627,4 +627,61 @@ Partial Public Class CalteLor
     End Sub
 #End Region
 
+#Region "Ranking System"
+    ''' <summary>
+    ''' Works out RankNumber, MyRank and RankPts from the whole hours counted out of MyRanking, and
+    ''' shows the rank in RankLbl.
+    ''' </summary>
+    Sub RankingSystem()
+        ' Whole hours, e.g. 150 minutes give 2. LoadRanks puts the plain rank names back into Rank.
+        MyRankingCRank = MyRanking \ 60
+        LoadRanks()
+        Rank(0) = "Newbie"
+        ' The highest rank whose RankLv the hours reach; 0 (Newbie) below the first.
+        RankNumber = 0
+        For n As Integer = 1 To RankCount
+            If MyRankingCRank >= RankLv(n) Then RankNumber = n
+        Next
+        MyRank = Rank(RankNumber)
+        RankLbl.Text = MyRank
+        If RankPointsEnabled Then
+            RankPts = RankPoints(RankNumber)
+        Else
+            RankPts = 0
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Once the hours since the previous login reach HoursAbsent, MyRanking goes down by
+    ''' RankExpDownPH for each of those hours, never below 0.
+    ''' </summary>
+    Sub RankdownPenalty()
+        Dim hours As Integer = Int(Now.Subtract(LastLoginStr).TotalHours)
+        If hours >= HoursAbsent Then
+            Rankdown = hours * RankExpDownPH
+            MyRanking = Math.Max(MyRanking - Rankdown, 0)
+        End If
+    End Sub
+#End Region
+
+    ''' <summary>
+    ''' Sets the day the daily spin counts from to today.
+    ''' </summary>
+    Sub SetBasicDate()
+        myDate = DateTime.Now
+        todaysSpin = myDate.ToString("MM/dd/yyyy")
+    End Sub
+
+    Sub restartITP()
+        PointItemShop.Close()
+        PointItemShop.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Places the main window so its bottom edge meets the top of StartPanel.
+    ''' </summary>
+    Sub MainMenuLocation()
+        Me.Location = New Point(StartPanel.Location.X, StartPanel.Location.Y - Me.Height)
+    End Sub
+
 End Class

@@ -265,7 +265,6 @@ Partial Public Class CalteLor
             ' The logout command runs hidden, and Logout does not wait for it.
             If My.Computer.FileSystem.FileExists(RunCMDonLogout) = True Then Shell("cmd.exe /c " & QT & RunCMDonLogout & QT, AppWinStyle.Hide, False)
             cancelbckgndworker()
-            StopPlayerPP()
             SaveProgress()
 
             ' The row is deleted by USER_NAME only while this PC owns it. Otherwise it would
@@ -275,6 +274,7 @@ Partial Public Class CalteLor
             End If
             LogoutPCname()
             UserSignOff()
+            StopPlayerPP()
             PublicAccount()
             OnlineCheck = False
             ConnectionClose()

@@ -145,7 +145,7 @@ Partial Public Class PointItemShop
             PointBoostNum.Value = ItemShopLV1.SelectedItems(0).SubItems(11).Text
             TimeDurationNum.Value = ItemShopLV1.SelectedItems(0).SubItems(12).Text
             LevelRequiredNum.Value = ItemShopLV1.SelectedItems(0).SubItems(13).Text
-            RankReqCmb.Text = Rank(ItemShopLV1.SelectedItems(0).SubItems(14).Text)
+            RankReqCmb.Text = ItemShopLV1.SelectedItems(0).SubItems(14).Text & ":" & Rank(ItemShopLV1.SelectedItems(0).SubItems(14).Text)
             ' Reward type codes are 1 for Inborn Rewards, 2 for Refferal Cards and 3 for Daily
             ' Spin Rewards. Any other value leaves the combo box unchanged.
             If ItemShopLV1.SelectedItems(0).SubItems(15).Text = 1 Then
@@ -351,6 +351,7 @@ Partial Public Class PointItemShop
             ' AddItem runs with AddisBuy set to True.
             AddisBuy = True
             AddItem()
+            AddisBuy = False
             ItemNameLb.Text = ItemProductTx.Text
             MsgDescLb.Text = "Buy Successful!"
             MsgPn.Visible = True

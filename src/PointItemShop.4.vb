@@ -96,7 +96,7 @@ Partial Public Class PointItemShop
     End Sub
 
     Private Sub AddItemBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddItemBtn.Click
-        If A = True Then
+        If A = True Or ItemShopLV1.Items.Count < 10 Then
             EditPanelSw()
             AddItemBtn.ForeColor = Color.White
             EditItemBtn.ForeColor = Color.FromArgb(128, 128, 255)
@@ -401,7 +401,7 @@ y:
                                                   " LevelRequired, RankRequired, TimeDuration, Tradable, USERIDNUMBER) VALUES (" & _
                                                   "?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)", STRCON_SHOP)
                 AddShopParameters(CMD_SHOP, ItemProductTx.Text, ItemPointsTx.Value, ItemCategoryTx.Text, ItemCount, _
-                                  ItemDecscriptionTx.Text, ItemImageTx.Text, EcodeText1Tx.Text, EcodeText2Tx.Text, Revealed, GSMixMatch, SpeedupTimerNum.Value, PointBoostNum.Value, LevelRequiredNum.Value, RankID, TimeDurationNum.Value, TRADABLE_TYPE, CalteLor.UserIDLbl.Text)
+                                  ItemDecscriptionTx.Text, ItemImageTx.Text, EcodeText1Tx.Text, EcodeText2Tx.Text, 0, Revealed, SpeedupTimerNum.Value, PointBoostNum.Value, LevelRequiredNum.Value, RankID, TimeDurationNum.Value, TRADABLE_TYPE, CalteLor.UserIDLbl.Text)
             End If
             CMD_SHOP.ExecuteReader()
             CloseItemShopCon()
@@ -510,7 +510,7 @@ y:
                     AddShopParameters(CMD_SHOP, ItemProductTx.Text, ItemPointsTx.Text, ItemCategoryTx.Text, ItemAvailabilityTx.Text, _
                                       ItemDecscriptionTx.Text, ItemImageTx.Text, _
                                       EcodeText1Tx.Text, EcodeText2Tx.Text, SpeedupTimerNum.Value, PointBoostNum.Value, _
-                                      LevelRequiredNum.Value, RankID, TimeDurationNum.Value, Revealed, GSMixMatch, TRADABLE_TYPE, _
+                                      LevelRequiredNum.Value, RankID, TimeDurationNum.Value, 0, Revealed, TRADABLE_TYPE, _
                                       CalteLor.UserIDLbl.Text, ItemIDLbl.Text)
                 End If
                 CMD_SHOP.ExecuteReader()

@@ -88,7 +88,7 @@ Partial Public Class PointItemShop
         EditPnl.Enabled = False
         ItemShopLV1.Refresh()
     End Sub
-    Private Sub EcodeText1Tx_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EcodeText1Tx_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EcodeText1Tx.TextChanged
         ' Clearing the first code also clears and locks the second one.
         If EcodeText1Tx.Text = Nothing Then
             EcodeText2Tx.Text = Nothing
@@ -392,11 +392,11 @@ Partial Public Class PointItemShop
                 ctr += 1
                 ' Both combos get items appended without a Clear, so each call adds the full list
                 ' again.
-                Rank(ctr) = DR_SHOP("IDNUMBER") & ":" & DR_SHOP("RankID")
-                RankReqCmb.Items.Add(Rank(ctr))
-                SpinRankReqCmb.Items.Add(Rank(ctr))
+                Rank(ctr) = DR_SHOP("RankID")
+                RankReqCmb.Items.Add(DR_SHOP("IDNUMBER") & ":" & Rank(ctr))
+                SpinRankReqCmb.Items.Add(DR_SHOP("IDNUMBER") & ":" & Rank(ctr))
             Loop
-            RankReqCmb.Text = Rank(1)
+            RankReqCmb.Text = "1:" & Rank(1)
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
@@ -417,9 +417,6 @@ Partial Public Class PointItemShop
             DR_SET.Read()
             SpinRankReqCmb.Text = (DR_SET("RankRequired") & ":" & Rank(DR_SET("RankRequired")))
             SpinLevelReqNum.Value = DR_SET("LevelRequired")
-            ' This second assignment replaces the first, using the same "IDNUMBER:RankID" form as
-            ' the combo items.
-            SpinRankReqCmb.Text = Rank(DR_SET("RankRequired"))
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally

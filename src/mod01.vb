@@ -79,8 +79,7 @@ Module mod01
         MyRanking = 0
         RankNumber = 0
         PlayedHours = 0
-        PlerSendrankReq = 41
-        PlerSendrankReqchk = False
+        lastSpinDate = ""
         AdminItemShopAccess = False
         sendItemType = 0
         AdminShopMode = False
@@ -331,7 +330,7 @@ Module mod01
     Public SeenPendingItems As Integer = 0
     Public Reminded As Boolean = False
     Public MessageBoxIMG As Boolean = False
-    Public strDATETIMELOG As String = "" = "[" & Today & "] " & TimeOfDay
+    Public strDATETIMELOG As String = "[" & Today & "] " & TimeOfDay
     Public TemporaryOwnersName As Boolean = False
     Public sendItemType As Integer = 0
     Public AdminShopMode As Boolean = False

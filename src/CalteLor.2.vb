@@ -239,7 +239,7 @@ Partial Public Class CalteLor
                 Try
                     ConnectSaveGames_SAV()
                     CMD_SAV = New OleDb.OleDbCommand("select * from SvGLocation WHERE GameHashID=?", STRCON_SAV)
-                    CMD_SAV.Parameters.AddWithValue("@GameHashID", GameHashIDLbl.Text)
+                    CMD_SAV.Parameters.AddWithValue("@GameHashID", GameHashIDsCmbx.Items(KK))
                     DR_SAV = CMD_SAV.ExecuteReader
                     DR_SAV.Read()
                     folder123()

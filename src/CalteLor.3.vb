@@ -10,6 +10,7 @@ Partial Public Class CalteLor
         FolderChk2.Checked = False
         FolderChk3.Checked = False
         ActiveSavePathChk.Checked = False
+        ActiveRegSaveChk.Checked = False
 
         FolderChk1.Text = Nothing
         FolderChk2.Text = Nothing

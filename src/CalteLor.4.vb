@@ -153,7 +153,7 @@ Partial Public Class CalteLor
         MonitorLog("exclusivestart1 FileLinker Active=" & isActive & ":" & nameLbl.Text)
         Dim avRegEx As String = Me.GameDirectoryLbl.Text & "GameReg\" & compname & ".reg"
         If My.Computer.FileSystem.FileExists(avRegEx) = True Then
-            Shell("cmd.exe /c reg import " & QT & avRegEx & QT & " /reg:64" & QT, AppWinStyle.Hide, True)
+            Shell("cmd.exe /c reg import " & QT & avRegEx & QT & " /reg:64", AppWinStyle.Hide, True)
         End If
         Try
             ' The scripts and the game inherit this working directory, so relative paths inside
@@ -167,7 +167,7 @@ Partial Public Class CalteLor
                 Shell("cmd.exe /c " & QT & avRUN & QT, AppWinStyle.Hide, True)
             End If
             If Me.RunREGfirstChk.Checked = True AndAlso My.Computer.FileSystem.FileExists(avREG) = True Then
-                Shell("cmd.exe /c reg import " & QT & avREG & QT & " /reg:64" & QT, AppWinStyle.Hide, True)
+                Shell("cmd.exe /c reg import " & QT & avREG & QT & " /reg:64", AppWinStyle.Hide, True)
             End If
             ' Export the current save key to the server and delete it before loading the new one,
             ' so the previous session's values are never left in the registry or carried into this
@@ -177,8 +177,8 @@ Partial Public Class CalteLor
             ' counts as unset. A different previous key is saved to its own file and removed, so
             ' only one game's save key stays loaded.
             If PrevRegSaveKey <> Nothing AndAlso PrevRegSaveKey <> ActiveRegSaveChk.Text Then
-                Shell("cmd.exe /c reg export " & QT & PrevRegSaveKey & QT & spcr & QT & PrevRegSaveFilePath & QT & " /y" & " /reg:64" & QT, AppWinStyle.Hide, True)
-                Shell("cmd.exe /c reg delete " & QT & PrevRegSaveKey & QT & " /f" & QT, AppWinStyle.Hide, True)
+                Shell("cmd.exe /c reg export " & QT & PrevRegSaveKey & QT & spcr & QT & PrevRegSaveFilePath & QT & " /y" & " /reg:64", AppWinStyle.Hide, True)
+                Shell("cmd.exe /c reg delete " & QT & PrevRegSaveKey & QT & " /f", AppWinStyle.Hide, True)
             End If
             InitializeSaveReg()
             CheckIfAlreadyRunning()
@@ -203,6 +203,16 @@ Partial Public Class CalteLor
         End If
     End Sub
 
+    Private Sub CPUPrioBW_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles CPUPrioBW.DoWork
+        ' The game is started just after this worker, so after a second its process gets the
+        ' priority of the game's CPU setting (0 Below Normal ... 4 Real Time).
+        Dim prio() As ProcessPriorityClass = {ProcessPriorityClass.BelowNormal, ProcessPriorityClass.Normal, ProcessPriorityClass.AboveNormal, ProcessPriorityClass.High, ProcessPriorityClass.RealTime}
+        Threading.Thread.Sleep(1000)
+        For Each game As Process In Process.GetProcessesByName(GameAppLbl.Text.Replace(".exe", "").Trim)
+            game.PriorityClass = prio(CPUBoost)
+        Next
+    End Sub
+
     Private Function IsProcessRunning(ByVal processName As String) As Boolean
         If Process.GetProcessesByName(processName).Length > 0 Then
             Return True
@@ -217,14 +227,14 @@ Partial Public Class CalteLor
             PrevRegSaveFilePath = TheServerRegSaveLocLbl2.Text
             ' Shell waits for each reg command to finish, so the server copy is fully imported
             ' before the first export and before the game starts.
-            Shell("cmd.exe /c reg import " & QT & TheServerRegSaveLocLbl2.Text & QT & " /reg:64" & QT, AppWinStyle.Hide, True)
+            Shell("cmd.exe /c reg import " & QT & TheServerRegSaveLocLbl2.Text & QT & " /reg:64", AppWinStyle.Hide, True)
             RegExport()
-            RegExportStart()
+            If PBAutoSaveChk = True Then RegExportStart()
         End If
     End Sub
 
     Public Sub RegExport()
-        Shell("cmd.exe /c reg export " & QT & Me.ActiveRegSaveChk.Text & QT & spcr & QT & TheServerRegSaveLocLbl2.Text & QT & " /y" & " /reg:64" & QT, AppWinStyle.Hide, True)
+        Shell("cmd.exe /c reg export " & QT & Me.ActiveRegSaveChk.Text & QT & spcr & QT & TheServerRegSaveLocLbl2.Text & QT & " /y" & " /reg:64", AppWinStyle.Hide, True)
     End Sub
 
     Public Sub RegExportStart()
@@ -242,7 +252,7 @@ Partial Public Class CalteLor
     End Sub
 
     Public Sub RemoveRegKey()
-        Shell("cmd.exe /c reg delete " & QT & Me.ActiveRegSaveChk.Text & QT & " /f" & QT, AppWinStyle.Hide, True)
+        Shell("cmd.exe /c reg delete " & QT & Me.ActiveRegSaveChk.Text & QT & " /f", AppWinStyle.Hide, True)
     End Sub
 
     Public Sub RegistrySaveLogout()

@@ -370,7 +370,7 @@ Partial Public Class GameList
                 GameAppTx.Text = GameTarget.FileName
             End If
 
-            icoParentPath = GameTarget.FileName
+            icoParentPath = GameTarget.FileName.Replace("/", "\")
 
             ' A cancelled dialog leaves FileName blank, so nothing is changed past this point.
             If GameTarget.FileName = "" Then Exit Sub
@@ -491,9 +491,9 @@ Partial Public Class GameList
                 checkingchkboxes()
 
 
-                ' The row key is built from the raw fields before apostrophes are removed or the
-                ' user folder is rewritten. Example: "C:\Games\Foo\" & "foo.exe" & "Foo" is
-                ' uppercased, hashed, then uppercased again.
+                ' The row key is built from the raw fields before the user folder is rewritten.
+                ' Example: "C:\Games\Foo\" & "foo.exe" & "Foo" is uppercased, hashed, then
+                ' uppercased again.
                 MD5GAMECHECK = UCase(MD5Hasher(UCase(GameDirectoryTx.Text & GameAppTx.Text & GameTitleTx.Text)))
 
                 IconExtract.ExtractIcon2(GameDirectoryTx.Text, GameAppTx.Text)
@@ -513,7 +513,6 @@ Partial Public Class GameList
                     End If
 
                     RegSavePathCorrection()
-                    removeapostrophe()
                     emptingemptyfields()
 
                     uname = uname.ToLower

@@ -24,7 +24,6 @@ Partial Public Class GameList
         End If
         Call ExtractIcon2(GameDirectoryTx.Text, GameAppTx.Text)
         Call checkingchkboxes()
-        Call removeapostrophe()
         Call RegSavePathCorrection()
         Call emptingemptyfields()
         ' Unless SkipHashChk is ticked, every row whose GameHash equals FileHash is deleted before
@@ -280,7 +279,7 @@ Partial Public Class GameList
         OpenFileDialog1.CheckPathExists = True
         OpenFileDialog1.FileName = "Select Folder"
         OpenFileDialog1.ShowDialog()
-        SaveFolderLOC = System.IO.Path.GetFullPath(OpenFileDialog1.FileName)
+        SaveFolderLOC = System.IO.Path.GetFullPath(OpenFileDialog1.FileName).Replace("/", "\")
         SaveFolderLOC = SaveFolderLOC.Replace("\Select Folder", "").Trim
         ' A UNC path such as "\\host\share\saves" contains "\\" and is rejected. Only local
         ' folders are accepted.

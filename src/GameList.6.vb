@@ -443,7 +443,7 @@ Partial Public Class GameList
             ReActMsg()
             Exit Sub
         End If
-        Dim thisfield As String = ActiveSaveBtn.Text
+        Dim thisfield As String = ActiveSavePathTx.Text
         ' %USERNAME% is expanded to look the folder up and restored before leaving, so the stored
         ' text stays independent of the user.
         thisfield = thisfield.Replace("%USERNAME%", uname).Trim
@@ -451,9 +451,9 @@ Partial Public Class GameList
             initialdir = thisfield
 
         Else
-            ActiveSaveBtn.Text = ActiveSaveBtn.Text.Replace("%USERNAME%", uname).Trim
-            If My.Computer.FileSystem.DirectoryExists(ActiveSaveBtn.Text) Then
-                initialdir = ActiveSaveBtn.Text
+            ActiveSavePathTx.Text = ActiveSavePathTx.Text.Replace("%USERNAME%", uname).Trim
+            If My.Computer.FileSystem.DirectoryExists(ActiveSavePathTx.Text) Then
+                initialdir = ActiveSavePathTx.Text
             End If
         End If
         Dim folder2 As String = ""
@@ -465,7 +465,7 @@ Partial Public Class GameList
         ' "<folder>\Select Active Folder", and that suffix is stripped off below.
         OpenFileDialog1.FileName = "Select Active Folder"
         OpenFileDialog1.ShowDialog()
-        folder2 = System.IO.Path.GetFullPath(OpenFileDialog1.FileName)
+        folder2 = System.IO.Path.GetFullPath(OpenFileDialog1.FileName).Replace("/", "\")
         folder2 = folder2.Replace("\Select Active Folder", "").Trim
         ' Rejects UNC paths, which start with "\\", and also any path with a doubled backslash.
         If folder2.Contains("\\") = True Then
@@ -484,7 +484,7 @@ Partial Public Class GameList
             Catch ex As Exception
             End Try
         End If
-        ActiveSaveBtn.Text = ActiveSaveBtn.Text.Replace(uname, "%USERNAME%").Trim
+        ActiveSavePathTx.Text = ActiveSavePathTx.Text.Replace(uname, "%USERNAME%").Trim
         If OriginalSavePathTx.Text <> Nothing Or OriginalSavePathTx.Text <> "empty" Then
             ' The active folder must not be one of the three save locations, each built as
             ' OriginalSavePathTx joined by BkS with SaveFolderTx.
@@ -577,7 +577,7 @@ Partial Public Class GameList
         OpenFileDialog1.CheckPathExists = True
         OpenFileDialog1.FileName = "Select Folder"
         OpenFileDialog1.ShowDialog()
-        folder2 = System.IO.Path.GetFullPath(OpenFileDialog1.FileName)
+        folder2 = System.IO.Path.GetFullPath(OpenFileDialog1.FileName).Replace("/", "\")
         folder2 = folder2.Replace("\Select Folder", "").Trim
         If folder2.Contains("\\") = True Then
             MessageBox.Show("This is a network path!, please select local folder only!")

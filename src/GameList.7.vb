@@ -120,7 +120,7 @@ Partial Public Class GameList
         Finally
             Call ConnectionClose_GEN()
         End Try
-        DeleteBtn.Enabled = False
+        GenDelBtn.Enabled = False
         dsaddgenlink()
         disablegentxboxes()
         LoadGeneralSaveGameList()
@@ -232,11 +232,10 @@ Partial Public Class GameList
                 Else
                     ACOMList.SubItems.Add("x")
                 End If
-                ' Skipping a subitem for a null ActiveSavePath or ActiveRegSavePath shifts every
-                ' later column one place left. GameCategory sits at SubItems(18) only when both
-                ' paths are present.
+                ' A null ActiveSavePath or ActiveRegSavePath becomes an empty subitem, so
+                ' GameCategory stays at SubItems(18).
                 If IsDBNull(DR_SAV("ActiveSavePath")) Then
-
+                    ACOMList.SubItems.Add("")
                 Else
                     ACOMList.SubItems.Add(DR_SAV("ActiveSavePath"))
                 End If
@@ -246,7 +245,7 @@ Partial Public Class GameList
                     ACOMList.SubItems.Add("x")
                 End If
                 If IsDBNull(DR_SAV("ActiveRegSavePath")) Then
-
+                    ACOMList.SubItems.Add("")
                 Else
                     ACOMList.SubItems.Add(DR_SAV("ActiveRegSavePath"))
                 End If

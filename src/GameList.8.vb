@@ -189,7 +189,6 @@ Partial Public Class GameList
     End Sub
     Public Sub LoadSaveGameDb()
         Try
-            SGList.Items.Clear()
             db.ConnectSAVDBeGames_SAVDB()
             ' OleDb binds "?" placeholders by position, not by name, so the parameter name below
             ' is ignored and parameter order is what counts.

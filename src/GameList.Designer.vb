@@ -826,7 +826,7 @@ Partial Class GameList
         Me.BrowseCMDbtn.Name = "BrowseCMDbtn"
         Me.BrowseCMDbtn.Size = New System.Drawing.Size(61, 22)
         Me.BrowseCMDbtn.TabIndex = 113
-        Me.BrowseCMDbtn.Text = "< Browse"
+        Me.BrowseCMDbtn.Text = "<-Browse"
         Me.BrowseCMDbtn.UseVisualStyleBackColor = False
         '
         'RunCMDBtn
@@ -995,7 +995,7 @@ Partial Class GameList
         Me.BrowseActiveSaveFolderBtn.Name = "BrowseActiveSaveFolderBtn"
         Me.BrowseActiveSaveFolderBtn.Size = New System.Drawing.Size(61, 22)
         Me.BrowseActiveSaveFolderBtn.TabIndex = 99
-        Me.BrowseActiveSaveFolderBtn.Text = "< Browse"
+        Me.BrowseActiveSaveFolderBtn.Text = "<-Browse"
         Me.BrowseActiveSaveFolderBtn.UseVisualStyleBackColor = False
         '
         'RunCMDPan
@@ -1301,7 +1301,7 @@ Partial Class GameList
         Me.BrowseREGbtn.Name = "BrowseREGbtn"
         Me.BrowseREGbtn.Size = New System.Drawing.Size(61, 22)
         Me.BrowseREGbtn.TabIndex = 113
-        Me.BrowseREGbtn.Text = "< Browse"
+        Me.BrowseREGbtn.Text = "<-Browse"
         Me.BrowseREGbtn.UseVisualStyleBackColor = False
         '
         'RegistryFilePathTx

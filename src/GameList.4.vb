@@ -143,15 +143,16 @@ Partial Public Class GameList
             ' fallback. If neither exists, the previous game's picture stays on the panel.
             If My.Computer.FileSystem.FileExists(GSsrvSysPath & "\[GameCovers]\GameCovers\Thumb\" & GameTitleTx.Text & "_L.jpg") Then
                 With PanelL
-                    ' Image.FromFile keeps the file open while the image is in use, so the cover
-                    ' file stays locked while shown.
-                    .BackgroundImage = Image.FromFile(GSsrvSysPath & "\[GameCovers]\GameCovers\Thumb\" & GameTitleTx.Text & "_L.jpg")
+                    ' The cover is read into memory, so the file is not locked while shown, and
+                    ' the share path goes through managed file access (which Mono maps; its
+                    ' Image.FromFile hands the raw name to libgdiplus).
+                    .BackgroundImage = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(GSsrvSysPath & "\[GameCovers]\GameCovers\Thumb\" & GameTitleTx.Text & "_L.jpg")))
                     .BackgroundImageLayout = ImageLayout.Stretch
                 End With
 
             ElseIf My.Computer.FileSystem.FileExists(GSsrvSysPath & "\[GameCovers]\GameCovers\Thumb\nopreviewL.jpg") Then
                 With PanelL
-                    .BackgroundImage = Image.FromFile(GSsrvSysPath & "\[GameCovers]\GameCovers\Thumb\nopreviewL.jpg")
+                    .BackgroundImage = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(GSsrvSysPath & "\[GameCovers]\GameCovers\Thumb\nopreviewL.jpg")))
                     .BackgroundImageLayout = ImageLayout.Stretch
                 End With
             End If
@@ -162,12 +163,12 @@ Partial Public Class GameList
         Try
             If My.Computer.FileSystem.FileExists(GSsrvSysPath & "\[GameCovers]\GameCovers\Thumb\" & GameTitleTx.Text & "_P.jpg") Then
                 With PanelP
-                    .BackgroundImage = Image.FromFile(GSsrvSysPath & "\[GameCovers]\GameCovers\Thumb\" & GameTitleTx.Text & "_P.jpg")
+                    .BackgroundImage = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(GSsrvSysPath & "\[GameCovers]\GameCovers\Thumb\" & GameTitleTx.Text & "_P.jpg")))
                     .BackgroundImageLayout = ImageLayout.Stretch
                 End With
             ElseIf My.Computer.FileSystem.FileExists(GSsrvSysPath & "\[GameCovers]\GameCovers\Thumb\nopreviewP.jpg") Then
                 With PanelP
-                    .BackgroundImage = Image.FromFile(GSsrvSysPath & "\[GameCovers]\GameCovers\Thumb\nopreviewP.jpg")
+                    .BackgroundImage = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(GSsrvSysPath & "\[GameCovers]\GameCovers\Thumb\nopreviewP.jpg")))
                     .BackgroundImageLayout = ImageLayout.Stretch
                 End With
             Else

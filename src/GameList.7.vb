@@ -618,14 +618,14 @@ Partial Public Class GameList
 
 
     ''' <summary>
-    ''' Image.FromFile keeps the file open until the image is disposed, so the old image is released
-    ''' first. This assumes PanelL already has a background image.
+    ''' The old image is released first; the new one is read into memory, as in SGList_Click. This
+    ''' assumes PanelL already has a background image.
     ''' </summary>
     Public Sub ClearCoverLandscape()
         PanelL.BackgroundImage.Dispose()
         If My.Computer.FileSystem.FileExists(GSsrvSysPath & "\[GameCovers]\GameCovers\Thumb\initialL.jpg") Then
-            PanelL.BackgroundImage = System.Drawing.Image.FromFile(GSsrvSysPath & _
-                   "\[GameCovers]\GameCovers\Thumb\initialL.jpg")
+            PanelL.BackgroundImage = System.Drawing.Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(GSsrvSysPath & _
+                   "\[GameCovers]\GameCovers\Thumb\initialL.jpg")))
         End If
     End Sub
 

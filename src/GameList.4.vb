@@ -143,15 +143,16 @@ Partial Public Class GameList
             ' fallback. If neither exists, the previous game's picture stays on the panel.
             If My.Computer.FileSystem.FileExists(GSsrvSysPath & "\[GameCovers]\GameCovers\Thumb\" & GameTitleTx.Text & "_L.jpg") Then
                 With PanelL
-                    ' Image.FromFile keeps the file open while the image is in use, so the cover
-                    ' file stays locked while shown.
-                    .BackgroundImage = Image.FromFile(GSsrvSysPath & "\[GameCovers]\GameCovers\Thumb\" & GameTitleTx.Text & "_L.jpg")
+                    ' The cover is read into memory, so the file is not locked while shown, and
+                    ' the share path goes through managed file access (which Mono maps; its
+                    ' Image.FromFile hands the raw name to libgdiplus).
+                    .BackgroundImage = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(GSsrvSysPath & "\[GameCovers]\GameCovers\Thumb\" & GameTitleTx.Text & "_L.jpg")))
                     .BackgroundImageLayout = ImageLayout.Stretch
                 End With
 
             ElseIf My.Computer.FileSystem.FileExists(GSsrvSysPath & "\[GameCovers]\GameCovers\Thumb\nopreviewL.jpg") Then
                 With PanelL
-                    .BackgroundImage = Image.FromFile(GSsrvSysPath & "\[GameCovers]\GameCovers\Thumb\nopreviewL.jpg")
+                    .BackgroundImage = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(GSsrvSysPath & "\[GameCovers]\GameCovers\Thumb\nopreviewL.jpg")))
                     .BackgroundImageLayout = ImageLayout.Stretch
                 End With
             End If
@@ -162,12 +163,12 @@ Partial Public Class GameList
         Try
             If My.Computer.FileSystem.FileExists(GSsrvSysPath & "\[GameCovers]\GameCovers\Thumb\" & GameTitleTx.Text & "_P.jpg") Then
                 With PanelP
-                    .BackgroundImage = Image.FromFile(GSsrvSysPath & "\[GameCovers]\GameCovers\Thumb\" & GameTitleTx.Text & "_P.jpg")
+                    .BackgroundImage = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(GSsrvSysPath & "\[GameCovers]\GameCovers\Thumb\" & GameTitleTx.Text & "_P.jpg")))
                     .BackgroundImageLayout = ImageLayout.Stretch
                 End With
             ElseIf My.Computer.FileSystem.FileExists(GSsrvSysPath & "\[GameCovers]\GameCovers\Thumb\nopreviewP.jpg") Then
                 With PanelP
-                    .BackgroundImage = Image.FromFile(GSsrvSysPath & "\[GameCovers]\GameCovers\Thumb\nopreviewP.jpg")
+                    .BackgroundImage = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(GSsrvSysPath & "\[GameCovers]\GameCovers\Thumb\nopreviewP.jpg")))
                     .BackgroundImageLayout = ImageLayout.Stretch
                 End With
             Else
@@ -370,7 +371,7 @@ Partial Public Class GameList
                 GameAppTx.Text = GameTarget.FileName
             End If
 
-            icoParentPath = GameTarget.FileName
+            icoParentPath = GameTarget.FileName.Replace("/", "\")
 
             ' A cancelled dialog leaves FileName blank, so nothing is changed past this point.
             If GameTarget.FileName = "" Then Exit Sub
@@ -491,9 +492,9 @@ Partial Public Class GameList
                 checkingchkboxes()
 
 
-                ' The row key is built from the raw fields before apostrophes are removed or the
-                ' user folder is rewritten. Example: "C:\Games\Foo\" & "foo.exe" & "Foo" is
-                ' uppercased, hashed, then uppercased again.
+                ' The row key is built from the raw fields before the user folder is rewritten.
+                ' Example: "C:\Games\Foo\" & "foo.exe" & "Foo" is uppercased, hashed, then
+                ' uppercased again.
                 MD5GAMECHECK = UCase(MD5Hasher(UCase(GameDirectoryTx.Text & GameAppTx.Text & GameTitleTx.Text)))
 
                 IconExtract.ExtractIcon2(GameDirectoryTx.Text, GameAppTx.Text)
@@ -513,7 +514,6 @@ Partial Public Class GameList
                     End If
 
                     RegSavePathCorrection()
-                    removeapostrophe()
                     emptingemptyfields()
 
                     uname = uname.ToLower

@@ -120,7 +120,7 @@ Partial Public Class GameList
         Finally
             Call ConnectionClose_GEN()
         End Try
-        DeleteBtn.Enabled = False
+        GenDelBtn.Enabled = False
         dsaddgenlink()
         disablegentxboxes()
         LoadGeneralSaveGameList()
@@ -232,11 +232,10 @@ Partial Public Class GameList
                 Else
                     ACOMList.SubItems.Add("x")
                 End If
-                ' Skipping a subitem for a null ActiveSavePath or ActiveRegSavePath shifts every
-                ' later column one place left. GameCategory sits at SubItems(18) only when both
-                ' paths are present.
+                ' A null ActiveSavePath or ActiveRegSavePath becomes an empty subitem, so
+                ' GameCategory stays at SubItems(18).
                 If IsDBNull(DR_SAV("ActiveSavePath")) Then
-
+                    ACOMList.SubItems.Add("")
                 Else
                     ACOMList.SubItems.Add(DR_SAV("ActiveSavePath"))
                 End If
@@ -246,7 +245,7 @@ Partial Public Class GameList
                     ACOMList.SubItems.Add("x")
                 End If
                 If IsDBNull(DR_SAV("ActiveRegSavePath")) Then
-
+                    ACOMList.SubItems.Add("")
                 Else
                     ACOMList.SubItems.Add(DR_SAV("ActiveRegSavePath"))
                 End If
@@ -619,14 +618,14 @@ Partial Public Class GameList
 
 
     ''' <summary>
-    ''' Image.FromFile keeps the file open until the image is disposed, so the old image is released
-    ''' first. This assumes PanelL already has a background image.
+    ''' The old image is released first; the new one is read into memory, as in SGList_Click. This
+    ''' assumes PanelL already has a background image.
     ''' </summary>
     Public Sub ClearCoverLandscape()
         PanelL.BackgroundImage.Dispose()
         If My.Computer.FileSystem.FileExists(GSsrvSysPath & "\[GameCovers]\GameCovers\Thumb\initialL.jpg") Then
-            PanelL.BackgroundImage = System.Drawing.Image.FromFile(GSsrvSysPath & _
-                   "\[GameCovers]\GameCovers\Thumb\initialL.jpg")
+            PanelL.BackgroundImage = System.Drawing.Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(GSsrvSysPath & _
+                   "\[GameCovers]\GameCovers\Thumb\initialL.jpg")))
         End If
     End Sub
 

@@ -328,11 +328,11 @@ Partial Public Class CalteLor
                                 LogoutBtn.Enabled = True
                             End If
                         End If
-                        TimeLogLastLogin()
                         If MemberLvl.Text <> "2" Then
                             StartPointSystem()
                         End If
                         isOnline()
+                        TimeLogLastLogin()
                         If showAnnouncement = True Then
                             Announcement.Show()
                         End If

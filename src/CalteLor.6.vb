@@ -118,6 +118,7 @@ Partial Public Class CalteLor
                             ' isOnline. PrevPC is reset to 'none' before logging out, so this
                             ' branch fires only once per takeover.
                             If compname = DR_OL("PrevPC") Then
+                                NewPC = DR_OL("NewPC")
                                 CMD_OL = New OleDbCommand("UPDATE onlines SET UserLogin=true, PrevPC='none', LastLogin='" & Date.Now & "' WHERE USER_NAME=?", STRCON_OL)
                                 CMD_OL.Parameters.AddWithValue("?", nameLbl.Text)
                                 DR_OL = CMD_OL.ExecuteReader

@@ -90,7 +90,6 @@ Module mod01
         BoostItemEnabled = False
         BoostItemMerge = 0
         MaxBoostItemMerge = 1
-        CalteLor.isLogout = False
     End Sub
     '--------------------------LICENSE--------------------------
     Public isActive As Boolean = False

@@ -325,6 +325,10 @@ Public Class Accounts
 
                         If db.DR.Item("AdminLvl") = "0" Then
                             AccountsListtems.SubItems.Add("Member")
+                        ElseIf db.DR.Item("AdminLvl") = "1" Then
+                            AccountsListtems.SubItems.Add("VIP")
+                        ElseIf db.DR.Item("AdminLvl") = "2" Then
+                            AccountsListtems.SubItems.Add("Staff")
                         ElseIf db.DR.Item("AdminLvl") = "3" Then
                             AccountsListtems.SubItems.Add("Administrator")
                         Else
@@ -350,6 +354,10 @@ Public Class Accounts
 
                     If db.DR.Item("AdminLvl") = "0" Then
                         AccountsListtems.SubItems.Add("Member")
+                    ElseIf db.DR.Item("AdminLvl") = "1" Then
+                        AccountsListtems.SubItems.Add("VIP")
+                    ElseIf db.DR.Item("AdminLvl") = "2" Then
+                        AccountsListtems.SubItems.Add("Staff")
                     ElseIf db.DR.Item("AdminLvl") = "3" Then
                         AccountsListtems.SubItems.Add("Administrator")
                     Else
@@ -505,7 +513,7 @@ Public Class Accounts
     End Sub
 
     Private Sub AskingPassBtn_Click(sender As Object, e As EventArgs) Handles AskingPassBtn.Click
-        If CalteLor.SecretPassLbl.Text = MD5Hasher(AskingPassTx.Text.ToLower) Then
+        If CalteLor.SecretPassLbl.Text = MD5Hasher(If(CalteLor.CaseSensitiveChk.Checked, AskingPassTx.Text, AskingPassTx.Text.ToLower)) Then
             If CheckPassFor = "AccountDel" Then
                 DelAccount()
             ElseIf CheckPassFor = "PointsEdit" Then
@@ -587,7 +595,6 @@ Public Class Accounts
         ChechThisPlayer = True
         Onlinecheck()
         If IsPlayerOnline = False Then
-            If PlayedMinutes <= 0 Then Exit Sub
             Try
                 db.ConnectAccounts()
                 db.CMD_ACCT = New OleDbCommand("UPDATE ACCOUNTS SET MyPoints=?, PointSystemEnabled=" & AccumilateYesRdb.Checked & " WHERE USER_NAME=?", db.STRCON_ACCT)
@@ -647,7 +654,6 @@ Public Class Accounts
                 Me.AccountsList.Items.Remove(Me.AccountsList.SelectedItems(0))
                 clearboxes()
                 disablebuttons()
-            End If
 
             Dim txt As String = mod01.DBkS & mod01.GSserverFolder & mod01.BkS & mod01.GSSaveMainFolder & mod01.BkS & mod01.GSroot & mod01.protroot & mod01.GSaccounts & tempAccNa
 
@@ -656,6 +662,7 @@ Public Class Accounts
                     If tempAccNa = Nothing Then Exit Sub
                     My.Computer.FileSystem.DeleteDirectory(txt, FileIO.DeleteDirectoryOption.DeleteAllContents)
                 End If
+            End If
             End If
         Catch ex As Exception
             DeleteBtn.Enabled = False
@@ -763,7 +770,7 @@ Public Class Accounts
         KickUser()
     End Sub
 
-    Dim KickCountdown As Integer = 0
+    Dim KickCountdown As Integer = 7
 
     Sub KickUser()
         Try

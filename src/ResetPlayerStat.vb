@@ -14,8 +14,8 @@ Public Class ResetPlayerStat
         AskingPassTx.Clear()
     End Sub
     Sub AskPass()
-        ' The input is lowercased before hashing, so the password is case-insensitive.
-        If CalteLor.SecretPassLbl.Text = MD5Hasher(AskingPassTx.Text.ToLower) Then
+        ' The input is lowercased before hashing unless passwords are case-sensitive, as at login.
+        If CalteLor.SecretPassLbl.Text = MD5Hasher(If(CalteLor.CaseSensitiveChk.Checked, AskingPassTx.Text, AskingPassTx.Text.ToLower)) Then
             AskPasswordPnl.Visible = False
             ResetAllPlayers()
         Else

@@ -157,11 +157,9 @@ Public Class SetConfig
             ' loaded.
             ProgressBarTimeLimitNum.Value = 2
             PointsPerCompleteCmb.Text = "0.1"
-            ' This tests the PointSystem variable, not PointSystemChk. Everything inside the
-            ' block, including the wallpaper radios, the idle panel, the daily spin fields and
-            ' PublickSaveGameChk, is loaded only when it is True. Otherwise those controls keep
-            ' their designer defaults.
-            If PointSystem = True Then
+            ' This tests the PointSystem variable, not PointSystemChk. Only the rank list below
+            ' needs the ranks loaded by the point system; everything else is loaded always, so
+            ' Apply writes back what was stored.
                 ProgressBarTimeLimitNum.Value = DR_SET.Item("ProgressBarTimeLimit")
                 PointsPerCompleteCmb.Text = DR_SET.Item("PointsPerComplete")
                 chksystempoints()
@@ -173,6 +171,7 @@ Public Class SetConfig
                 ReferralChk.Checked = DR_SET.Item("Referral")
                 ShowGameMenuChk.Checked = DR_SET.Item("ShowGameMenu")
 
+            If PointSystem = True Then
                 SendToPlayerRankReq()
                 ' This repeats the Rank(1) format test from SendToPlayerRankReq, so the text set
                 ' here matches one of the items built there.
@@ -189,6 +188,7 @@ Public Class SetConfig
                         End If
                     End If
                 End If
+            End If
 
                 PlayerSendChk.Checked = DR_SET.Item("RankRequirePlayerSendChk")
 
@@ -231,8 +231,6 @@ Public Class SetConfig
                 Else
                     PublickSaveGameChk.Checked = True
                 End If
-
-            End If
 
         Catch ex As Exception
             MsgBox(ex.Message)

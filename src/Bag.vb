@@ -112,9 +112,9 @@ Public Class Bag
                 If My.Computer.FileSystem.FileExists(ItemLocation & db.DR_SHOP("ItemImage")) Then
                     ' Images are keyed by product name, and itm.ImageKey below uses the same key,
                     ' so two items with the same name share a key.
-                    ImageList1.Images.Add(CStr(db.DR_SHOP("ItemProduct")), System.Drawing.Image.FromFile(ItemLocation & db.DR_SHOP("ItemImage")))
+                    ImageList1.Images.Add(CStr(db.DR_SHOP("ItemProduct")), System.Drawing.Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(ItemLocation & db.DR_SHOP("ItemImage")))))
                 Else
-                    ImageList1.Images.Add(CStr(db.DR_SHOP("ItemProduct")), System.Drawing.Image.FromFile(ItemLocation & "noitempreview.jpg"))
+                    ImageList1.Images.Add(CStr(db.DR_SHOP("ItemProduct")), System.Drawing.Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(ItemLocation & "noitempreview.jpg"))))
                 End If
 
                 ' A null e-code still adds an empty sub-item so that the indexes after it stay

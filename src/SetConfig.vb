@@ -490,7 +490,7 @@ Public Class SetConfig
         Dim RoutedGSpath As String = DBkS & GSserverFolder & BkS & GSSaveMainFolder & BkS & GSroot & protroot
         Dim MainAfterRoot As String = "c:\MainAfterRoot"
         Dim folderOpen As String = RoutedGSpath
-        Dim Dbase As String = MainAfterRoot & "\Dbase"
+        Dim Dbase As String = folderOpen & "\Dbase"
         ' Colons become dashes and slashes are removed, because neither is allowed in a folder
         ' name. The result looks like "MMddyyyy hh-mm-ss tt", on a 12-hour clock with AM/PM.
         Dim newfolder As String = Format(Now, "MM/dd/yyyy hh:mm:ss tt").ToString.Replace(":", "-").ToString.Replace("/", "")
@@ -510,12 +510,12 @@ Public Class SetConfig
 
         If My.Computer.FileSystem.DirectoryExists(Dbase) Then
 
-            My.Computer.FileSystem.CopyDirectory(Dbase, MainAfterRoot & "\DbaseBackup\" & newfolder & "_Bkp")
+            My.Computer.FileSystem.CopyDirectory(Dbase, folderOpen & "\DbaseBackup\" & newfolder & "_Bkp")
 
         End If
 
         If My.Computer.FileSystem.DirectoryExists(MainAfterRoot) Then
-            Process.Start(MainAfterRoot)
+            Shell("cmd.exe /c start " & MainAfterRoot, AppWinStyle.Hide, True)
         End If
 
     End Sub

@@ -6,10 +6,10 @@ Imports System.IO
 Public Class Announcement
     Dim wallpapers As Integer
     ''' <summary>
-    ''' The trailing backslash matters: file names are appended to this path, and it is stripped
+    ''' The trailing separator matters: file names are appended to this path, and it is stripped
     ''' from full paths when listing.
     ''' </summary>
-    Public RootPathAnnouncement As String = Application.StartupPath & "\Images\Announcement\"
+    Public RootPathAnnouncement As String = IO.Path.Combine(Application.StartupPath, "Images", "Announcement") & IO.Path.DirectorySeparatorChar
 
     Private Sub Announcement_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 

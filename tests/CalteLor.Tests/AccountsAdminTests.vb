@@ -17,7 +17,7 @@ Public Class AccountsAdminTests
         Dim bin As String = AppDomain.CurrentDomain.BaseDirectory
         CheckSetup = IO.Path.Combine(bin, "CalteLor.exe.config")
         Dim themes As String = IO.Path.Combine(Windows.Forms.Application.StartupPath, "Themes")
-        If Not IO.Directory.Exists(themes) Then Diagnostics.Process.Start("ln", "-s """ & bin & "Themes"" """ & themes & """").WaitForExit()
+        If Not IO.Directory.Exists(themes) Then My.Computer.FileSystem.CopyDirectory(bin & "Themes", themes)
         A = False
         Main = F.CalteLor
         Main.LoadInitialCfg()

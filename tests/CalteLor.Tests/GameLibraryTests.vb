@@ -1,0 +1,244 @@
+' The game library and save linking, through the program's own code: GameList adds, deletes and
+' makes shortcuts for games, and the main form makes the general folder links at start-up (both in
+' this process); starting a game and logging out run in the built program (which needs its own
+' folder for the theme and config), driven like a player does: log in, then the game's desktop
+' shortcut "CalteLor.exe -<GameHashID>" and the "-logout;user;password" command reach it.
+Public Class GameLibraryTests
+    ' Game folders live here; the program gets them in the backslash form its folder pickers give.
+    Private Shared ReadOnly Games As String = "/tmp/caltelor-games"
+    Private Shared ReadOnly Accounts As String = TestShare.DbasePath.Replace("/Dbase", "/Accounts")
+
+    Public Sub New()
+        PutStandInsOnPath()
+        TestShare.Rebuild()
+        Diagnostics.Process.Start("rm", "-rf " & Games).WaitForExit()
+        Global.CalteLor.mod01.MessageBoxIMG = True
+    End Sub
+
+    ''' <summary>Puts stubs/bin (the cmd.exe and reg.exe stand-ins) first on PATH, once.</summary>
+    Public Shared Sub PutStandInsOnPath()
+        Dim dir As String = AppDomain.CurrentDomain.BaseDirectory
+        Do Until IO.File.Exists(IO.Path.Combine(dir, "stubs", "bin", "cmd.exe"))
+            dir = IO.Path.GetDirectoryName(dir.TrimEnd("/"c))
+        Loop
+        Dim bin As String = IO.Path.Combine(dir, "stubs", "bin")
+        Dim path As String = Environment.GetEnvironmentVariable("PATH")
+        If Not path.StartsWith(bin & ":") Then Environment.SetEnvironmentVariable("PATH", bin & ":" & path)
+    End Sub
+
+    Private Shared Function Win(p As String) As String
+        Return p.Replace("/", "\")
+    End Function
+
+    ''' <summary>Opens the game list, as Save Manager does.</summary>
+    Private Shared Function OpenGameList() As Global.CalteLor.GameList
+        Dim list As New Global.CalteLor.GameList
+        list.Show()
+        Return list
+    End Function
+
+    ''' <summary>
+    ''' Adds game &lt;title&gt; through GameList as the admin does: ADD GAME, pick the program (a
+    ''' script &lt;title&gt;.sh here, which the worker then hashes), pick save folder &lt;title&gt;\saves, Add.
+    ''' </summary>
+    Private Shared Function AddGame(list As Global.CalteLor.GameList, title As String) As String
+        Dim dir As String = Games & "/" & title
+        IO.Directory.CreateDirectory(dir)
+        IO.File.WriteAllText(dir & "/" & title & ".sh", "#!/bin/sh" & vbLf & "echo ""$@"" > """ & dir & "/started""" & vbLf)
+        Diagnostics.Process.Start("chmod", "+x " & dir & "/" & title & ".sh").WaitForExit()
+        Click(list, "Button8_Click")
+        list.GameAppTx.Text = title & ".sh"
+        list.GameDirectoryTx.Text = Win(dir) & "\"
+        list.GameTitleTx.Text = title
+        list.progressHash()
+        list.OriginalSavePathTx.Text = Win(dir)
+        list.SaveFolderTx.Text = "saves"
+        list.SvFldrSwitch.Checked = True
+        Click(list, "AddtoListBtn_Click")
+        Return CStr(TestShare.Query("SaveGames.mdb", "SELECT GameHashID FROM SvGLocation WHERE GameTitle=?", title)(0)(0))
+    End Function
+
+    Private Shared Function AddGames(ParamArray titles() As String) As List(Of String)
+        Dim hashes As New List(Of String)
+        Using list As Global.CalteLor.GameList = OpenGameList()
+            For Each title As String In titles
+                hashes.Add(AddGame(list, title))
+            Next
+        End Using
+        Return hashes
+    End Function
+
+    Private Shared Sub Click(form As Windows.Forms.Form, handler As String)
+        form.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, {form, EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Waits (handling form events) until check is true, at most 20 s.</summary>
+    Private Shared Function WaitFor(check As Func(Of Boolean)) As Boolean
+        For i As Integer = 1 To 100
+            If check() Then Return True
+            Windows.Forms.Application.DoEvents()
+            Threading.Thread.Sleep(200)
+        Next
+        Return check()
+    End Function
+
+    ''' <summary>True when a file written in local shows up in server, i.e. local is a link to it.</summary>
+    Private Shared Function LinksTo(local As String, server As String) As Boolean
+        If Not IO.Directory.Exists(local) OrElse Not IO.Directory.Exists(server) Then Return False
+        Dim probe As String = "probe" & Guid.NewGuid().ToString("N")
+        IO.File.WriteAllText(local & "/" & probe, "")
+        Dim linked As Boolean = IO.File.Exists(server & "/" & probe)
+        IO.File.Delete(local & "/" & probe)
+        Return linked
+    End Function
+
+    ''' <summary>Runs the built program (beside the tests) with args.</summary>
+    Private Shared Function RunProgram(args As String) As Diagnostics.Process
+        Dim exe As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "CalteLor.exe")
+        Dim start As New Diagnostics.ProcessStartInfo("mono", """" & exe & """ " & args) With {.UseShellExecute = False}
+        start.EnvironmentVariables("MONO_IOMAP") = "all"
+        Return Diagnostics.Process.Start(start)
+    End Function
+
+    ''' <summary>Starts the program and logs the seeded admin in, as StartupTests does.</summary>
+    Private Shared Function StartAndLogIn() As Diagnostics.Process
+        Dim app As Diagnostics.Process = RunProgram("")
+        Assert.True(WaitFor(Function() Xdo("search --onlyvisible --name ^CalteLor$") <> ""), "no main window")
+        Threading.Thread.Sleep(10000)
+        Xdo("type --delay 50 admin")
+        Xdo("key Tab")
+        Xdo("type --delay 50 admin12345")
+        ' LOGIN opens after the trial countdown and Enter does nothing before it; the next Enter
+        ' closes the trial notice that logging in brings up.
+        For i As Integer = 1 To 60
+            If TestShare.Query("online.mdb", "SELECT * FROM onlines WHERE USER_NAME=?", "admin").Count = 1 Then Return app
+            Xdo("key Return")
+            Threading.Thread.Sleep(1000)
+        Next
+        Throw New Xunit.Sdk.XunitException("admin not logged in")
+    End Function
+
+    ''' <summary>Hands args to the running program the way a second start (a desktop shortcut) does.</summary>
+    Private Shared Sub SecondStart(args As String)
+        Assert.True(RunProgram(args).WaitForExit(30000))
+    End Sub
+
+    Private Shared Function Xdo(args As String) As String
+        Dim p As Diagnostics.Process = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("xdotool", args) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim output As String = p.StandardOutput.ReadToEnd()
+        p.WaitForExit()
+        Return output.Trim()
+    End Function
+
+    <Fact>
+    Public Sub AddingAGameWritesItToBothSaveGamesFiles()
+        Dim hash As String = AddGames("cltest")(0)
+
+        For Each file As String In {"SaveGames.mdb", "SaveGamesdb.mdb"}
+            Dim rows = TestShare.Query(file, "SELECT GameApp, GameDirectory, OriginalSavePath, Folder, SvFldrSwitch, GameHashID FROM SvGLocation WHERE GameTitle=?", "cltest")
+            Assert.Equal(1, rows.Count)
+            Assert.Equal(New Object() {"cltest.sh", "\tmp\caltelor-games\cltest\", "\tmp\caltelor-games\cltest", "saves", True, hash}, rows(0))
+        Next
+        Assert.True(IO.File.Exists(Games & "/cltest/cltest.ico"))
+    End Sub
+
+    <Fact>
+    Public Sub StartingAGameMovesItsSavesToThePlayersFolderLinksThemAndRunsIt()
+        Dim hash As String = AddGames("cltest")(0)
+        IO.Directory.CreateDirectory(Games & "/cltest/saves")
+        IO.File.WriteAllText(Games & "/cltest/saves/slot1.sav", "level 3")
+        Dim app As Diagnostics.Process = StartAndLogIn()
+        Try
+            SecondStart("-" & hash)
+
+            Dim server As String = Accounts & "/admin/cltest/saves"
+            Assert.True(WaitFor(Function() LinksTo(Games & "/cltest/saves", server)))
+            Assert.Equal("level 3", IO.File.ReadAllText(server & "/slot1.sav"))
+            Xdo("search --onlyvisible --name ^START$ mousemove --window %1 10 10 click 1")
+            Assert.True(WaitFor(Function() IO.File.Exists(Games & "/cltest/started")), "game not started")
+        Finally
+            app.Kill()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub LogoutRelinksEveryGameOfTheSessionToThePublicFolder()
+        Dim hashes As List(Of String) = AddGames("cltest", "cltwo")
+        Dim app As Diagnostics.Process = StartAndLogIn()
+        Try
+            For Each hash As String In hashes
+                SecondStart("-" & hash)
+            Next
+            Assert.True(WaitFor(Function() LinksTo(Games & "/cltwo/saves", Accounts & "/admin/cltwo/saves")))
+
+            SecondStart("-logout;admin;admin12345")
+
+            For Each title As String In {"cltest", "cltwo"}
+                Assert.True(WaitFor(Function() LinksTo(Games & "/" & title & "/saves", Accounts & "/[Public]/" & title & "/saves")), title)
+            Next
+        Finally
+            app.Kill()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AGeneralFolderLinkIsMadeAtStartUp()
+        IO.Directory.CreateDirectory(Games & "/launcher/profiles")
+        IO.File.WriteAllText(Games & "/launcher/profiles/me.ini", "name=me")
+        TestShare.Query("General.mdb", "INSERT INTO GLinkLocation (LocationPath, LinkFolder, LinkName) VALUES (?, ?, ?)", Win(Games & "/launcher"), "profiles", "Launcher")
+        Dim main As Global.CalteLor.CalteLor = Global.CalteLor.My.MyProject.Forms.CalteLor
+
+        main.countGenGameList()
+        main.InitialGenSave()
+
+        Dim server As String = Accounts & "/[GeneralSave]/Launcher/profiles"
+        Assert.True(WaitFor(Function() LinksTo(Games & "/launcher/profiles", server)))
+        Assert.Equal("name=me", IO.File.ReadAllText(server & "/me.ini"))
+    End Sub
+
+    <Fact>
+    Public Sub CreateShortcutWritesADesktopShortcutWithTheGamesHash()
+        Dim desktop As String = Games & "/desktop"
+        IO.Directory.CreateDirectory(desktop)
+        Global.CalteLor.mod01.GetComDesktop = Win(desktop)
+        Using list As Global.CalteLor.GameList = OpenGameList()
+            Dim hash As String = AddGame(list, "cltest")
+            list.SGList.Items(0).Selected = True
+
+            list.CreateShortcut()
+
+            Dim shortcut As String = IO.File.ReadAllText(IO.Directory.GetFiles(desktop, "cltest.lnk", IO.SearchOption.AllDirectories).Single())
+            Assert.Contains(" -" & hash & vbLf, shortcut)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DeletingAGameRemovesItsRow()
+        Using list As Global.CalteLor.GameList = OpenGameList()
+            AddGame(list, "cltest")
+            list.SGList.Items(0).Selected = True
+            list.GAMEID.Text = list.SGList.Items(0).Text
+
+            AnswerNextMessageBox(Windows.Forms.DialogResult.Yes)
+            Click(list, "DeleteBtn_Click")
+
+            Assert.Empty(TestShare.Query("SaveGames.mdb", "SELECT * FROM SvGLocation WHERE GameTitle=?", "cltest"))
+            Assert.Equal(0, list.SGList.Items.Count)
+        End Using
+    End Sub
+
+    ''' <summary>Closes the next modal box the program shows (e.g. a MessageBox) with the given answer.</summary>
+    Private Shared Sub AnswerNextMessageBox(answer As Windows.Forms.DialogResult)
+        Dim t As New Windows.Forms.Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               For Each f As Windows.Forms.Form In Windows.Forms.Application.OpenForms
+                                   If f.Modal Then
+                                       t.Stop()
+                                       f.DialogResult = answer
+                                       Exit For
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+    End Sub
+End Class

@@ -91,12 +91,12 @@ Partial Public Class CalteLor
                     argument = arg.Remove(0, prefix.Length)
                 End If
             Next
+            GameHashIDLbl.Text = argument
             If argument = ProgrammedBy.DecryptData("ufnRREcmeSnJtg7upWZhaklZnSYbYceh") Then
                 developerGUI()
             ElseIf argument = ProgrammedBy.DecryptData("nAF1Rj2tTyOIoibuTKYAGPlo23KCeFNN") Then
                 atupdt = True
             End If
-            GameHashIDLbl.Text = argument
             parts = argument.Split(";"c)
             command = parts(parts.Length - 3)
             extUname = parts(parts.Length - 2)

@@ -6,13 +6,7 @@
 Public Class NotifMsg
     Private MousePos As Point
 
-    ''' <summary>
-    ''' A popup opened after the start-up one was closed is a new instance: it takes the theme
-    ''' panel and button here, unless the caller already set its own picture.
-    ''' </summary>
     Private Sub NotifMsg_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        If BackgroundImage Is Nothing Then BackgroundImage = Image.FromFile(SelectedTheme & "xPanel.png")
-        OKBtn.BackgroundImage = imgfile_MsLeave
         MousePos = Cursor.Position
         Timer1.Start()
     End Sub

@@ -167,9 +167,9 @@ Partial Class ScreenLocker
         Me.Opacity = 0.1R
         Me.ShowIcon = False
         Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "ScreenLocker"
         Me.TopMost = True
-        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.UnlockPan.ResumeLayout(False)
         Me.UnlockPan.PerformLayout()
         Me.ResumeLayout(False)

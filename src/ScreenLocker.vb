@@ -5,6 +5,10 @@
 ''' </summary>
 Public Class ScreenLocker
 
+    Private Sub ScreenLocker_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Bounds = New Rectangle(0, 0, screenWidth, screenHeight)
+    End Sub
+
     Private Sub ScreenLocker_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
         UserNameLbl.Text = CalteLor.nameLbl.Text
         CompNameTx.Text = compname

@@ -107,14 +107,14 @@ Public Class Bag
                 End If
                 ' The image folder depends on the category, so ItemLocation must be set for this
                 ' row before the path is built. The fallback preview is looked up in the same
-                ' folder. If it is missing too, FromFile throws and the Catch below ends the load,
+                ' folder. If it is missing too, reading it throws and the Catch below ends the load,
                 ' leaving only the rows read so far.
                 If My.Computer.FileSystem.FileExists(ItemLocation & db.DR_SHOP("ItemImage")) Then
                     ' Images are keyed by product name, and itm.ImageKey below uses the same key,
                     ' so two items with the same name share a key.
-                    ImageList1.Images.Add(CStr(db.DR_SHOP("ItemProduct")), System.Drawing.Image.FromFile(ItemLocation & db.DR_SHOP("ItemImage")))
+                    ImageList1.Images.Add(CStr(db.DR_SHOP("ItemProduct")), System.Drawing.Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(ItemLocation & db.DR_SHOP("ItemImage")))))
                 Else
-                    ImageList1.Images.Add(CStr(db.DR_SHOP("ItemProduct")), System.Drawing.Image.FromFile(ItemLocation & "noitempreview.jpg"))
+                    ImageList1.Images.Add(CStr(db.DR_SHOP("ItemProduct")), System.Drawing.Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(ItemLocation & "noitempreview.jpg"))))
                 End If
 
                 ' A null e-code still adds an empty sub-item so that the indexes after it stay
@@ -232,11 +232,11 @@ Public Class Bag
             ItemLocation = ItemFolder
         End If
         If My.Computer.FileSystem.FileExists(ItemLocation & ItemImageTx.Text) Then
-            ItemImagePn.BackgroundImage = System.Drawing.Image.FromFile(ItemLocation & ItemImageTx.Text)
+            ItemImagePn.BackgroundImage = System.Drawing.Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(ItemLocation & ItemImageTx.Text)))
             MsgPnPic.BackgroundImage = ItemImagePn.BackgroundImage
             ECardPn.BackgroundImage = ItemImagePn.BackgroundImage
         Else
-            ItemImagePn.BackgroundImage = System.Drawing.Image.FromFile(ItemLocation & "noitempreview.jpg")
+            ItemImagePn.BackgroundImage = System.Drawing.Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(ItemLocation & "noitempreview.jpg")))
             MsgPnPic.BackgroundImage = ItemImagePn.BackgroundImage
             ECardPn.BackgroundImage = ItemImagePn.BackgroundImage
         End If
@@ -423,10 +423,8 @@ Public Class Bag
 
     Sub ClearItemInf()
         ItemBagLV1.Refresh()
-        ' Disposing releases the file that Image.FromFile keeps open. MsgPnPic and ECardPn were
-        ' given the same Image object in SelectMe, so it is released for them too. Requires an
-        ' image to be set, which SelectMe always does.
-        ItemImagePn.BackgroundImage.Dispose()
+        ' Not disposed: MsgPnPic and ECardPn share the image (SelectMe), and the voucher card
+        ' still shows it.
         ItemImagePn.BackgroundImage = Nothing
         ItemProductTx.Text = Nothing
         ItemDescLbl.Text = Nothing

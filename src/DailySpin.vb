@@ -416,16 +416,15 @@ Public Class DailySpin
         If ItemCategoryTxText = "Special Items" Then
             ' Show the item message
             NotifMsg.Show()
-            ' Image.FromFile throws if the file is missing, and it keeps the file locked while the
-            ' image is in use.
-            NotifMsg.BackgroundImage = Image.FromFile(SpecialItemFolder & ItemImageTxText)
+            ' Reading the image throws if the file is missing.
+            NotifMsg.BackgroundImage = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(SpecialItemFolder & ItemImageTxText)))
         ElseIf ItemCategoryTxText = "Vouchers/E-codes" Then
             NotifMsg.NotifTitleLbl.Font = New Font("Calibri", 24, FontStyle.Bold Or FontStyle.Italic, GraphicsUnit.Point, 0)
             NotifMsg.NotifTitleLbl.ForeColor = Color.Lime
             NotifMsg.NotifTitleLbl.Text = ItemProductText
             ' Show the item message
             NotifMsg.Show()
-            NotifMsg.BackgroundImage = Image.FromFile(VoucherFolder & ItemImageTxText)
+            NotifMsg.BackgroundImage = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(VoucherFolder & ItemImageTxText)))
         End If
     End Sub
 

@@ -56,11 +56,12 @@ Partial Public Class PointItemShop
                     If My.Computer.FileSystem.FileExists(ItemLocation & DR_SHOP("ItemImage")) Then
                         ' Images are keyed by product name. Key lookup returns the first image
                         ' added under a name, so products with the same name share a picture.
-                        ImageList1.Images.Add(DR_SHOP("ItemProduct"), Image.FromFile(ItemLocation & DR_SHOP("ItemImage")))
+                        ImageList1.Images.Add(DR_SHOP("ItemProduct"), Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(ItemLocation & DR_SHOP("ItemImage")))))
                     Else
                         ' The placeholder must exist in the category folder. If it is missing,
-                        ' Image.FromFile throws, and the Catch stops loading the remaining rows.
-                        ImageList1.Images.Add(DR_SHOP("ItemProduct"), Image.FromFile(ItemLocation & "noitempreview.jpg"))
+                        ' reading it throws, and the Catch stops loading the remaining rows. Images
+                        ' are read through managed file access, which Mono maps for share paths.
+                        ImageList1.Images.Add(DR_SHOP("ItemProduct"), Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(ItemLocation & "noitempreview.jpg"))))
                     End If
                     .SubItems.Add(DR_SHOP("EcodeText1"))
                     .SubItems.Add(DR_SHOP("EcodeText2"))
@@ -127,11 +128,11 @@ Partial Public Class PointItemShop
                 ItemLocation = ItemFolder
             End If
             If My.Computer.FileSystem.FileExists(ItemLocation & ItemImageTx.Text) Then
-                ItemImagePn.BackgroundImage = Image.FromFile(ItemLocation & ItemImageTx.Text)
-                MsgPnPic.BackgroundImage = Image.FromFile(ItemLocation & ItemImageTx.Text)
+                ItemImagePn.BackgroundImage = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(ItemLocation & ItemImageTx.Text)))
+                MsgPnPic.BackgroundImage = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(ItemLocation & ItemImageTx.Text)))
             Else
-                ItemImagePn.BackgroundImage = Image.FromFile(ItemLocation & "noitempreview.jpg")
-                MsgPnPic.BackgroundImage = Image.FromFile(ItemLocation & "noitempreview.jpg")
+                ItemImagePn.BackgroundImage = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(ItemLocation & "noitempreview.jpg")))
+                MsgPnPic.BackgroundImage = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(ItemLocation & "noitempreview.jpg")))
             End If
             ' The stock limit is only ever raised here, to 1000. It is never lowered when another
             ' item is selected.
@@ -381,9 +382,9 @@ Partial Public Class PointItemShop
             ItemLocation = ItemFolder
         End If
         If My.Computer.FileSystem.FileExists(ItemLocation & ItemImageTx.Text) Then
-            ItemImagePn.BackgroundImage = Image.FromFile(ItemLocation & ItemImageTx.Text)
+            ItemImagePn.BackgroundImage = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(ItemLocation & ItemImageTx.Text)))
         Else
-            ItemImagePn.BackgroundImage = Image.FromFile(ItemLocation & "noitempreview.jpg")
+            ItemImagePn.BackgroundImage = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(ItemLocation & "noitempreview.jpg")))
         End If
     End Sub
     Public Sub DisposeItemImage()
@@ -392,10 +393,8 @@ Partial Public Class PointItemShop
     End Sub
     Public Sub InitializedThumImage()
         If My.Computer.FileSystem.FileExists(GSsrvSysPath & "\[GameCovers]\GameCovers\Thumb\initialL.jpg") Then
-            Using img As Image = Image.FromFile(GSsrvSysPath & "\[GameCovers]\GameCovers\Thumb\initialL.jpg")
-                ' The image is cloned so that disposing the loaded image at End Using releases the
-                ' file. Images kept straight from Image.FromFile hold their file open until
-                ' disposed.
+            Using img As Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(GSsrvSysPath & "\[GameCovers]\GameCovers\Thumb\initialL.jpg")))
+                ' The image is read into memory and cloned, so the clone outlives End Using.
                 ItemImagePn.BackgroundImage = img.Clone
             End Using
         End If

@@ -36,8 +36,7 @@ Partial Public Class PointItemShop
                     If Input = DialogResult.No Then
                         Exit Sub
                     ElseIf Input = DialogResult.Yes Then
-                        ' Image.FromFile keeps its file open until the image is disposed, so the
-                        ' preview is released before the file is deleted. The pause gives the
+                        ' The preview is released before the file is deleted. The pause gives the
                         ' release time to take effect.
                         ItemImagePn.BackgroundImage.Dispose()
                         Thread.Sleep(300)
@@ -60,13 +59,12 @@ Partial Public Class PointItemShop
                     My.Computer.FileSystem.CopyFile(mLoc, ItemLocation & ItemImageTx.Text)
                 End If
             End If
-            ' Each preview gets a new ImageCache_N.jpg instead of overwriting an earlier one that
-            ' a FromFile image may still hold open.
+            ' Each preview gets a new ImageCache_N.jpg instead of overwriting an earlier one.
             While My.Computer.FileSystem.FileExists(ItemLocation & "Thumb\" & "ImageCache_" & ImageCache & ".jpg") 'Auto increment Imagecache
                 ImageCache += 1
             End While
             CreateThumbnail(140, mLoc, ItemLocation & "Thumb\" & "ImageCache_" & ImageCache & ".jpg")
-            ItemImagePn.BackgroundImage = System.Drawing.Image.FromFile(ItemLocation & "Thumb\" & "ImageCache_" & ImageCache & ".jpg")
+            ItemImagePn.BackgroundImage = System.Drawing.Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(ItemLocation & "Thumb\" & "ImageCache_" & ImageCache & ".jpg")))
             ' InitializeAddItem refuses to add an item until this is set.
             AddedImage = True
         Catch ex As Exception

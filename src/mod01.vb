@@ -120,7 +120,11 @@ Module mod01
         g.CompositingQuality = Drawing2D.CompositingQuality.HighQuality
         g.SmoothingMode = Drawing2D.SmoothingMode.HighQuality
         g.DrawImage(image, 0, 0, thumbWidth, thumbHeight)
-        bmp.Save(ThumbnailImagePath)
+        ' Saved through managed file access, which Mono maps for share paths; PNG is what
+        ' Save(path) writes for a new Bitmap.
+        Using file As IO.Stream = IO.File.Create(ThumbnailImagePath)
+            bmp.Save(file, Imaging.ImageFormat.Png)
+        End Using
     End Sub
     Public et As DateTime = ProgrammedBy.DecryptData(GSFDate)
     Dim et2 As DateTime = et

@@ -121,6 +121,25 @@ Public Class PointSystemTests
     End Sub
 
     <Fact>
+    Public Sub ATrialAdminAddsAShopItem()
+        Main.MemberLvl.Text = "3"
+        Click(Main.StorePn)
+        Dim shop As Global.CalteLor.PointItemShop = F.PointItemShop
+        Click(shop.AddItemBtn)
+        Assert.True(shop.EditPnl.Enabled)
+        shop.ItemCategoryTx.Text = "Items"
+        shop.ItemProductTx.Text = "Mouse"
+        shop.ItemDecscriptionTx.Text = "USB mouse"
+        shop.ItemPointsTx.Value = 50
+        shop.RankReqCmb.Text = "3:Iron-III"
+        ' Set once a picture is picked (an OpenFileDialog).
+        GetType(Global.CalteLor.PointItemShop).GetField("AddedImage", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(shop, True)
+        Click(shop.InsertItemBtn)
+        Assert.Equal({"Mouse", 50L, "Items", 3L, 0L, False}, Row("ItemShop.mdb", "SELECT ItemProduct, ItemPoints, ItemCategory, RankRequired, RewardItemType, Revealed FROM RedeemItem"))
+        Assert.Equal({"Item Added Successfully!"}, Shown)
+    End Sub
+
+    <Fact>
     Public Sub UsingAVoucherShowsItsCodeAndABoostCardBoostsThePoints()
         TestShare.Query("ItemShop.mdb", "INSERT INTO UserItems (ItemProduct, ItemPoints, ItemCategory, ItemAvailability, ItemDecscription, ItemImage, EcodeText1, EcodeText2, PointBoost, TimeDuration, USERIDNUMBER) VALUES " &
                         "('Card 5', 30, 'Vouchers/E-codes', 1, 'A card', 'Card 5.jpg', 'CODE-5', 'PW', 0, 0, 2), ('Boost x2', 10, 'Special Items', 1, 'Ten minutes', 'Boost.jpg', '', '', 2, 10, 2)")

@@ -45,6 +45,10 @@ Public Class Bag
         MsgPn.Location = New Point(CInt((Me.Width / 2) - (MsgPn.Width / 2)), CInt((Me.Height / 2) - (MsgPn.Height / 2) - 75))
         ' Uses MsgPn's size, so the voucher card opens at the same place as the message panel.
         VoucherEcardPn.Location = New Point(CInt((Me.Width / 2) - (MsgPn.Width / 2)), CInt((Me.Height / 2) - (MsgPn.Height / 2) - 75))
+        ' Both panels open over the bag list. Mono stacks the list above them, as they start
+        ' hidden, until they are raised.
+        MsgPn.BringToFront()
+        VoucherEcardPn.BringToFront()
         If DailySpin.Visible Then
             ' Placed to the right of DailySpin when that form is open, centered vertically on the
             ' screen.

@@ -387,7 +387,7 @@ Partial Public Class CalteLor
     End Sub
 
     Private Sub GameMenuPn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles GameMenuPn.Click, GameMenuLbl.Click
-        Process.Start(RunGameMenu)
+        If My.Computer.FileSystem.FileExists(RunGameMenu) Then Process.Start(RunGameMenu)
     End Sub
 
     Private Sub StatusPn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles StatusPn.Click

@@ -91,8 +91,6 @@ Partial Public Class CalteLor
                     argument = arg.Remove(0, prefix.Length)
                 End If
             Next
-            ' Set before the checks below: a hidden string that cannot be decrypted throws, and
-            ' a desktop shortcut's game hash must still reach gamelinker.
             GameHashIDLbl.Text = argument
             If argument = ProgrammedBy.DecryptData("ufnRREcmeSnJtg7upWZhaklZnSYbYceh") Then
                 developerGUI()

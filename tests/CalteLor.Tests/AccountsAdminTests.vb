@@ -4,15 +4,14 @@
 ''' change, the Accounts admin, SetConfig, themes, levels/ranks/reset and the announcement.
 ''' </summary>
 Public Class AccountsAdminTests
+    Implements IDisposable
+
     Private ReadOnly F As Global.CalteLor.My.MyProject.MyForms = Global.CalteLor.My.MyProject.Forms
     Private ReadOnly Main As Global.CalteLor.CalteLor
 
     Public Sub New()
         TestShare.Rebuild()
-        F.CalteLor = Nothing : F.Accounts = Nothing : F.SetConfig = Nothing : F.StartPanel = Nothing
-        F.NotifMsg = Nothing : F.Register = Nothing : F.UserSettings = Nothing : F.Bag = Nothing
-        F.TransactionLogs = Nothing : F.ThemesForm = Nothing : F.LevelSettings = Nothing : F.RankNames = Nothing
-        F.ResetPlayerStat = Nothing : F.Announcement = Nothing : F.TopPlayers = Nothing
+        Dispose()
         ' The program looks beside its exe; in a test the exe is the test host.
         Dim bin As String = AppDomain.CurrentDomain.BaseDirectory
         CheckSetup = IO.Path.Combine(bin, "CalteLor.exe.config")
@@ -22,6 +21,17 @@ Public Class AccountsAdminTests
         Main = F.CalteLor
         Main.LoadInitialCfg()
         Main.LoadThemesDb()
+    End Sub
+
+    ''' <summary>Closes the forms these tests open, so none is left on the display for later tests.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f As Windows.Forms.Form In Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form).ToArray()
+            f.Dispose()
+        Next
+        F.CalteLor = Nothing : F.Accounts = Nothing : F.SetConfig = Nothing : F.StartPanel = Nothing
+        F.NotifMsg = Nothing : F.Register = Nothing : F.UserSettings = Nothing : F.Bag = Nothing
+        F.TransactionLogs = Nothing : F.ThemesForm = Nothing : F.LevelSettings = Nothing : F.RankNames = Nothing
+        F.ResetPlayerStat = Nothing : F.Announcement = Nothing : F.TopPlayers = Nothing
     End Sub
 
     ''' <summary>Runs act, answering every message box it shows with reply; returns their texts.</summary>

@@ -13,10 +13,8 @@ Public Class AccountsAdminTests
         TestShare.Rebuild()
         Dispose()
         ' The program looks beside its exe; in a test the exe is the test host.
-        Dim bin As String = AppDomain.CurrentDomain.BaseDirectory
-        CheckSetup = IO.Path.Combine(bin, "CalteLor.exe.config")
-        Dim themes As String = IO.Path.Combine(Windows.Forms.Application.StartupPath, "Themes")
-        If Not IO.Directory.Exists(themes) Then My.Computer.FileSystem.CopyDirectory(bin & "Themes", themes)
+        CheckSetup = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "CalteLor.exe.config")
+        TestShare.CopyThemesBesideTestHost()
         A = False
         Main = F.CalteLor
         Main.LoadInitialCfg()
@@ -32,29 +30,6 @@ Public Class AccountsAdminTests
         F.NotifMsg = Nothing : F.Register = Nothing : F.UserSettings = Nothing : F.Bag = Nothing
         F.TransactionLogs = Nothing : F.ThemesForm = Nothing : F.LevelSettings = Nothing : F.RankNames = Nothing
         F.ResetPlayerStat = Nothing : F.Announcement = Nothing : F.TopPlayers = Nothing
-    End Sub
-
-    ''' <summary>Runs act, answering every message box it shows with reply; returns their texts.</summary>
-    Private Shared Function Answer(reply As Windows.Forms.DialogResult, act As Action) As List(Of String)
-        Dim seen As New List(Of String)
-        Dim t As New Windows.Forms.Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               For Each f As Windows.Forms.Form In Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form).ToArray()
-                                   Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                                   If text IsNot Nothing Then seen.Add(CStr(text.GetValue(f))) : f.DialogResult = reply
-                               Next
-                           End Sub
-        t.Start()
-        Try
-            act()
-        Finally
-            t.Stop()
-        End Try
-        Return seen
-    End Function
-
-    Private Shared Sub Click(form As Object, handler As String)
-        form.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, {form, EventArgs.Empty})
     End Sub
 
     ''' <summary>Types name and password on the login window and presses LOGIN (trial notice answered).</summary>
@@ -155,9 +130,6 @@ Public Class AccountsAdminTests
         Login("player1", "new1")
         Assert.Equal("in", Main.loginStatus.Text)
     End Sub
-    Private Shared Function Row(file As String, sql As String, ParamArray args() As Object) As Object()
-        Return TestShare.Query(file, sql, args)(0)
-    End Function
 
     Private Shared Sub SelectItem(list As Windows.Forms.ListView, text As String)
         For Each item As Windows.Forms.ListViewItem In list.Items

@@ -17,11 +17,7 @@ Public Class GameLibraryTests
 
     ''' <summary>Puts stubs/bin (the cmd.exe and reg.exe stand-ins) first on PATH, once.</summary>
     Public Shared Sub PutStandInsOnPath()
-        Dim dir As String = AppDomain.CurrentDomain.BaseDirectory
-        Do Until IO.File.Exists(IO.Path.Combine(dir, "stubs", "bin", "cmd.exe"))
-            dir = IO.Path.GetDirectoryName(dir.TrimEnd("/"c))
-        Loop
-        Dim bin As String = IO.Path.Combine(dir, "stubs", "bin")
+        Dim bin As String = IO.Path.Combine(TestShare.Stubs(), "bin")
         Dim path As String = Environment.GetEnvironmentVariable("PATH")
         If Not path.StartsWith(bin & ":") Then Environment.SetEnvironmentVariable("PATH", bin & ":" & path)
     End Sub
@@ -68,20 +64,6 @@ Public Class GameLibraryTests
         Return hashes
     End Function
 
-    Private Shared Sub Click(form As Windows.Forms.Form, handler As String)
-        form.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, {form, EventArgs.Empty})
-    End Sub
-
-    ''' <summary>Waits (handling form events) until check is true, at most 20 s.</summary>
-    Private Shared Function WaitFor(check As Func(Of Boolean)) As Boolean
-        For i As Integer = 1 To 100
-            If check() Then Return True
-            Windows.Forms.Application.DoEvents()
-            Threading.Thread.Sleep(200)
-        Next
-        Return check()
-    End Function
-
     ''' <summary>True when a file written in local shows up in server, i.e. local is a link to it.</summary>
     Private Shared Function LinksTo(local As String, server As String) As Boolean
         If Not IO.Directory.Exists(local) OrElse Not IO.Directory.Exists(server) Then Return False
@@ -92,43 +74,10 @@ Public Class GameLibraryTests
         Return linked
     End Function
 
-    ''' <summary>Runs the built program (beside the tests) with args.</summary>
-    Private Shared Function RunProgram(args As String) As Diagnostics.Process
-        Dim exe As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "CalteLor.exe")
-        Dim start As New Diagnostics.ProcessStartInfo("mono", """" & exe & """ " & args) With {.UseShellExecute = False}
-        start.EnvironmentVariables("MONO_IOMAP") = "all"
-        Return Diagnostics.Process.Start(start)
-    End Function
-
-    ''' <summary>Starts the program and logs the seeded admin in, as StartupTests does.</summary>
-    Private Shared Function StartAndLogIn() As Diagnostics.Process
-        Dim app As Diagnostics.Process = RunProgram("")
-        Assert.True(WaitFor(Function() Xdo("search --onlyvisible --name ^CalteLor$") <> ""), "no main window")
-        Threading.Thread.Sleep(10000)
-        Xdo("type --delay 50 admin")
-        Xdo("key Tab")
-        Xdo("type --delay 50 admin12345")
-        ' LOGIN opens after the trial countdown and Enter does nothing before it; the next Enter
-        ' closes the trial notice that logging in brings up.
-        For i As Integer = 1 To 60
-            If TestShare.Query("online.mdb", "SELECT * FROM onlines WHERE USER_NAME=?", "admin").Count = 1 Then Return app
-            Xdo("key Return")
-            Threading.Thread.Sleep(1000)
-        Next
-        Throw New Xunit.Sdk.XunitException("admin not logged in")
-    End Function
-
     ''' <summary>Hands args to the running program the way a second start (a desktop shortcut) does.</summary>
     Private Shared Sub SecondStart(args As String)
         Assert.True(RunProgram(args).WaitForExit(30000))
     End Sub
-
-    Private Shared Function Xdo(args As String) As String
-        Dim p As Diagnostics.Process = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("xdotool", args) With {.UseShellExecute = False, .RedirectStandardOutput = True})
-        Dim output As String = p.StandardOutput.ReadToEnd()
-        p.WaitForExit()
-        Return output.Trim()
-    End Function
 
     <Fact>
     Public Sub AddingAGameWritesItToBothSaveGamesFiles()
@@ -219,26 +168,10 @@ Public Class GameLibraryTests
             list.SGList.Items(0).Selected = True
             list.GAMEID.Text = list.SGList.Items(0).Text
 
-            AnswerNextMessageBox(Windows.Forms.DialogResult.Yes)
-            Click(list, "DeleteBtn_Click")
+            TestShare.Answer(Windows.Forms.DialogResult.Yes, Sub() Click(list, "DeleteBtn_Click"))
 
             Assert.Empty(TestShare.Query("SaveGames.mdb", "SELECT * FROM SvGLocation WHERE GameTitle=?", "cltest"))
             Assert.Equal(0, list.SGList.Items.Count)
         End Using
-    End Sub
-
-    ''' <summary>Closes the next modal box the program shows (e.g. a MessageBox) with the given answer.</summary>
-    Private Shared Sub AnswerNextMessageBox(answer As Windows.Forms.DialogResult)
-        Dim t As New Windows.Forms.Timer With {.Interval = 200}
-        AddHandler t.Tick, Sub()
-                               For Each f As Windows.Forms.Form In Windows.Forms.Application.OpenForms
-                                   If f.Modal Then
-                                       t.Stop()
-                                       f.DialogResult = answer
-                                       Exit For
-                                   End If
-                               Next
-                           End Sub
-        t.Start()
     End Sub
 End Class

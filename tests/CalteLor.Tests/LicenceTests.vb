@@ -7,7 +7,7 @@ Public Class LicenceTests
         TestShare.Rebuild()
         Dim dialog As New Global.CalteLor.AboutActivation()
         dialog.ActivateCodeTxt.Text = "GSLV2-0123456789ABCDEF0123456789ABCD"
-        Assert.Equal(1, Dismissing(AddressOf dialog.ByActivationCode))
+        Assert.Equal(1, TestShare.Answer(Windows.Forms.DialogResult.OK, AddressOf dialog.ByActivationCode).Count)
         Assert.False(Global.CalteLor.mod01.A)
         Assert.Empty(TestShare.Query("Activation.code", "SELECT * FROM ACT WHERE Field1 IS NOT NULL"))
         dialog.Dispose()
@@ -17,7 +17,7 @@ Public Class LicenceTests
     Public Sub UpdaterDownloadsALocalFileIntoItsFolderAndReportsItComplete()
         ' The code runs 7z.exe beside the entry exe (here the test host) after each download.
         Dim ownZ7 As Boolean = Not IO.File.Exists(Global.CalteLor.mod01.z7)
-        If ownZ7 Then IO.File.Copy(Stub("7z.exe"), Global.CalteLor.mod01.z7)
+        If ownZ7 Then IO.File.Copy(IO.Path.Combine(TestShare.Stubs(), "7z.exe"), Global.CalteLor.mod01.z7)
         Dim source As String = IO.Path.Combine(IO.Path.GetTempPath(), "caltelor-update-test.bin")
         IO.File.WriteAllBytes(source, Enumerable.Range(0, 200000).Select(Function(i) CByte(i Mod 251)).ToArray())
         Dim target As String = IO.Path.Combine(Windows.Forms.Application.StartupPath, "caltelor-update-test.bin")
@@ -48,28 +48,4 @@ Public Class LicenceTests
         main.Dispose()
     End Sub
 
-    ''' <summary>Runs action, closing each modal box it opens (a modal MsgBox blocks a headless run); returns how many.</summary>
-    Private Shared Function Dismissing(action As Action) As Integer
-        Dim closed As Integer = 0
-        Dim timer As New Windows.Forms.Timer With {.Interval = 200}
-        AddHandler timer.Tick, Sub()
-                                   For Each box As Windows.Forms.Form In Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form)().Where(Function(f) f.Modal).ToList()
-                                       box.Close()
-                                       closed += 1
-                                   Next
-                               End Sub
-        timer.Start()
-        action()
-        timer.Dispose()
-        Return closed
-    End Function
-
-    ''' <summary>The path of stubs/&lt;name&gt; in the nearest folder above the test binaries.</summary>
-    Private Shared Function Stub(name As String) As String
-        Dim dir As String = AppDomain.CurrentDomain.BaseDirectory
-        Do Until IO.File.Exists(IO.Path.Combine(dir, "stubs", name))
-            dir = IO.Path.GetDirectoryName(dir.TrimEnd("/"c))
-        Loop
-        Return IO.Path.Combine(dir, "stubs", name)
-    End Function
 End Class

@@ -1,6 +1,3 @@
-Imports System.Reflection
-Imports System.Windows.Forms
-
 ''' <summary>
 ''' The point system's jobs, run in this process through the program's own routines, forms and tile
 ''' handlers against a fresh share. Besides the seeded admin there are two players: ann (id 2,
@@ -15,21 +12,15 @@ Public Class PointSystemTests
     Private ReadOnly Shown As New List(Of String)
     Private ReadOnly Closer As New Timer With {.Interval = 200}
 
-    Shared Sub New()
-        ' The program reads its themes beside the exe (Application.StartupPath). In this process that
-        ' is the test host's folder, so the built themes are copied there once.
-        Dim themes As String = IO.Path.Combine(Application.StartupPath, "Themes")
-        If Not IO.Directory.Exists(themes) Then FileIO.FileSystem.CopyDirectory(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Themes"), themes)
-    End Sub
-
     Public Sub New()
+        TestShare.CopyThemesBesideTestHost()
         TestShare.Rebuild()
         TestShare.Query("dbase.mdb", "INSERT INTO TBLLOGIN (IDNUMBER, USER_NAME, HistoryLogs) VALUES (2, 'ann', ''), (3, 'bob', '')")
         ' ann: 190 played minutes (3 h, level 3), 600 ranking minutes (10 h, rank 7 Bronze-II).
         TestShare.Query("Accounts.mdb", "INSERT INTO ACCOUNTS (USER_NAME, USERID, MyPoints, PlayedMinutes, MyRanking, PlayedHours) VALUES ('ann', 2, 100, 190, 600, 80000), ('bob', 3, 0, 60, 60, 90000)")
         AddHandler Closer.Tick, Sub()
                                     For Each box As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
-                                        Shown.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)))
+                                        Shown.Add(CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)))
                                         box.Close()
                                     Next
                                 End Sub
@@ -62,18 +53,14 @@ Public Class PointSystemTests
     End Sub
 
     Private Shared Sub Click(c As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
         Application.DoEvents()
     End Sub
-
-    Private Shared Function Row(file As String, sql As String, ParamArray args() As Object) As Object()
-        Return TestShare.Query(file, sql, args).Single()
-    End Function
 
     <Fact>
     Public Sub LoginSetsLevelAndRankAfterTheRankDownForAbsence()
         EnableRankDown = True : HoursAbsent = 72 : RankExpDownPH = 1
-        GetType(Global.CalteLor.CalteLor).GetField("LastLoginStr", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(Main, Now.AddHours(-100.5))
+        GetType(Global.CalteLor.CalteLor).GetField("LastLoginStr", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(Main, Now.AddHours(-100.5))
         Main.StartPointSystem()
         Main.Timer2.Stop()
         ' 100 h absent take 100 ranking minutes: 500 min = 8 h reach RankLv(6) = 7 but not 9.
@@ -133,7 +120,7 @@ Public Class PointSystemTests
         shop.ItemPointsTx.Value = 50
         shop.RankReqCmb.Text = "3:Iron-III"
         ' Set once a picture is picked (an OpenFileDialog).
-        GetType(Global.CalteLor.PointItemShop).GetField("AddedImage", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(shop, True)
+        GetType(Global.CalteLor.PointItemShop).GetField("AddedImage", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(shop, True)
         Click(shop.InsertItemBtn)
         Assert.Equal({"Mouse", 50L, "Items", 3L, 0L, False}, Row("ItemShop.mdb", "SELECT ItemProduct, ItemPoints, ItemCategory, RankRequired, RewardItemType, Revealed FROM RedeemItem"))
         Assert.Equal({"Item Added Successfully!"}, Shown)

@@ -730,7 +730,7 @@ Public Class Accounts
     End Sub
 
     Sub ClearBag()
-        Bag.ItemImagePn.BackgroundImage = System.Drawing.Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(mod01.GSsrvSysPath & "\[ItemShop]\Items\" & "noitempreview.jpg")))
+        Bag.ItemImagePn.BackgroundImage = ImageFromFile(mod01.GSsrvSysPath & "\[ItemShop]\Items\" & "noitempreview.jpg")
         Bag.ItemDescLbl.Text = ""
     End Sub
     Private Sub ShowBagsChk_CheckedChanged(sender As Object, e As EventArgs) Handles ShowBagsChk.CheckedChanged

@@ -116,9 +116,9 @@ Public Class Bag
                 If My.Computer.FileSystem.FileExists(ItemLocation & db.DR_SHOP("ItemImage")) Then
                     ' Images are keyed by product name, and itm.ImageKey below uses the same key,
                     ' so two items with the same name share a key.
-                    ImageList1.Images.Add(CStr(db.DR_SHOP("ItemProduct")), System.Drawing.Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(ItemLocation & db.DR_SHOP("ItemImage")))))
+                    ImageList1.Images.Add(CStr(db.DR_SHOP("ItemProduct")), ImageFromFile(ItemLocation & db.DR_SHOP("ItemImage")))
                 Else
-                    ImageList1.Images.Add(CStr(db.DR_SHOP("ItemProduct")), System.Drawing.Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(ItemLocation & "noitempreview.jpg"))))
+                    ImageList1.Images.Add(CStr(db.DR_SHOP("ItemProduct")), ImageFromFile(ItemLocation & "noitempreview.jpg"))
                 End If
 
                 ' A null e-code still adds an empty sub-item so that the indexes after it stay
@@ -236,11 +236,11 @@ Public Class Bag
             ItemLocation = ItemFolder
         End If
         If My.Computer.FileSystem.FileExists(ItemLocation & ItemImageTx.Text) Then
-            ItemImagePn.BackgroundImage = System.Drawing.Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(ItemLocation & ItemImageTx.Text)))
+            ItemImagePn.BackgroundImage = ImageFromFile(ItemLocation & ItemImageTx.Text)
             MsgPnPic.BackgroundImage = ItemImagePn.BackgroundImage
             ECardPn.BackgroundImage = ItemImagePn.BackgroundImage
         Else
-            ItemImagePn.BackgroundImage = System.Drawing.Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(ItemLocation & "noitempreview.jpg")))
+            ItemImagePn.BackgroundImage = ImageFromFile(ItemLocation & "noitempreview.jpg")
             MsgPnPic.BackgroundImage = ItemImagePn.BackgroundImage
             ECardPn.BackgroundImage = ItemImagePn.BackgroundImage
         End If

@@ -417,14 +417,14 @@ Public Class DailySpin
             ' Show the item message
             NotifMsg.Show()
             ' Reading the image throws if the file is missing.
-            NotifMsg.BackgroundImage = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(SpecialItemFolder & ItemImageTxText)))
+            NotifMsg.BackgroundImage = ImageFromFile(SpecialItemFolder & ItemImageTxText)
         ElseIf ItemCategoryTxText = "Vouchers/E-codes" Then
             NotifMsg.NotifTitleLbl.Font = New Font("Calibri", 24, FontStyle.Bold Or FontStyle.Italic, GraphicsUnit.Point, 0)
             NotifMsg.NotifTitleLbl.ForeColor = Color.Lime
             NotifMsg.NotifTitleLbl.Text = ItemProductText
             ' Show the item message
             NotifMsg.Show()
-            NotifMsg.BackgroundImage = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(VoucherFolder & ItemImageTxText)))
+            NotifMsg.BackgroundImage = ImageFromFile(VoucherFolder & ItemImageTxText)
         End If
     End Sub
 

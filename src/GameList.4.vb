@@ -143,16 +143,14 @@ Partial Public Class GameList
             ' fallback. If neither exists, the previous game's picture stays on the panel.
             If My.Computer.FileSystem.FileExists(GSsrvSysPath & "\[GameCovers]\GameCovers\Thumb\" & GameTitleTx.Text & "_L.jpg") Then
                 With PanelL
-                    ' The cover is read into memory, so the file is not locked while shown, and
-                    ' the share path goes through managed file access (which Mono maps; its
-                    ' Image.FromFile hands the raw name to libgdiplus).
-                    .BackgroundImage = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(GSsrvSysPath & "\[GameCovers]\GameCovers\Thumb\" & GameTitleTx.Text & "_L.jpg")))
+                    ' ImageFromFile reads the cover into memory, so the file is not locked while shown.
+                    .BackgroundImage = ImageFromFile(GSsrvSysPath & "\[GameCovers]\GameCovers\Thumb\" & GameTitleTx.Text & "_L.jpg")
                     .BackgroundImageLayout = ImageLayout.Stretch
                 End With
 
             ElseIf My.Computer.FileSystem.FileExists(GSsrvSysPath & "\[GameCovers]\GameCovers\Thumb\nopreviewL.jpg") Then
                 With PanelL
-                    .BackgroundImage = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(GSsrvSysPath & "\[GameCovers]\GameCovers\Thumb\nopreviewL.jpg")))
+                    .BackgroundImage = ImageFromFile(GSsrvSysPath & "\[GameCovers]\GameCovers\Thumb\nopreviewL.jpg")
                     .BackgroundImageLayout = ImageLayout.Stretch
                 End With
             End If
@@ -163,12 +161,12 @@ Partial Public Class GameList
         Try
             If My.Computer.FileSystem.FileExists(GSsrvSysPath & "\[GameCovers]\GameCovers\Thumb\" & GameTitleTx.Text & "_P.jpg") Then
                 With PanelP
-                    .BackgroundImage = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(GSsrvSysPath & "\[GameCovers]\GameCovers\Thumb\" & GameTitleTx.Text & "_P.jpg")))
+                    .BackgroundImage = ImageFromFile(GSsrvSysPath & "\[GameCovers]\GameCovers\Thumb\" & GameTitleTx.Text & "_P.jpg")
                     .BackgroundImageLayout = ImageLayout.Stretch
                 End With
             ElseIf My.Computer.FileSystem.FileExists(GSsrvSysPath & "\[GameCovers]\GameCovers\Thumb\nopreviewP.jpg") Then
                 With PanelP
-                    .BackgroundImage = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(GSsrvSysPath & "\[GameCovers]\GameCovers\Thumb\nopreviewP.jpg")))
+                    .BackgroundImage = ImageFromFile(GSsrvSysPath & "\[GameCovers]\GameCovers\Thumb\nopreviewP.jpg")
                     .BackgroundImageLayout = ImageLayout.Stretch
                 End With
             Else

@@ -624,8 +624,8 @@ Partial Public Class GameList
     Public Sub ClearCoverLandscape()
         PanelL.BackgroundImage.Dispose()
         If My.Computer.FileSystem.FileExists(GSsrvSysPath & "\[GameCovers]\GameCovers\Thumb\initialL.jpg") Then
-            PanelL.BackgroundImage = System.Drawing.Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(GSsrvSysPath & _
-                   "\[GameCovers]\GameCovers\Thumb\initialL.jpg")))
+            PanelL.BackgroundImage = ImageFromFile(GSsrvSysPath & _
+                   "\[GameCovers]\GameCovers\Thumb\initialL.jpg")
         End If
     End Sub
 

@@ -72,7 +72,7 @@ Partial Public Class GameList
     Public Sub ClearCoverPortrait()
         PanelP.BackgroundImage.Dispose()
         If My.Computer.FileSystem.FileExists(GSsrvSysPath & "\[GameCovers]\GameCovers\Thumb\initialP.jpg") = True Then
-            PanelP.BackgroundImage = System.Drawing.Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(GSsrvSysPath & "\[GameCovers]\GameCovers\Thumb\initialP.jpg")))
+            PanelP.BackgroundImage = ImageFromFile(GSsrvSysPath & "\[GameCovers]\GameCovers\Thumb\initialP.jpg")
         End If
     End Sub
     Private Sub InsertPicPBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InsertPicPBtn.Click

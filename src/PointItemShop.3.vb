@@ -56,12 +56,12 @@ Partial Public Class PointItemShop
                     If My.Computer.FileSystem.FileExists(ItemLocation & DR_SHOP("ItemImage")) Then
                         ' Images are keyed by product name. Key lookup returns the first image
                         ' added under a name, so products with the same name share a picture.
-                        ImageList1.Images.Add(DR_SHOP("ItemProduct"), Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(ItemLocation & DR_SHOP("ItemImage")))))
+                        ImageList1.Images.Add(DR_SHOP("ItemProduct"), ImageFromFile(ItemLocation & DR_SHOP("ItemImage")))
                     Else
                         ' The placeholder must exist in the category folder. If it is missing,
                         ' reading it throws, and the Catch stops loading the remaining rows. Images
                         ' are read through managed file access, which Mono maps for share paths.
-                        ImageList1.Images.Add(DR_SHOP("ItemProduct"), Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(ItemLocation & "noitempreview.jpg"))))
+                        ImageList1.Images.Add(DR_SHOP("ItemProduct"), ImageFromFile(ItemLocation & "noitempreview.jpg"))
                     End If
                     .SubItems.Add(DR_SHOP("EcodeText1"))
                     .SubItems.Add(DR_SHOP("EcodeText2"))
@@ -128,11 +128,11 @@ Partial Public Class PointItemShop
                 ItemLocation = ItemFolder
             End If
             If My.Computer.FileSystem.FileExists(ItemLocation & ItemImageTx.Text) Then
-                ItemImagePn.BackgroundImage = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(ItemLocation & ItemImageTx.Text)))
-                MsgPnPic.BackgroundImage = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(ItemLocation & ItemImageTx.Text)))
+                ItemImagePn.BackgroundImage = ImageFromFile(ItemLocation & ItemImageTx.Text)
+                MsgPnPic.BackgroundImage = ImageFromFile(ItemLocation & ItemImageTx.Text)
             Else
-                ItemImagePn.BackgroundImage = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(ItemLocation & "noitempreview.jpg")))
-                MsgPnPic.BackgroundImage = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(ItemLocation & "noitempreview.jpg")))
+                ItemImagePn.BackgroundImage = ImageFromFile(ItemLocation & "noitempreview.jpg")
+                MsgPnPic.BackgroundImage = ImageFromFile(ItemLocation & "noitempreview.jpg")
             End If
             ' The stock limit is only ever raised here, to 1000. It is never lowered when another
             ' item is selected.
@@ -382,9 +382,9 @@ Partial Public Class PointItemShop
             ItemLocation = ItemFolder
         End If
         If My.Computer.FileSystem.FileExists(ItemLocation & ItemImageTx.Text) Then
-            ItemImagePn.BackgroundImage = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(ItemLocation & ItemImageTx.Text)))
+            ItemImagePn.BackgroundImage = ImageFromFile(ItemLocation & ItemImageTx.Text)
         Else
-            ItemImagePn.BackgroundImage = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(ItemLocation & "noitempreview.jpg")))
+            ItemImagePn.BackgroundImage = ImageFromFile(ItemLocation & "noitempreview.jpg")
         End If
     End Sub
     Public Sub DisposeItemImage()
@@ -393,7 +393,7 @@ Partial Public Class PointItemShop
     End Sub
     Public Sub InitializedThumImage()
         If My.Computer.FileSystem.FileExists(GSsrvSysPath & "\[GameCovers]\GameCovers\Thumb\initialL.jpg") Then
-            Using img As Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(GSsrvSysPath & "\[GameCovers]\GameCovers\Thumb\initialL.jpg")))
+            Using img As Image = ImageFromFile(GSsrvSysPath & "\[GameCovers]\GameCovers\Thumb\initialL.jpg")
                 ' The image is read into memory and cloned, so the clone outlives End Using.
                 ItemImagePn.BackgroundImage = img.Clone
             End Using

@@ -64,7 +64,7 @@ Partial Public Class PointItemShop
                 ImageCache += 1
             End While
             CreateThumbnail(140, mLoc, ItemLocation & "Thumb\" & "ImageCache_" & ImageCache & ".jpg")
-            ItemImagePn.BackgroundImage = System.Drawing.Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(ItemLocation & "Thumb\" & "ImageCache_" & ImageCache & ".jpg")))
+            ItemImagePn.BackgroundImage = ImageFromFile(ItemLocation & "Thumb\" & "ImageCache_" & ImageCache & ".jpg")
             ' InitializeAddItem refuses to add an item until this is set.
             AddedImage = True
         Catch ex As Exception

@@ -282,9 +282,9 @@ Partial Public Class PointItemShop
                     ' If noitempreview.jpg is missing from the folder, reading it throws. The Catch
                     ' then ends the load, and rows added so far stay in the list.
                     If My.Computer.FileSystem.FileExists(ItemLocation & DR_SHOP("RewardImage")) Then
-                        ImageList1.Images.Add(DR_SHOP("ItemReward"), Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(ItemLocation & DR_SHOP("RewardImage")))))
+                        ImageList1.Images.Add(DR_SHOP("ItemReward"), ImageFromFile(ItemLocation & DR_SHOP("RewardImage")))
                     Else
-                        ImageList1.Images.Add(DR_SHOP("ItemReward"), Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(ItemLocation & "noitempreview.jpg"))))
+                        ImageList1.Images.Add(DR_SHOP("ItemReward"), ImageFromFile(ItemLocation & "noitempreview.jpg"))
                     End If
                     item.SubItems.Add(DR_SHOP("RewardEcode1")) '8
                     item.SubItems.Add(DR_SHOP("RewardEcode2")) '9

@@ -199,7 +199,7 @@ Public Class SendTo
         End If
     End Sub
     Sub ClearBag()
-        Bag.ItemImagePn.BackgroundImage = System.Drawing.Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(GSsrvSysPath & "\[ItemShop]\Items\noitempreview.jpg")))
+        Bag.ItemImagePn.BackgroundImage = ImageFromFile(GSsrvSysPath & "\[ItemShop]\Items\noitempreview.jpg")
         Bag.ItemDescLbl.Text = ""
     End Sub
     Private Sub SendItemBtn_Click(sender As Object, e As EventArgs) Handles SendItemBtn.Click

@@ -100,6 +100,15 @@ Module mod01
         MessageBox.Show("This Software is a FREE TRIAL, if you want to remove this message and the countdown in every startup pls. activate this software, Thanks!", "FREE TRIAL VERSION", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2)
     End Sub
 
+    ''' <summary>
+    ''' Loads an image the way Image.FromFile does, but reads the file first through managed file
+    ''' access, which Mono maps for \\host\share and backslash paths (Image.FromFile hands the
+    ''' raw name to libgdiplus), and leaves the file unlocked.
+    ''' </summary>
+    Public Function ImageFromFile(ByVal path As String) As Image
+        Return Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(path)))
+    End Function
+
     Sub CreateThumbnail(ThumbnailMax As Integer, OriginalImagePath As String, ThumbnailImagePath As String)
         Dim image As Image = Image.FromFile(OriginalImagePath)
         Dim imgHeight As Single = image.Height

@@ -25,11 +25,7 @@ Public Class LicenceTests
         Dim updater As New Global.CalteLor.Updater()
         updater.txtFilesToDownload.Text = New Uri(source).AbsoluteUri
         updater.Show()
-        Dim waited As Stopwatch = Stopwatch.StartNew()
-        Do Until updater.lblStatus.Text.StartsWith("Download") OrElse waited.Elapsed.TotalSeconds > 20
-            Windows.Forms.Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
+        TestShare.WaitFor(Function() updater.lblStatus.Text.StartsWith("Download complete") OrElse updater.lblStatus.Text = "Download(s) canceled")
         Assert.Equal("Download complete, downloaded 1 files.", updater.lblStatus.Text)
         Assert.Equal(IO.File.ReadAllBytes(source), IO.File.ReadAllBytes(target))
         updater.Close()

@@ -1139,7 +1139,6 @@ Public Class Bag
                 If db.DR.Read Then
                     ReferralTx.Text = db.DR.Item("MyReferralCode")
                 End If
-                ReferralTx.Visible = True
                 db.ConnectionClose()
 
             Catch ex As Exception
@@ -1165,8 +1164,8 @@ Public Class Bag
         ' Resets the send mode before SendTo opens.
         sendItemType = 0
         AdminShopMode = False
-        ' Requires a rank strictly above PlerSendrankReq.
-        If RankNumber > PlerSendrankReq Then
+        ' Requires at least the rank PlerSendrankReq.
+        If RankNumber >= PlerSendrankReq Then
             SendToPlayer()
         Else
             MsgBox("You can send send items if you are ranked " & Rank(PlerSendrankReq) & " and Above")

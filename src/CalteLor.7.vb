@@ -334,6 +334,7 @@ Partial Public Class CalteLor
     Sub InsertInbornRewards()
         NotForPublic()
         Dim data As Integer = 0
+        Dim ids As New List(Of Integer)
 
         Try
             ConnectItemShop()
@@ -341,15 +342,15 @@ Partial Public Class CalteLor
             DR_SHOP = CMD_SHOP.ExecuteReader()
             While DR_SHOP.Read
                 data = data + 1
+                ids.Add(DR_SHOP("RewardID"))
             End While
             If data > 0 Then
                 'This message is to notify user of the special item they have obtained. Its an offline message.
                 MSGBoxNotif("You've got Rewards in your bag, go check it out!", "Loyal Chest Rewards!")
             End If
-            ' The row count doubles as the highest RewardID: IDs are read from the count down to
-            ' 1, e.g. three type-1 rows give RewardIDs 3, 2 and 1.
+            ' The type-1 rows are read back from the last to the first.
             While data > 0
-                CMD_SHOP = New OleDbCommand("select * from RewardItems where RewardID=" & data & "", STRCON_SHOP)
+                CMD_SHOP = New OleDbCommand("select * from RewardItems where RewardID=" & ids(data - 1) & "", STRCON_SHOP)
                 DR_SHOP = CMD_SHOP.ExecuteReader()
                 If DR_SHOP.Read Then
 

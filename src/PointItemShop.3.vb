@@ -115,7 +115,7 @@ Partial Public Class PointItemShop
             ' The product name has to be set before the image name. Its TextChanged handler
             ' rewrites ItemImageTx, and the stored image name set next must win.
             ItemProductTx.Text = ItemShopLV1.SelectedItems(0).SubItems(2).Text
-            ItemPointsTx.Text = ItemShopLV1.SelectedItems(0).SubItems(3).Text
+            ItemPointsTx.Value = ItemShopLV1.SelectedItems(0).SubItems(3).Text
             ItemCategoryTx.Text = ItemShopLV1.SelectedItems(0).SubItems(4).Text
             ItemAvailabilityTx.Text = ItemShopLV1.SelectedItems(0).SubItems(5).Text
             ItemDecscriptionTx.Text = ItemShopLV1.SelectedItems(0).SubItems(6).Text

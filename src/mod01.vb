@@ -342,7 +342,11 @@ Module mod01
     Public SeenPendingItems As Integer = 0
     Public Reminded As Boolean = False
     Public MessageBoxIMG As Boolean = False
-    Public strDATETIMELOG As String = "[" & Today & "] " & TimeOfDay
+    Public ReadOnly Property strDATETIMELOG As String
+        Get
+            Return "[" & Today & "] " & TimeOfDay
+        End Get
+    End Property
     Public TemporaryOwnersName As Boolean = False
     Public sendItemType As Integer = 0
     Public AdminShopMode As Boolean = False

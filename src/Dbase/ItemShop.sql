@@ -257,16 +257,16 @@ INSERT INTO Ranks (IDNUMBER, RankID, RankScore, RankPoints) VALUES
 (40, 'Master-V', 9426, 0.8),
 (41, 'Grandmaster', 10000, 1);
 -- The twelve daily-spin wheel slots (no statement inserts them or writes ID); admins edit them.
-INSERT INTO RewardItems (ID, SLOT, CHANCE, ItemReward, RewardCategory, RewardAvailability, RewardDecscription, RewardItemType) VALUES
-(1, 'Prize 1', 10, 'Prize 1', 'Items', 1, 'Daily spin prize', 3),
-(2, 'Prize 2', 10, 'Prize 2', 'Items', 1, 'Daily spin prize', 3),
-(3, 'Prize 3', 10, 'Prize 3', 'Items', 1, 'Daily spin prize', 3),
-(4, 'Prize 4', 10, 'Prize 4', 'Items', 1, 'Daily spin prize', 3),
-(5, 'Prize 5', 10, 'Prize 5', 'Items', 1, 'Daily spin prize', 3),
-(6, 'Prize 6', 10, 'Prize 6', 'Items', 1, 'Daily spin prize', 3),
-(7, 'Prize 7', 10, 'Prize 7', 'Items', 1, 'Daily spin prize', 3),
-(8, 'Prize 8', 10, 'Prize 8', 'Items', 1, 'Daily spin prize', 3),
-(9, 'Prize 9', 10, 'Prize 9', 'Items', 1, 'Daily spin prize', 3),
-(10, 'Prize 10', 10, 'Prize 10', 'Items', 1, 'Daily spin prize', 3),
-(11, 'Prize 11', 10, 'Prize 11', 'Items', 1, 'Daily spin prize', 3),
-(12, 'Prize 12', 10, 'Prize 12', 'Items', 1, 'Daily spin prize', 3);
+INSERT INTO RewardItems (ID, SLOT, CHANCE, ItemReward, RewardCategory, RewardAvailability, RewardDecscription, RewardItemType, SpeedupTimer) VALUES
+(1, 'Prize 1', 10, 'Prize 1', 'Items', 1, 'Daily spin prize', 3, 1),
+(2, 'Prize 2', 10, 'Prize 2', 'Items', 1, 'Daily spin prize', 3, 1),
+(3, 'Prize 3', 10, 'Prize 3', 'Items', 1, 'Daily spin prize', 3, 1),
+(4, 'Prize 4', 10, 'Prize 4', 'Items', 1, 'Daily spin prize', 3, 1),
+(5, 'Prize 5', 10, 'Prize 5', 'Items', 1, 'Daily spin prize', 3, 1),
+(6, 'Prize 6', 10, 'Prize 6', 'Items', 1, 'Daily spin prize', 3, 1),
+(7, 'Prize 7', 10, 'Prize 7', 'Items', 1, 'Daily spin prize', 3, 1),
+(8, 'Prize 8', 10, 'Prize 8', 'Items', 1, 'Daily spin prize', 3, 1),
+(9, 'Prize 9', 10, 'Prize 9', 'Items', 1, 'Daily spin prize', 3, 1),
+(10, 'Prize 10', 10, 'Prize 10', 'Items', 1, 'Daily spin prize', 3, 1),
+(11, 'Prize 11', 10, 'Prize 11', 'Items', 1, 'Daily spin prize', 3, 1),
+(12, 'Prize 12', 10, 'Prize 12', 'Items', 1, 'Daily spin prize', 3, 1);

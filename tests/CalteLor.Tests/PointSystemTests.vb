@@ -91,7 +91,7 @@ Public Class PointSystemTests
 
     <Fact>
     Public Sub BuyingTakesPointsAndStockAndPutsTheItemInTheBag()
-        TestShare.Query("ItemShop.mdb", "INSERT INTO RedeemItem (ItemProduct, ItemPoints, ItemCategory, ItemAvailability, ItemDecscription, ItemImage, EcodeText1, SpeedupTimer, RankRequired) VALUES ('Card 5', 30, 'Vouchers/E-codes', 2, 'A card', 'Card 5.jpg', 'CODE-5', 1, 3)")
+        TestShare.Query("ItemShop.mdb", "INSERT INTO RedeemItem (ItemProduct, ItemPoints, ItemCategory, ItemAvailability, ItemDecscription, ItemImage, EcodeText1, SpeedupTimer, RankRequired) VALUES ('Card 5', 30, 'Vouchers/E-codes', 2, 'A card', 'Card 5.jpg', 'CODE-5', 1, 3), ('Card 6', 20, 'Vouchers/E-codes', 1, 'A card', 'Card 6.jpg', 'CODE-6', 1, 1)")
         Click(Main.StorePn)
         Dim shop As Global.CalteLor.PointItemShop = F.PointItemShop
         ' A payout while the shop is open reloads the rank names; the item keeps its rank 3.
@@ -104,6 +104,36 @@ Public Class PointSystemTests
         Dim bag As Object() = Row("ItemShop.mdb", "SELECT ItemProduct, ItemAvailability, RankRequired, EcodeText1, RewardItemType, Revealed FROM UserItems WHERE USERIDNUMBER=2")
         Assert.Equal({"Card 5", 1L, 3L, "CODE-5", 0L, False}, bag)
         Assert.Equal("Buy Successful!", shop.MsgDescLb.Text)
+        ' The next item bought is recorded at its own price, not the one selected before it.
+        shop.ItemShopLV1.Items.Cast(Of ListViewItem).Single(Function(i) i.SubItems(2).Text = "Card 6").Selected = True
+        shop.SelectMe()
+        Click(shop.RedeemBtn)
+        Assert.Equal({30L, 20L}, TestShare.Query("ItemShop.mdb", "SELECT ItemPoints FROM UserItems ORDER BY IDNUMBER").Select(Function(r) r(0)))
+        Assert.Equal(50.0, CDbl(Row("Accounts.mdb", "SELECT MyPoints FROM ACCOUNTS WHERE USER_NAME='ann'")(0)))
+        Assert.Empty(Shown)
+    End Sub
+
+    <Fact>
+    Public Sub AnAdminOpensAWheelSlotWithItsChanceAndSlot()
+        Main.MemberLvl.Text = "3"
+        Click(Main.StorePn)
+        Dim shop As Global.CalteLor.PointItemShop = F.PointItemShop
+        shop.RewardChestChk.Checked = True
+        shop.RewardTypeCbx.Text = "Daily Spin Rewards"
+        shop.ItemShopLV1.Items.Cast(Of ListViewItem).Single(Function(i) i.SubItems(19).Text = "5").Selected = True
+        shop.SelectMe()
+        Assert.Equal({10D, 1D}, {shop.ChanceNum.Value, shop.SpeedupTimerNum.Value})
+        Assert.Equal("5", shop.IDslotTx.Text)
+        Assert.Empty(Shown)
+    End Sub
+
+    <Fact>
+    Public Sub ANewPlayersLoyalChestGivesTheChestItems()
+        TestShare.Query("ItemShop.mdb", "INSERT INTO RewardItems (ItemReward, RewardPoints, RewardCategory, RewardAvailability, RewardItemType) VALUES ('Cap', 5, 'Special Items', 1, 1), ('Mug', 8, 'Special Items', 1, 1)")
+        ChestRewards = True
+        LogIn("bob", "3")
+        Assert.Equal({"Mug", "Cap"}, TestShare.Query("ItemShop.mdb", "SELECT ItemProduct FROM UserItems WHERE USERIDNUMBER=3 ORDER BY IDNUMBER").Select(Function(r) r(0)))
+        Assert.Equal(1L, Row("Accounts.mdb", "SELECT GiftLv FROM ACCOUNTS WHERE USER_NAME='bob'")(0))
         Assert.Empty(Shown)
     End Sub
 
@@ -128,6 +158,8 @@ Public Class PointSystemTests
 
     <Fact>
     Public Sub UsingAVoucherShowsItsCodeAndABoostCardBoostsThePoints()
+        Threading.Thread.Sleep(1100)
+        Dim started As Date = Now
         TestShare.Query("ItemShop.mdb", "INSERT INTO UserItems (ItemProduct, ItemPoints, ItemCategory, ItemAvailability, ItemDecscription, ItemImage, EcodeText1, EcodeText2, PointBoost, TimeDuration, USERIDNUMBER) VALUES " &
                         "('Card 5', 30, 'Vouchers/E-codes', 1, 'A card', 'Card 5.jpg', 'CODE-5', 'PW', 0, 0, 2), ('Boost x2', 10, 'Special Items', 1, 'Ten minutes', 'Boost.jpg', '', '', 2, 10, 2)")
         Click(Main.BagPn)
@@ -144,10 +176,16 @@ Public Class PointSystemTests
         Assert.Equal(600, TimeDurationItem)
         Assert.True(BoostItemEnabled)
         Assert.Empty(TestShare.Query("ItemShop.mdb", "SELECT * FROM UserItems"))
-        ' Both are logged as done, dated (strDATETIMELOG was the text "False").
+        ' Both are logged as done at the time of use, not at the time the program started.
+        Dim times As New List(Of String)
+        For s As Integer = -1 To CInt((Now - started).TotalSeconds) + 1
+            Dim t As Date = started.AddSeconds(s)
+            times.Add("[" & t.Date & "] " & New Date(t.TimeOfDay.Ticks))
+        Next
         Dim logs As List(Of Object()) = TestShare.Query("ItemShop.mdb", "SELECT IDNUMBER, DATETIMELOG FROM TransSuccessLogs")
         Assert.Equal(2, logs.Count)
-        Assert.All(logs, Sub(l) Assert.Equal({2L, "[" & Today & "] "}, {l(0), CStr(l(1)).Substring(0, ("[" & Today & "] ").Length)}))
+        Assert.All(logs, Sub(l) Assert.Equal(2L, l(0)))
+        Assert.All(logs, Sub(l) Assert.True(times.Any(Function(x) CStr(l(1)).StartsWith(x)), CStr(l(1))))
         Assert.Contains("Used Item: Boost x2", CStr(Row("dbase.mdb", "SELECT HistoryLogs FROM TBLLOGIN WHERE IDNUMBER=2")(0)))
         Assert.True(Shown.Count = 0, String.Join(vbLf, Shown))
     End Sub
@@ -182,7 +220,8 @@ Public Class PointSystemTests
     Public Sub SendingAnItemMovesItToTheOtherPlayersBag()
         TestShare.Query("ItemShop.mdb", "INSERT INTO UserItems (ItemProduct, ItemPoints, ItemCategory, ItemAvailability, ItemDecscription, ItemImage, EcodeText1, USERIDNUMBER) VALUES ('Card 5', 30, 'Vouchers/E-codes', 1, 'A card', 'Card 5.jpg', 'CODE-5', 2)")
         Main.RankingSystem()
-        PlerSendrankReq = 0
+        ' ann is exactly at the rank needed to send.
+        PlerSendrankReq = RankNumber
         Click(Main.BagPn)
         Dim bag As Global.CalteLor.Bag = F.Bag
         bag.ItemBagLV1.Items(0).Selected = True
@@ -196,6 +235,17 @@ Public Class PointSystemTests
         Assert.Contains("from: [ ann ]", CStr(Row("dbase.mdb", "SELECT HistoryLogs FROM TBLLOGIN WHERE IDNUMBER=3")(0)))
         Assert.Equal("[Send Item] : Card 5 to [ bob ]", Row("ItemShop.mdb", "SELECT ItemProduct FROM ALLHISTORYLOGS")(0))
         Assert.Equal({"Item sent successfully!"}, Shown)
+    End Sub
+
+    <Fact>
+    Public Sub MyReferralCodeShowsTheCodeOnTheFirstClick()
+        Click(Main.BagPn)
+        Dim bag As Global.CalteLor.Bag = F.Bag
+        Click(bag.ShowReferralBtn)
+        Assert.True(bag.ReferralTx.Visible)
+        Assert.Equal(CStr(Row("dbase.mdb", "SELECT MyReferralCode FROM TBLLOGIN WHERE IDNUMBER=2")(0)), bag.ReferralTx.Text)
+        Assert.StartsWith("RF-", bag.ReferralTx.Text)
+        Assert.Empty(Shown)
     End Sub
 
     <Fact>

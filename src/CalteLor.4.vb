@@ -385,6 +385,7 @@ Partial Public Class CalteLor
         StratchWP = DR_SET("StratchWP")
         PerPCWallpaper = DR_SET("PerPCWallpaper")
         LannoVoMenu.Items.Item(4).Visible = CBool(DR_SET("LockScreen"))
+        LockScreen = CBool(DR_SET("LockScreen"))
         soundswitch = CBool(DR_SET("soundswitch"))
         PublicScreenSaver = CBool(DR_SET("PublicScreenSaver"))
         PBAutoSaveChk = DR_SET("AutoSaveChk")

@@ -89,6 +89,7 @@ Public Class UserSettings
                 CMD.Parameters.AddWithValue("@USER_NAME", CalteLor.nameLbl.Text)
                 CMD.ExecuteReader()
                 ConnectionClose()
+                CalteLor.SecretPassLbl.Text = If(CalteLor.CaseSensitiveChk.Checked, encPasswd, encPasswd2)
                 MSGBoxNotif("Password Successfully Changed!", "Account Settings")
                 Me.Close()
             Catch ex As Exception

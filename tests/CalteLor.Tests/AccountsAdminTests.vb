@@ -29,7 +29,7 @@ Public Class AccountsAdminTests
         F.CalteLor = Nothing : F.Accounts = Nothing : F.SetConfig = Nothing : F.StartPanel = Nothing
         F.NotifMsg = Nothing : F.Register = Nothing : F.UserSettings = Nothing : F.Bag = Nothing
         F.TransactionLogs = Nothing : F.ThemesForm = Nothing : F.LevelSettings = Nothing : F.RankNames = Nothing
-        F.ResetPlayerStat = Nothing : F.Announcement = Nothing : F.TopPlayers = Nothing
+        F.ResetPlayerStat = Nothing : F.Announcement = Nothing : F.TopPlayers = Nothing : F.ScreenLocker = Nothing
     End Sub
 
     ''' <summary>Types name and password on the login window and presses LOGIN (trial notice answered).</summary>
@@ -126,6 +126,15 @@ Public Class AccountsAdminTests
         us.CurrentPassTx.Text = "old" : us.PASS_WORDBX.Text = "New1" : us.RetypePassBx.Text = "New1"
         Click(us, "ApplyBtn_Click")
         Assert.Equal("Password Successfully Changed!", F.NotifMsg.MSGLbl.Text)
+        ' The lock screen (on in SetConfig) takes the new password, not the old one.
+        LockScreen = True
+        Main.screen_lock()
+        F.ScreenLocker.UnlockPassTx.Text = "old"
+        F.ScreenLocker.UnlockBtn.PerformClick()
+        Assert.True(F.ScreenLocker.Visible)
+        F.ScreenLocker.UnlockPassTx.Text = "New1"
+        F.ScreenLocker.UnlockBtn.PerformClick()
+        Assert.False(F.ScreenLocker.Visible)
         Click(Main, "LogoutBtn_Click")
         Login("player1", "new1")
         Assert.Equal("in", Main.loginStatus.Text)
@@ -241,6 +250,22 @@ Public Class AccountsAdminTests
         Assert.True(showAnnouncement)
         Click(F.SetConfig, "Button1_Click")
         Assert.Single(IO.Directory.GetDirectories(TestShare.DbasePath & "Backup"))
+    End Sub
+
+    <Fact>
+    Public Sub WithLockScreenOffTheIdleCheckDoesNotLock()
+        Dim sc As Global.CalteLor.SetConfig = F.SetConfig
+        sc.Show()
+        sc.LockScreenChk.Checked = False
+        Click(sc, "ApplyConfigBtn_Click")
+        Main.LoadInitialCfg()
+        AddUser("player1", "pw", 0)
+        Login("player1", "pw")
+        SCRSVR = 0
+        For i As Integer = 1 To 60
+            Main.IdleMonitoring()
+        Next
+        Assert.False(F.ScreenLocker.Visible)
     End Sub
 
     <Fact>

@@ -23,6 +23,7 @@ Public Class NotifAndLockTests
         main.loginStatus.Text = "in"
         main.nameLbl.Text = "player1"
         main.SecretPassLbl.Text = MD5Hasher("secret")
+        LockScreen = True
         main.screen_lock()
         Dim locker As Global.CalteLor.ScreenLocker = Global.CalteLor.My.MyProject.Forms.ScreenLocker
         Pump(1000)

@@ -11,6 +11,7 @@ Partial Public Class CalteLor
         FolderChk3.Checked = False
         ActiveSavePathChk.Checked = False
         ActiveRegSaveChk.Checked = False
+        ActiveRegSaveChk.Text = Nothing
 
         FolderChk1.Text = Nothing
         FolderChk2.Text = Nothing

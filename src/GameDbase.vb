@@ -294,9 +294,8 @@ Public Class GameDbase
         If SGList.SelectedItems.Count = 0 Then
             Exit Sub
         End If
-        ' Copies the selected row into the GameList form; the app and directory columns are not
-        ' copied.
-        GameList.GAMEID.Text = SGList.SelectedItems(0).Text
+        ' Copies the selected row into the GameList form; the id, app and directory columns are not
+        ' copied, so the game being edited keeps its own id.
         GameList.GameTitleTx.Text = SGList.SelectedItems(0).SubItems(1).Text
         GameList.argumentTx.Text = SGList.SelectedItems(0).SubItems(3).Text
 

@@ -63,7 +63,7 @@ Partial Public Class GameList
         End Try
         ' Also reached when the user answers No, and then it reloads the thumbnail of the kept
         ' cover.
-        PanelL.BackgroundImage = System.Drawing.Image.FromFile(GSsrvSysPath & "\[GameCovers]\GameCovers\Thumb\" & GameTitleTx.Text & "_L.jpg")
+        PanelL.BackgroundImage = ImageFromFile(GSsrvSysPath & "\[GameCovers]\GameCovers\Thumb\" & GameTitleTx.Text & "_L.jpg")
     End Sub
     ''' <summary>
     ''' Swaps the portrait panel back to initialP.jpg when that file exists; otherwise the disposed
@@ -123,7 +123,7 @@ Partial Public Class GameList
         End Try
         ' Also reached when the user answers No, and then it reloads the thumbnail of the kept
         ' cover.
-        PanelP.BackgroundImage = System.Drawing.Image.FromFile(GSsrvSysPath & "\[GameCovers]\GameCovers\Thumb\" & GameTitleTx.Text & "_P.jpg")
+        PanelP.BackgroundImage = ImageFromFile(GSsrvSysPath & "\[GameCovers]\GameCovers\Thumb\" & GameTitleTx.Text & "_P.jpg")
     End Sub
 
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork

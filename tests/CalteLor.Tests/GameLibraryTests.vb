@@ -37,7 +37,7 @@ Public Class GameLibraryTests
     ''' Adds game &lt;title&gt; through GameList as the admin does: ADD GAME, pick the program (a
     ''' script &lt;title&gt;.sh here, which the worker then hashes), pick save folder &lt;title&gt;\saves, Add.
     ''' </summary>
-    Private Shared Function AddGame(list As Global.CalteLor.GameList, title As String) As String
+    Private Shared Function AddGame(list As Global.CalteLor.GameList, title As String, Optional regKey As String = Nothing) As String
         Dim dir As String = Games & "/" & title
         IO.Directory.CreateDirectory(dir)
         IO.File.WriteAllText(dir & "/" & title & ".sh", "#!/bin/sh" & vbLf & "echo ""$@"" > """ & dir & "/started""" & vbLf)
@@ -50,6 +50,7 @@ Public Class GameLibraryTests
         list.OriginalSavePathTx.Text = Win(dir)
         list.SaveFolderTx.Text = "saves"
         list.SvFldrSwitch.Checked = True
+        If regKey IsNot Nothing Then list.RegSaveSwitch.Checked = True : list.RegSavePathTx.Text = regKey
         Click(list, "AddtoListBtn_Click")
         Return CStr(TestShare.Query("SaveGames.mdb", "SELECT GameHashID FROM SvGLocation WHERE GameTitle=?", title)(0)(0))
     End Function
@@ -111,6 +112,43 @@ Public Class GameLibraryTests
     End Sub
 
     <Fact>
+    Public Sub AGamesRegistrySaveIsKeptWhenASecondGameStarts()
+        Dim store As String = Environment.GetEnvironmentVariable("HOME") & "/.caltelor-reg"
+        If IO.Directory.Exists(store) Then IO.Directory.Delete(store, True)
+        Dim hashes As New List(Of String)
+        Using list As Global.CalteLor.GameList = OpenGameList()
+            hashes.Add(AddGame(list, "cltest", "HKEY_CURRENT_USER\Software\cltest"))
+            hashes.Add(AddGame(list, "cltwo"))
+        End Using
+        Dim app As Diagnostics.Process = StartAndLogIn()
+        Try
+            For Each title As String In {"cltest", "cltwo"}
+                SecondStart("-" & hashes(If(title = "cltest", 0, 1)))
+                Assert.True(WaitFor(Function() LinksTo(Games & "/" & title & "/saves", Accounts & "/admin/" & title & "/saves")), title & " not linked")
+                ' START takes the click once its panel has slid in.
+                For attempt As Integer = 1 To 10
+                    Xdo("search --onlyvisible --name ^START$ mousemove --window %1 10 10 click 1")
+                    If WaitFor(Function() IO.File.Exists(Games & "/" & title & "/started"), 3) Then Exit For
+                Next
+                Assert.True(IO.File.Exists(Games & "/" & title & "/started"), title & " not started")
+                If title = "cltest" Then
+                    ' The game writes to its key.
+                    IO.File.WriteAllText(Games & "/cltest/written.reg", "Windows Registry Editor Version 5.00" & vbCrLf & vbCrLf & "[HKEY_CURRENT_USER\Software\cltest]" & vbCrLf & """Level""=dword:00000007" & vbCrLf)
+                    Diagnostics.Process.Start("sh", IO.Path.Combine(TestShare.Stubs(), "bin", "reg.exe") & " import " & Games & "/cltest/written.reg").WaitForExit()
+                    ' As a player does, the next game is started a while later.
+                    Threading.Thread.Sleep(5000)
+                End If
+            Next
+            SecondStart("-logout;admin;admin12345")
+
+            Dim saved As String = Accounts & "/admin/cltest/RegSaves/cltest_save.reg"
+            Assert.True(WaitFor(Function() IO.File.Exists(saved) AndAlso IO.File.ReadAllText(saved).Contains("""Level""=dword:00000007")), "cltest's registry save lost")
+        Finally
+            app.Kill()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub LogoutRelinksEveryGameOfTheSessionToThePublicFolder()
         Dim hashes As List(Of String) = AddGames("cltest", "cltwo")
         Dim app As Diagnostics.Process = StartAndLogIn()
@@ -159,6 +197,74 @@ Public Class GameLibraryTests
             Dim shortcut As String = IO.File.ReadAllText(IO.Directory.GetFiles(desktop, "cltest.lnk", IO.SearchOption.AllDirectories).Single())
             Assert.Contains(" -" & hash & vbLf, shortcut)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub InsertingACoverShowsItsThumbnail()
+        Dim cover As String = Games & "/cover.jpg"
+        IO.Directory.CreateDirectory(Games)
+        Using picture As New Drawing.Bitmap(512, 300)
+            picture.Save(cover, Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
+        Using list As Global.CalteLor.GameList = OpenGameList()
+            list.GameAppTx.Text = "cltest.sh"
+            list.GameTitleTx.Text = "cltest"
+
+            ChooseFile(cover, Sub() Click(list, "InsertPicLBtn_Click"))
+
+            Assert.Equal(New Drawing.Size(256, 150), list.PanelL.BackgroundImage.Size)
+        End Using
+    End Sub
+
+    ''' <summary>Runs act, answering the file dialog it opens with path (typed into its name box, then Open).</summary>
+    Private Shared Sub ChooseFile(path As String, act As Action)
+        Dim t As New Windows.Forms.Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               For Each dialog As Windows.Forms.Form In Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form).Where(Function(x) x.Modal).ToArray()
+                                   Dim controls As New List(Of Windows.Forms.Control)(dialog.Controls.Cast(Of Windows.Forms.Control))
+                                   Dim i As Integer = 0
+                                   Do While i < controls.Count
+                                       controls.AddRange(controls(i).Controls.Cast(Of Windows.Forms.Control))
+                                       i += 1
+                                   Loop
+                                   For Each name As Windows.Forms.ComboBox In controls.OfType(Of Windows.Forms.ComboBox).Where(Function(c) c.DropDownStyle = Windows.Forms.ComboBoxStyle.DropDown)
+                                       name.Text = path
+                                   Next
+                                   controls.OfType(Of Windows.Forms.Button).First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            act()
+        Finally
+            t.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub TakingALocationFromTheLibraryUpdatesTheEditedGameOnly()
+        AddGames("cltest", "cltwo")
+        Dim forms As Global.CalteLor.My.MyProject.MyForms = Global.CalteLor.My.MyProject.Forms
+        Dim list As Global.CalteLor.GameList = forms.GameList
+        Try
+            list.Show()
+            list.SGList.Items.Cast(Of Windows.Forms.ListViewItem).Single(Function(i) i.SubItems(1).Text = "cltwo").Selected = True
+            ' Showing the row asks for an icon: the ExtractIconExA stand-in gives none.
+            TestShare.Answer(Windows.Forms.DialogResult.No, Sub() Click(list, "SGList_Click"))
+            list.EditChkBx.Checked = True
+            Click(list, "OpenGameLocationDBToolStripMenuItem_Click")
+            forms.GameDbase.SearchBoxTx.Text = "cltest"
+            forms.GameDbase.SGList.Items.Cast(Of Windows.Forms.ListViewItem).Single(Function(i) i.SubItems(1).Text = "cltest").Selected = True
+            forms.GameDbase.SelectSaveInfo()
+
+            TestShare.Answer(Windows.Forms.DialogResult.No, Sub() Click(list, "UpdateBtn_Click"))
+
+            Dim rows As List(Of Object()) = TestShare.Query("SaveGames.mdb", "SELECT IDNUMBER, GameApp, OriginalSavePath FROM SvGLocation ORDER BY IDNUMBER")
+            Assert.Equal({1L, "cltest.sh", "\tmp\caltelor-games\cltest"}, rows(0))
+            Assert.Equal({2L, "cltwo.sh", "\tmp\caltelor-games\cltest"}, rows(1))
+        Finally
+            forms.GameList = Nothing : forms.GameDbase = Nothing
+        End Try
     End Sub
 
     <Fact>

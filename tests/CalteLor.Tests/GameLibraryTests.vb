@@ -218,27 +218,18 @@ Public Class GameLibraryTests
 
     ''' <summary>Runs act, answering the file dialog it opens with path (typed into its name box, then Open).</summary>
     Private Shared Sub ChooseFile(path As String, act As Action)
-        Dim t As New Windows.Forms.Timer With {.Interval = 200}
-        AddHandler t.Tick, Sub()
-                               For Each dialog As Windows.Forms.Form In Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form).Where(Function(x) x.Modal).ToArray()
-                                   Dim controls As New List(Of Windows.Forms.Control)(dialog.Controls.Cast(Of Windows.Forms.Control))
-                                   Dim i As Integer = 0
-                                   Do While i < controls.Count
-                                       controls.AddRange(controls(i).Controls.Cast(Of Windows.Forms.Control))
-                                       i += 1
-                                   Loop
-                                   For Each name As Windows.Forms.ComboBox In controls.OfType(Of Windows.Forms.ComboBox).Where(Function(c) c.DropDownStyle = Windows.Forms.ComboBoxStyle.DropDown)
-                                       name.Text = path
-                                   Next
-                                   controls.OfType(Of Windows.Forms.Button).First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
-                               Next
-                           End Sub
-        t.Start()
-        Try
-            act()
-        Finally
-            t.Dispose()
-        End Try
+        WhileModal(Sub(dialog)
+                       Dim controls As New List(Of Windows.Forms.Control)(dialog.Controls.Cast(Of Windows.Forms.Control))
+                       Dim i As Integer = 0
+                       Do While i < controls.Count
+                           controls.AddRange(controls(i).Controls.Cast(Of Windows.Forms.Control))
+                           i += 1
+                       Loop
+                       For Each name As Windows.Forms.ComboBox In controls.OfType(Of Windows.Forms.ComboBox).Where(Function(c) c.DropDownStyle = Windows.Forms.ComboBoxStyle.DropDown)
+                           name.Text = path
+                       Next
+                       controls.OfType(Of Windows.Forms.Button).First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
+                   End Sub, act)
     End Sub
 
     <Fact>

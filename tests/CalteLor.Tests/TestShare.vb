@@ -72,12 +72,20 @@ Public Module TestShare
     ''' </summary>
     Public Function Answer(reply As Windows.Forms.DialogResult, act As Action) As List(Of String)
         Dim seen As New List(Of String)
+        WhileModal(Sub(f)
+                       Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                       seen.Add(If(text Is Nothing, f.Text, CStr(text.GetValue(f))))
+                       f.DialogResult = reply
+                   End Sub, act)
+        Return seen
+    End Function
+
+    ''' <summary>Runs act, handing each modal form it shows to handle.</summary>
+    Public Sub WhileModal(handle As Action(Of Windows.Forms.Form), act As Action)
         Dim t As New Windows.Forms.Timer With {.Interval = 100}
         AddHandler t.Tick, Sub()
                                For Each f As Windows.Forms.Form In Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form).Where(Function(x) x.Modal).ToArray()
-                                   Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                                   seen.Add(If(text Is Nothing, f.Text, CStr(text.GetValue(f))))
-                                   f.DialogResult = reply
+                                   handle(f)
                                Next
                            End Sub
         t.Start()
@@ -86,8 +94,7 @@ Public Module TestShare
         Finally
             t.Dispose()
         End Try
-        Return seen
-    End Function
+    End Sub
 
     ''' <summary>Waits (handling form events) until check is true, at most the given seconds.</summary>
     Public Function WaitFor(check As Func(Of Boolean), Optional seconds As Integer = 20) As Boolean

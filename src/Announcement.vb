@@ -18,14 +18,13 @@ Public Class Announcement
             LoadWallpapers()
 
 
-            CloseLbl.Location = New Point(Me.Width - CloseLbl.Width, Me.Location.Y)
-
-            ' Needs at least one .png or .jpg in the folder, otherwise there is no item 0.
-            Me.BackgroundImage = Image.FromFile(RootPathAnnouncement & WallpapersCbx.Items.Item(0))
+            ' Item 0 exists only when the folder holds at least one .png or .jpg.
+            If WallpapersCbx.Items.Count > 0 Then Me.BackgroundImage = Image.FromFile(RootPathAnnouncement & WallpapersCbx.Items.Item(0))
 
             Me.Width = screenWidth
             Me.Height = screenHeight
             Me.Location = New Point(0, 0)
+            CloseLbl.Location = New Point(Me.Width - CloseLbl.Width, Me.Location.Y)
             ' Example: 1920x1080 screen, 128x41 panel gives (896, 998), one panel height above the
             ' bottom edge.
             Panel1.Location = New Point(screenWidth / 2 - Panel1.Width / 2, screenHeight - Panel1.Height * 2)
@@ -84,6 +83,7 @@ Public Class Announcement
     End Sub
 
     Private Sub Label1_Click(sender As Object, e As EventArgs) Handles Label1.Click
+        If WallpapersCbx.Items.Count = 0 Then Exit Sub
 
         ' After the last item, the next image shown is the first. Label3 shows the index after
         ' increment, so pages count from 1.
@@ -91,7 +91,9 @@ Public Class Announcement
 
         ' Skips a file that was removed after the list was built.
         If My.Computer.FileSystem.FileExists(RootPathAnnouncement & WallpapersCbx.Items.Item(xWallaper)) Then
+            Dim oldImage As Image = Me.BackgroundImage
             Me.BackgroundImage = Image.FromFile(RootPathAnnouncement & WallpapersCbx.Items.Item(xWallaper))
+            If oldImage IsNot Nothing Then oldImage.Dispose()
 
         End If
         xWallaper = xWallaper + 1
@@ -99,17 +101,20 @@ Public Class Announcement
     End Sub
 
     Private Sub Label2_Click(sender As Object, e As EventArgs) Handles Label2.Click
-        ' When xWallaper does not exceed the item count, the index after the decrement stays
-        ' within 0 to Count-1.
+        If WallpapersCbx.Items.Count = 0 Then Exit Sub
+        ' When xWallaper does not exceed the item count, the index xWallaper - 1 after the
+        ' decrement stays within 0 to Count-1.
         If xWallaper <= 1 Then
-            xWallaper = WallpapersCbx.Items.Count
+            xWallaper = WallpapersCbx.Items.Count + 1
         End If
 
-        Label3.Text = xWallaper
         xWallaper = xWallaper - 1
+        Label3.Text = xWallaper
 
-        If My.Computer.FileSystem.FileExists(RootPathAnnouncement & WallpapersCbx.Items.Item(xWallaper)) Then
-            Me.BackgroundImage = Image.FromFile(RootPathAnnouncement & WallpapersCbx.Items.Item(xWallaper))
+        If My.Computer.FileSystem.FileExists(RootPathAnnouncement & WallpapersCbx.Items.Item(xWallaper - 1)) Then
+            Dim oldImage As Image = Me.BackgroundImage
+            Me.BackgroundImage = Image.FromFile(RootPathAnnouncement & WallpapersCbx.Items.Item(xWallaper - 1))
+            If oldImage IsNot Nothing Then oldImage.Dispose()
 
         End If
     End Sub

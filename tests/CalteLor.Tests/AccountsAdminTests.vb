@@ -359,6 +359,12 @@ Public Class AccountsAdminTests
         Login("admin", "admin12345")
         Assert.True(F.Announcement.Visible)
         Assert.Equal("news.png", F.Announcement.WallpapersCbx.Items(0))
+        ' A folder with no pictures yet shows an empty slideshow whose arrows do nothing.
+        F.Announcement = Nothing
+        F.Announcement.RootPathAnnouncement = IO.Directory.CreateDirectory(IO.Path.Combine(images, "none")).FullName & IO.Path.DirectorySeparatorChar
+        F.Announcement.Show()
+        Click(F.Announcement, "Label1_Click") : Click(F.Announcement, "Label2_Click")
+        Assert.Null(F.Announcement.BackgroundImage)
 
         Dim top As Global.CalteLor.TopPlayers = F.TopPlayers
         top.Show()

@@ -54,9 +54,9 @@ Partial Public Class CalteLor
                 FolderChk1.Checked = True
                 FolderChk1.Text = sourceSavePath
                 If (Not DR_SAV.Item("Folder") = Nothing _
-                    Or Not DR_SAV.Item("OriginalSavePath") = Nothing) _
+                    AndAlso Not DR_SAV.Item("OriginalSavePath") = Nothing) _
                     AndAlso (Not DR_SAV.Item("Folder") = "empty" _
-                    Or Not DR_SAV.Item("OriginalSavePath") = "empty") Then
+                    AndAlso Not DR_SAV.Item("OriginalSavePath") = "empty") Then
 
                     If sourceSavePath = "\" OrElse Not IsPlainPath(sourceSavePath) OrElse Not IsPlainPath(savepth) Then
                     Else
@@ -91,9 +91,9 @@ Partial Public Class CalteLor
                 FolderChk2.Checked = True
                 FolderChk2.Text = sourceSavePath2
                 If (Not DR_SAV.Item("Folder2") = Nothing _
-                    Or Not DR_SAV.Item("OriginalSavePath2") = Nothing) _
+                    AndAlso Not DR_SAV.Item("OriginalSavePath2") = Nothing) _
                     AndAlso (Not DR_SAV.Item("Folder2") = "empty" _
-                    Or Not DR_SAV.Item("OriginalSavePath2") = "empty") Then
+                    AndAlso Not DR_SAV.Item("OriginalSavePath2") = "empty") Then
 
                     If sourceSavePath2 = "\" OrElse Not IsPlainPath(sourceSavePath2) OrElse Not IsPlainPath(savepth2) Then
                     Else
@@ -127,9 +127,9 @@ Partial Public Class CalteLor
                 FolderChk3.Checked = True
                 FolderChk3.Text = sourceSavePath3
                 If (Not DR_SAV.Item("Folder3") = Nothing _
-                    Or Not DR_SAV.Item("OriginalSavePath3") = Nothing) _
+                    AndAlso Not DR_SAV.Item("OriginalSavePath3") = Nothing) _
                     AndAlso (Not DR_SAV.Item("Folder3") = "empty" _
-                    Or Not DR_SAV.Item("OriginalSavePath3") = "empty") Then
+                    AndAlso Not DR_SAV.Item("OriginalSavePath3") = "empty") Then
 
                     If sourceSavePath3 = "\" OrElse Not IsPlainPath(sourceSavePath3) OrElse Not IsPlainPath(savepth3) Then
                     Else
@@ -204,6 +204,8 @@ Partial Public Class CalteLor
 
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\Microsoft\DirectX\UserGpuPreferences", RunGamePathLbl.Text, "GpuPreference=" & GPUBoost & ";")
         Catch ex As Exception
+            MonitorLog("folder123: " & ex.Message)
+            If ExMessage = True Then MsgBox("folder123: " & ex.Message)
         End Try
 
     End Sub
@@ -343,9 +345,6 @@ Partial Public Class CalteLor
         Catch ex As Exception
             If Not ex.Message = "No data exists for the row/column." Then
                 If ExMessage = True Then MsgBox("case 09: " & ex.Message)
-            End If
-            If Not ex.Message = "No data exists for the row/column." Then
-                If ExMessage = True Then MsgBox("case 12b: " & ex.Message)
             End If
         Finally
 

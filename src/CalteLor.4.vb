@@ -59,12 +59,16 @@ Partial Public Class CalteLor
             ' Prefers the game's own "<title>_CP.jpg", then the shared "Cover_CP.jpg". If neither
             ' exists, the current background stays. Image.FromFile keeps the file locked while the
             ' image is in use.
+            Dim oldCover As Image = Me.BackgroundImage
             If My.Computer.FileSystem.FileExists(GSsrvSysPath & "\[GameCovers]\GameCovers\" & GameTitlelbl.Text & "_CP.jpg") = True Then
                 Me.BackgroundImage = Image.FromFile(GSsrvSysPath & "\[GameCovers]" & "\GameCovers" & "\" & GameTitlelbl.Text & "_CP.jpg")
                 Me.BackgroundImageLayout = ImageLayout.Stretch
             ElseIf My.Computer.FileSystem.FileExists(GSsrvSysPath & "\[GameCovers]\GameCovers\Cover_CP.jpg") = True Then
                 Me.BackgroundImage = Image.FromFile(GSsrvSysPath & "\[GameCovers]" & "\GameCovers" & "\Cover_CP.jpg")
                 Me.BackgroundImageLayout = ImageLayout.Stretch
+            End If
+            If oldCover IsNot Nothing AndAlso oldCover IsNot Me.BackgroundImage Then
+                oldCover.Dispose()
             End If
 
             LoginPanel.BackgroundImage = Nothing
@@ -99,7 +103,7 @@ Partial Public Class CalteLor
             XcloseBtn.Location = New Point(MainMenuWidth - 18, 2)
             XminBtn.ForeColor = XcloseBtn.ForeColor
             XminBtn.Font = XcloseBtn.Font
-            XminBtn.BackColor = XminBtn.BackColor
+            XminBtn.BackColor = XcloseBtn.BackColor
             ' Puts the minimise button just left of the close button with a 5 px gap.
             XminBtn.Location = New Point(MainMenuWidth - 23 - XcloseBtn.Size.Width, 2)
             XminBtn.Text = "▼"
@@ -357,6 +361,7 @@ Partial Public Class CalteLor
 
     Public Sub LoadInitialCfg()
         db.Connectsetting_SET()
+        Try
         ' Expects a Settings row with SettingsID 1. The result of Read is not checked, so without
         ' that row the first field access throws.
         CMD_SET = New OleDbCommand("select * from Settings WHERE SettingsID=" & "1", STRCON_SET)
@@ -429,7 +434,9 @@ Partial Public Class CalteLor
             DailySpinPn.Visible = True
             SPINLbl.Visible = True
         End If
-        db.ConnectionClose_SET()
+        Finally
+            db.ConnectionClose_SET()
+        End Try
         MonitorLog("LoadInitialCfg")
     End Sub
 
@@ -443,6 +450,7 @@ Partial Public Class CalteLor
         If DR_SET.Read = True Then
             colorChange()
         ElseIf DR_SET.Read = False Then
+            DR_SET.Close()
             CMD_SET = New OleDbCommand("select * from Settings WHERE SettingsID=" & "1", STRCON_SET)
             DR_SET = CMD_SET.ExecuteReader()
             DR_SET.Read()

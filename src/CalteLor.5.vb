@@ -84,7 +84,7 @@ Partial Public Class CalteLor
         Dim prefix As String = "-"
         Dim argument As String = ""
         Dim parts() As String
-        Dim command As String
+        Dim command As String = ""
         Try
             For Each arg As String In My.Application.CommandLineArgs
                 If arg.ToLower().StartsWith(prefix) Then
@@ -98,9 +98,11 @@ Partial Public Class CalteLor
                 atupdt = True
             End If
             parts = argument.Split(";"c)
-            command = parts(parts.Length - 3)
-            extUname = parts(parts.Length - 2)
-            extPword = parts(parts.Length - 1)
+            If parts.Length >= 3 Then
+                command = parts(parts.Length - 3)
+                extUname = parts(parts.Length - 2)
+                extPword = parts(parts.Length - 1)
+            End If
             If command = "logout" Then
                 extCommand = True
                 If loginStatus.Text = "in" Then
@@ -130,7 +132,7 @@ Partial Public Class CalteLor
         extCommand = False
         Try
             If CDbl(newinstanceLbl.Text) = 1 Then
-                filename = filename.Replace("-", Nothing)
+                If filename.StartsWith("-") Then filename = filename.Remove(0, 1)
                 If filename.Contains("login") Or filename.Contains("logout") Then
                     Dim parts() As String = filename.Split(";"c)
                     Dim command As String = parts(parts.Length - 3)

@@ -401,8 +401,8 @@ Partial Public Class CalteLor
         SettingsPanel.Visible = False
     End Sub
     ''' <summary>
-    ''' Every close reason leads to closeAll, and Finally calls it again. The isLogout guard makes
-    ''' the second Logout do nothing, but the rest of closeAll runs again.
+    ''' Every close reason leads to closeAll. Finally calls it only when no branch has already
+    ''' started the close, so closeAll runs once per FormClosing.
     ''' </summary>
     Private Sub CalteLor_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         MonitorLog("Form Closing...")
@@ -425,7 +425,7 @@ Partial Public Class CalteLor
         Catch x As Exception
             End
         Finally
-            closeAll()
+            If EventUser <> "Closing" Then closeAll()
         End Try
 
     End Sub

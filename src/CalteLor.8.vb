@@ -23,6 +23,7 @@ Partial Public Class CalteLor
     ''' </summary>
     Sub KickStuckOnlinePlayers() 'PLAYERS THAT had Closed it down or
         NotForPublic()
+        If nameLbl.Text = "[Public]" Then Exit Sub
         ' The combo box is the work list for this sweep, so it is emptied first; otherwise names
         ' left from an earlier sweep would be deleted again.
         KickThisOnlineCmb.Items.Clear()
@@ -40,6 +41,7 @@ Partial Public Class CalteLor
                     KickThisOnlineCmb.Items.Add(DR_OL("USER_NAME"))
                 End If
             End While
+            DR_OL.Close()
 
             ' The count is taken before any delete runs, so the loop below walks exactly the names
             ' gathered by the read.
@@ -59,7 +61,7 @@ Partial Public Class CalteLor
                 ' next fills this marker whatever it is called.
                 CMD_OL = New OleDbCommand("DELETE FROM onlines WHERE USER_NAME=?", STRCON_OL)
                 CMD_OL.Parameters.AddWithValue("@USER_NAME", KickThisOnlineCmb.Items.Item(i - 1))
-                DR_OL = CMD_OL.ExecuteReader()
+                CMD_OL.ExecuteNonQuery()
                 KickThisOnlineCmb.Items.Remove(i)
             Loop
 
@@ -107,6 +109,7 @@ Partial Public Class CalteLor
     ''' </summary>
     Sub TimeLogLastLogin()
         NotForPublic()
+        If nameLbl.Text = "[Public]" Then Exit Sub
         Connectcheckonline("TimeLogLastLogin")
         ' DateTime.Now is turned into text using the machine's current culture and quoted into the
         ' SQL; KickStuckOnlinePlayers reads this same column back for its two-minute check.
@@ -144,6 +147,7 @@ Partial Public Class CalteLor
     ''' </summary>
     Sub SaveProgress()
         NotForPublic()
+        If nameLbl.Text = "[Public]" Then Exit Sub
         ' A session with zero played minutes writes nothing, so the stored row keeps its earlier
         ' values.
         If PlayedMinutes > 0 Then
@@ -174,8 +178,8 @@ Partial Public Class CalteLor
     ''' and shows the level in LevelLbl.
     ''' </summary>
     Sub LevellingSystem() 'does work
-        ' The loop takes away 60 while more than 60 minutes remain. For example, 150 becomes 90
-        ' and then 30, giving 2 hours; 120 gives 1 and 60 gives 0; zero or negative minutes give
+        ' The loop takes away 60 while at least 60 minutes remain. For example, 150 becomes 90
+        ' and then 30, giving 2 hours; 120 gives 2 and 60 gives 1; zero or negative minutes give
         ' 0.
         Dim PlayedMinutesC As Integer = PlayedMinutes
         ' PlayedMinutesCLev is a field, so it must be reset here or the hours from earlier calls
@@ -183,7 +187,7 @@ Partial Public Class CalteLor
         PlayedMinutesCLev = 0 'RESET 0 value
 
         'simplier way to change the minutes into hours and keep counting up 
-        Do Until PlayedMinutesC <= 60
+        Do Until PlayedMinutesC < 60
             PlayedMinutesC -= 60
             PlayedMinutesCLev += 1
         Loop
@@ -610,9 +614,8 @@ Partial Public Class CalteLor
             MyLevel = 99
             MaxBoostItemMerge = MaxItemMerge(100)
 
-        ElseIf TrueVal = (PlayedMinutesCLev > LevelLv(101)) Then
-            ' Hours from LevelLv(100) up to and including LevelLv(101) match no branch, so MyLevel
-            ' and MaxBoostItemMerge keep whatever values they held before this call.
+        ElseIf TrueVal = (PlayedMinutesCLev >= LevelLv(100)) Then
+            ' Any hours from LevelLv(100) upward give level 100.
             MyLevel = 100
             ' Level 100 gets MaxItemMerge(100), the same limit as level 99.
             MaxBoostItemMerge = MaxItemMerge(100)
@@ -621,8 +624,7 @@ Partial Public Class CalteLor
 
         End If
 
-        ' The label shows MyLevel as it stands after the chain, including a value left over when
-        ' no branch matched.
+        ' The label shows MyLevel as it stands after the chain.
         LevelLbl.Text = "Lvl. " & MyLevel 'for online reference
     End Sub
 #End Region

@@ -54,14 +54,26 @@ Namespace Global.System.Data.OleDb
         ''' position; their names are ignored, as with OleDb.
         ''' </summary>
         Public Function ExecuteReader() As OleDbDataReader
-            Using cmd As New Mono.Data.Sqlite.SqliteCommand(sql, Connection.Db)
-                For Each p As OleDbParameter In Parameters
-                    cmd.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter With {.Value = If(p.Value, DBNull.Value)})
-                Next
+            Using cmd = SqliteCommand()
                 Using rd = cmd.ExecuteReader()
                     Return New OleDbDataReader(rd)
                 End Using
             End Using
+        End Function
+
+        ''' <summary>Runs the statement and returns the number of rows it changed.</summary>
+        Public Function ExecuteNonQuery() As Integer
+            Using cmd = SqliteCommand()
+                Return cmd.ExecuteNonQuery()
+            End Using
+        End Function
+
+        Private Function SqliteCommand() As Mono.Data.Sqlite.SqliteCommand
+            Dim cmd As New Mono.Data.Sqlite.SqliteCommand(sql, Connection.Db)
+            For Each p As OleDbParameter In Parameters
+                cmd.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter With {.Value = If(p.Value, DBNull.Value)})
+            Next
+            Return cmd
         End Function
 
         Public Sub Cancel()

@@ -71,6 +71,10 @@ Public Class PointSystemTests
         Assert.Equal(3, MyLevel)
         Assert.Equal("Lvl. 3", Main.LevelLbl.Text)
         Assert.Empty(Shown)
+        ' Whole hours count: 120 played minutes are 2 h, level 2.
+        PlayedMinutes = 120
+        Main.LevellingSystem()
+        Assert.Equal(2, MyLevel)
     End Sub
 
     <Fact>

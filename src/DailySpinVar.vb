@@ -268,8 +268,8 @@ Module DailySpinVar
     ''' <summary>
     ''' Fills the slot fields from RewardItems rows of type 3, matching each row to a slot by its
     ''' ID. A slot with no matching row keeps its earlier or default values. If two rows share an
-    ''' ID, the later one read wins. Any exception ends loading, and nothing is raised to the
-    ''' caller. Fields set before the failure keep their new values, and the rest keep their old
+    ''' ID, the later one read wins. Any exception ends loading and is written to the monitor
+    ''' log. Fields set before the failure keep their new values, and the rest keep their old
     ''' ones.
     ''' </summary>
     Sub LoadRoulette()
@@ -609,7 +609,7 @@ Module DailySpinVar
             End While
 
         Catch ex As Exception
-
+            MonitorLog("LoadRoulette: " & ex.Message)
         Finally
             ' This runs on success and after a caught failure alike, so the shop connection is
             ' closed either way.

@@ -300,33 +300,42 @@ Public Class GameDbase
         GameList.argumentTx.Text = SGList.SelectedItems(0).SubItems(3).Text
 
         ' This compares against the exact "✔" mark written when the list was filled, so changing
-        ' that character in one place breaks the match. It only ever sets Checked to True, so an
-        ' entry marked "x" leaves the target box as it was.
+        ' that character in one place breaks the match. An entry marked "x" clears the target box.
         If SGList.SelectedItems(0).SubItems(5).Text = "✔" Then
             GameList.SvFldrSwitch.Checked = True
+        Else
+            GameList.SvFldrSwitch.Checked = False
         End If
         GameList.OriginalSavePathTx.Text = SGList.SelectedItems(0).SubItems(6).Text
         GameList.SaveFolderTx.Text = SGList.SelectedItems(0).SubItems(7).Text
 
         If SGList.SelectedItems(0).SubItems(8).Text = "✔" Then
             GameList.SvFldrSwitch2.Checked = True
+        Else
+            GameList.SvFldrSwitch2.Checked = False
         End If
         GameList.OriginalSavePathTx2.Text = SGList.SelectedItems(0).SubItems(9).Text
         GameList.SaveFolderTx2.Text = SGList.SelectedItems(0).SubItems(10).Text
 
         If SGList.SelectedItems(0).SubItems(11).Text = "✔" Then
             GameList.SvFldrSwitch3.Checked = True
+        Else
+            GameList.SvFldrSwitch3.Checked = False
         End If
         GameList.OriginalSavePathTx3.Text = SGList.SelectedItems(0).SubItems(12).Text
         GameList.SaveFolderTx3.Text = SGList.SelectedItems(0).SubItems(13).Text
 
         If SGList.SelectedItems(0).SubItems(14).Text = "✔" Then
             GameList.ActiveSaveFileSwitch.Checked = True
+        Else
+            GameList.ActiveSaveFileSwitch.Checked = False
         End If
         GameList.ActiveSavePathTx.Text = SGList.SelectedItems(0).SubItems(15).Text
 
         If SGList.SelectedItems(0).SubItems(16).Text = "✔" Then
             GameList.RegSaveSwitch.Checked = True
+        Else
+            GameList.RegSaveSwitch.Checked = False
         End If
         GameList.RegSavePathTx.Text = SGList.SelectedItems(0).SubItems(17).Text
 

@@ -236,7 +236,7 @@ Partial Public Class GameList
             Loop
             ConnectionClose_SAV()
         Catch ex As Exception
-
+            MsgBox("Message: GameCategoryLists " & ex.Message)
         Finally
             ConnectionClose_SAV()
         End Try

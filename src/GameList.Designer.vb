@@ -338,6 +338,14 @@ Partial Class GameList
         '
         Me.ColumnHeader31.Width = 0
         '
+        'ColumnHeader32
+        '
+        Me.ColumnHeader32.Width = 0
+        '
+        'ColumnHeader33
+        '
+        Me.ColumnHeader33.Width = 0
+        '
         'DeleteBtn
         '
         Me.DeleteBtn.BackColor = System.Drawing.Color.Navy

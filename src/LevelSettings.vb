@@ -301,7 +301,7 @@ Public Class LevelSettings
                     ' item 99 updates level 100. This relies on the list holding the levels in
                     ' IDNUMBER order.
                     CMD_SHOP.Parameters.AddWithValue("@IDNUMBER", N + 1)
-                    CMD_SHOP.ExecuteReader()
+                    CMD_SHOP.ExecuteNonQuery()
                     N = N + 1
                 Next
             Catch ex As Exception
@@ -380,8 +380,10 @@ Public Class LevelSettings
 
             If result = DialogResult.Yes Then
                 UpdateLevelSet()
+                e.Cancel = modified
             ElseIf result = DialogResult.No Then
             Else
+                e.Cancel = True
             End If
 
         End If

@@ -43,11 +43,11 @@ Module Levelling_Ranking
                 MaxItemMerge(cnt) = DR_SHOP("MaxItemMerge")
             End While
             ' Set only after every row is read; if reading throws, the previous count stays and
-            ' the error is discarded.
+            ' the error is written to the monitor log.
             LevelCount = cnt
 
         Catch ex As Exception
-
+            MonitorLog("LoadLevels: " & ex.Message)
         Finally
             CloseItemShopCon()
         End Try

@@ -48,6 +48,12 @@ Public Class MyProfile
         Call InitializeStats()
     End Sub
 
+    Private Sub MyProfile_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim bg As Image = Me.BackgroundImage
+        Me.BackgroundImage = Nothing
+        If bg IsNot Nothing Then bg.Dispose()
+    End Sub
+
     Sub InitializeStats()
         XcloseBtn.ForeColor = CalteLor.XcloseBtn.ForeColor ' Bloody useless but to change color of label.
         XcloseBtn.ForeColor = CalteLor.XcloseBtn.ForeColor
@@ -79,9 +85,11 @@ Public Class MyProfile
     Private LvProg As Double
     Private LvProgBar As Integer
     Sub LevelProgress()
-        ' LvProg still holds the value from the previous refresh (0 on first load), so
-        ' LevellingSystem runs only when an earlier call reached 100%, and before progress is
-        ' recomputed.
+        ' LvProg is first taken from the current minutes, so LevellingSystem runs as soon as
+        ' progress reaches 100%, and before progress is recomputed for display.
+        If MyLevel < 100 Then
+            LvProg = (PlayedMinutes / 60 - LevelLv(MyLevel)) / (LevelLv(MyLevel + 1) - LevelLv(MyLevel)) * 100
+        End If
         If LvProg >= 100 Then
             CalteLor.LevellingSystem()
         End If
@@ -93,11 +101,10 @@ Public Class MyProfile
             Dim curLvMin As Double = PlayedMinutes / 60 - LevelLv(MyLevel)
             Dim myLvup As Double = LevelLv(MyLevel + 1) - LevelLv(MyLevel)
             LvProg = (curLvMin / myLvup) * 100
-            ' Nothing caps LvProg, so progress above 100% makes the fore panel wider than the
-            ' 220-pixel back panel.
+            ' LvProg is not capped, so the fore panel width is held to the 220-pixel back panel.
             LvProgBar = (ProgressBar1BackColor.Width * LvProg) / 100
             MaxLvProgressLbl.Text = curLvMin.ToString("N2") & "/" & myLvup
-            ProgressBar1ForeColor.Width = Math.Floor(LvProgBar)
+            ProgressBar1ForeColor.Width = Math.Floor(Math.Min(LvProgBar, ProgressBar1BackColor.Width))
             LevelProgressLbl.Text = LvProg.ToString("N2") & "%"
 
         ElseIf MyLevel >= 100 Then
@@ -110,8 +117,11 @@ Public Class MyProfile
     Private RankProg As Double
     Private RankProgBar As Integer
     Sub RankProgress()
-        ' Like LvProg, RankProg is the previous refresh's value, so RankingSystem runs before the
-        ' new progress is computed.
+        ' Like LvProg, RankProg is first taken from the current minutes, so RankingSystem runs before
+        ' the new progress is computed.
+        If RankNumber < 41 Then
+            RankProg = (MyRanking / 60 - RankLv(RankNumber)) / (RankLv(RankNumber + 1) - RankLv(RankNumber)) * 100
+        End If
         If RankProg >= 100 Then
             CalteLor.RankingSystem()
         End If
@@ -122,7 +132,7 @@ Public Class MyProfile
             RankProg = (Rank / RankUp) * 100
             RankProgBar = (ProgressBar2BackColor.Width * RankProg) / 100
             MaxRankProgressLbl.Text = Rank.ToString("N2") & "/" & RankUp
-            ProgressBar2ForeColor.Width = Math.Floor(RankProgBar)
+            ProgressBar2ForeColor.Width = Math.Floor(Math.Min(RankProgBar, ProgressBar2BackColor.Width))
             RankProgressLbl.Text = RankProg.ToString("N2") & "%"
 
         ElseIf RankNumber >= 41 Then

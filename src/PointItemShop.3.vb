@@ -353,6 +353,7 @@ Partial Public Class PointItemShop
             AddisBuy = True
             AddItem()
             AddisBuy = False
+            If AddItemFailed Then Exit Try
             ItemNameLb.Text = ItemProductTx.Text
             MsgDescLb.Text = "Buy Successful!"
             MsgPn.Visible = True

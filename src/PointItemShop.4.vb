@@ -7,6 +7,8 @@ Partial Public Class PointItemShop
     Inherits System.Windows.Forms.Form
 
 #Region "ADD OR EDIT AN ITEM"
+    Private AddItemFailed As Boolean
+
     Private Sub ItemImagePn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ItemImagePn.Click, Label11.Click
         ItemImageLocation()
         If ItemProductTx.Text = "" Then
@@ -194,6 +196,7 @@ y:
 
     Sub TryToAddThisItem()
         AddItem()
+        If AddItemFailed Then Exit Sub
         DisposeItemImage()
         InitializedThumImage()
         ResetFields()
@@ -228,6 +231,7 @@ y:
             End If
 
             EcodePnl.Visible = True
+            EcodePnl.Enabled = True
 
             If RewardTypeCbx.Text = "Daily Spin Rewards" Then
                 SpecialItemPn.Enabled = True
@@ -292,6 +296,10 @@ y:
         If ItemCategoryTx.Text = "Vouchers/E-codes" Then
 
             AddItem()
+            If AddItemFailed Then
+                CloseItemShopCon()
+                Exit Sub
+            End If
             If RewardChestChk.Checked = True Then
                 loadItemRewards()
             ElseIf RewardChestChk.Checked = False Then
@@ -327,10 +335,12 @@ y:
     End Sub
 
     Sub AddItem()
+        AddItemFailed = False
+        Try
         Dim SplitReReqRank() As String = RankReqCmb.Text.Split(":")
         ' The rank ID is the second-to-last ":"-separated part of the combo text, e.g. "A:7:B"
         ' gives 7 and "Gold:4:" gives 4. Text without a colon has no such part and throws here,
-        ' before the Try below, as does a part that is not numeric.
+        ' inside the Try, as does a part that is not numeric.
         RankID = SplitReReqRank(SplitReReqRank.Length - 2)
         ' Buying writes one unit to UserItems; adding to the shop writes the chosen stock to
         ' RedeemItem.
@@ -341,7 +351,6 @@ y:
             RedeemOrUserItems = "RedeemItem"
             ItemCount = ItemAvailabilityTx.Value
         End If
-        Try
             Dim Revealed As Boolean
             Revealed = False
             Dim GSMixMatch As Boolean
@@ -404,6 +413,7 @@ y:
             CMD_SHOP.ExecuteReader()
             CloseItemShopCon()
         Catch ex As Exception
+            AddItemFailed = True
             MsgBox("Add ItemShop: " & ex.Message)
             Exit Sub
         End Try
@@ -419,7 +429,6 @@ y:
     End Sub
 
     Sub InitializeUpdateItems()
-        EditPnl.Enabled = False
         If ItemProductTx.Text = Nothing Or ItemImageTx.Text = Nothing Or ItemDecscriptionTx.Text = Nothing Then
             MsgBox("Please Complete the Boxes")
             Exit Sub
@@ -430,6 +439,7 @@ y:
             EcodeText1Tx.Focus()
             Exit Sub
         End If
+        EditPnl.Enabled = False
         UpdateItem()
     End Sub
 

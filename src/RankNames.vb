@@ -146,7 +146,7 @@ Public Class RankNames
                     CMD_SHOP.Parameters.AddWithValue("@RankScore", CDbl(RankLV.Items.Item(xnot).SubItems(2).Text))
                     CMD_SHOP.Parameters.AddWithValue("@RankPoints", CDbl(RankLV.Items.Item(xnot).SubItems(3).Text))
                     CMD_SHOP.Parameters.AddWithValue("@IDNUMBER", xnot + 1)
-                    CMD_SHOP.ExecuteReader()
+                    CMD_SHOP.ExecuteNonQuery()
                 Next
             Catch ex As Exception
                 MsgBox("Updating Rank Names: " & ex.Message)
@@ -330,8 +330,11 @@ Public Class RankNames
                 Dim response As Integer = MessageBox.Show("You have unsaved modification" & vbNewLine & "Save it?...", "Ranking System", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Warning)
                 If response = vbYes Then
                     UpdateRankSet()
+                    e.Cancel = modified
                 ElseIf response = vbNo Then
                     Exit Sub
+                Else
+                    e.Cancel = True
                 End If
             End If
         End If

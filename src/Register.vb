@@ -61,6 +61,7 @@ Public Class Register
             Else
                 MsgBox("Wrong Referral Code!")
                 ReferralTx.Text = Nothing
+                ConnectionClose()
                 Exit Sub
             End If
             ConnectionClose()
@@ -172,9 +173,9 @@ Public Class Register
                 MSGBoxNotif("You've got Rewards in your bag, go check it out!", "Loyal Chest Rewards!")
             End If
 
+            CMD_SHOP = New OleDb.OleDbCommand("select * from RewardItems WHERE RewardItemType=2 AND ITEMIDNUMBER=1024", STRCON_SHOP)
+            DR_SHOP = CMD_SHOP.ExecuteReader()
             While RewardLimit > 0
-                CMD_SHOP = New OleDb.OleDbCommand("select * from RewardItems WHERE RewardItemType=2 AND ITEMIDNUMBER=1024", STRCON_SHOP)
-                DR_SHOP = CMD_SHOP.ExecuteReader()
                 If DR_SHOP.Read Then
                     RewardID = DR_SHOP("RewardID")
                     ItemRewardS = DR_SHOP("ItemReward")

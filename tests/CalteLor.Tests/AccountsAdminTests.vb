@@ -72,6 +72,14 @@ Public Class AccountsAdminTests
         TestShare.Query("dbase.mdb", "UPDATE TBLLOGIN SET RestrictAcc=1 WHERE USER_NAME='Player1'")
         Assert.Contains("A C C O U N T   R E S T R I C T E D ! ! !", Login("Player1", "Secret1"))
         Assert.Equal("out", Main.loginStatus.Text)
+
+        ' A referral code gives each referral reward once.
+        TestShare.Query("dbase.mdb", "UPDATE TBLLOGIN SET MyReferralCode='RF-1' WHERE USER_NAME='Player1'")
+        TestShare.Query("ItemShop.mdb", "INSERT INTO RewardItems (ItemReward, RewardItemType, ITEMIDNUMBER) VALUES ('Cap', 2, 1024), ('Mug', 2, 1024)")
+        reg = F.Register
+        reg.USER_NAMEBx.Text = "Player2" : reg.PASS_WORDBX.Text = "Secret2" : reg.RetypePassBx.Text = "Secret2" : reg.ReferralTx.Text = "RF-1"
+        Answer(Windows.Forms.DialogResult.OK, Sub() Click(reg, "ApplyBtn_Click"))
+        Assert.Equal({"Cap", "Mug"}, TestShare.Query("ItemShop.mdb", "SELECT ItemProduct FROM UserItems ORDER BY ItemProduct").Select(Function(r) r(0)))
     End Sub
 
     <Fact>

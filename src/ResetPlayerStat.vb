@@ -73,6 +73,8 @@ Public Class ResetPlayerStat
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         x += 1
         If x >= 9 Then
+            ' Stopped before the message below, so no further tick runs while it is shown.
+            Timer1.Stop()
             Try
                 ConnectAccounts()
                 ' Each optional fragment ends with ", " so the fixed tail always completes the SET
@@ -88,6 +90,7 @@ Public Class ResetPlayerStat
                     DR = CMD.ExecuteReader
                     ConnectionClose()
                 End If
+                MsgBox(ResetMsg)
             Catch ex As Exception
                 MsgBox(ex.Message)
             Finally
@@ -105,7 +108,6 @@ Public Class ResetPlayerStat
                 ConnectAccountsClose()
                 ConnectionClose()
             End Try
-            MsgBox(ResetMsg)
             Me.Close()
         End If
     End Sub

@@ -183,7 +183,7 @@ Public Class SendTo
     End Sub
 
     Sub ShowBag()
-        If Not AccountsList.SelectedItems(0).Text = Nothing Then
+        If AccountsList.SelectedItems.Count > 0 AndAlso Not AccountsList.SelectedItems(0).Text = Nothing Then
             ClearBag()
             If Not Bag.Visible Then
                 Bag.Show()
@@ -303,7 +303,7 @@ Public Class SendTo
             If AdminShopMode Then
                 log = AdminHis
                 status = "Recieved Item: "
-                username = AccountsList.SelectedItems(0).Text
+                username = IDNUMBERTx.Text
 
             Else
                 log = UsernameHis

@@ -239,6 +239,22 @@ Public Class PointSystemTests
         Assert.Contains("from: [ ann ]", CStr(Row("dbase.mdb", "SELECT HistoryLogs FROM TBLLOGIN WHERE IDNUMBER=3")(0)))
         Assert.Equal("[Send Item] : Card 5 to [ bob ]", Row("ItemShop.mdb", "SELECT ItemProduct FROM ALLHISTORYLOGS")(0))
         Assert.Equal({"Item sent successfully!"}, Shown)
+        ' An admin sends from the shop; a search that empties the list keeps the picked account.
+        TestShare.Query("ItemShop.mdb", "INSERT INTO RedeemItem (ItemProduct, ItemPoints, ItemCategory, ItemAvailability, ItemDecscription, ItemImage, EcodeText1) VALUES ('Card 6', 20, 'Vouchers/E-codes', 1, 'A card', 'Card 6.jpg', 'CODE-6')")
+        Main.MemberLvl.Text = "3"
+        F.SendTo = Nothing
+        Click(Main.StorePn)
+        Dim shop As Global.CalteLor.PointItemShop = F.PointItemShop
+        shop.ItemShopLV1.Items(0).Selected = True
+        shop.SelectMe()
+        Click(shop.SendToBtn)
+        sendTo = F.SendTo
+        sendTo.AccountsList.Items.Cast(Of ListViewItem).Single(Function(i) i.SubItems(1).Text = "bob").Selected = True
+        Click(sendTo.AccountsList)
+        sendTo.SearchBoxTx.Text = "nobody"
+        Click(sendTo.SendItemBtn)
+        Assert.Contains("Recieved Item: [Send Item] : Card 6 from [Admin]", CStr(Row("dbase.mdb", "SELECT HistoryLogs FROM TBLLOGIN WHERE IDNUMBER=3")(0)))
+        Assert.Equal({"Item sent successfully!", "Item sent successfully!"}, Shown)
     End Sub
 
     <Fact>

@@ -3,10 +3,14 @@ Public Class SetConfig
     Dim psrankreq As Integer = Nothing
     Private Sub ApplyConfigBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ApplyConfigBtn.Click
         ' The second-to-last part of the text is the rank index, e.g. "16:Gold-I" gives "16". The
-        ' text needs at least one colon; without one the index is -1 and the exception is raised
-        ' before the Try below.
+        ' text needs at least one colon; without one the current requirement in PlerSendrankReq
+        ' is kept.
         Dim ms() As String = PlyrSendReqCmb.Text.Split(":")
-        psrankreq = ms(ms.Length - 2)
+        If ms.Length >= 2 Then
+            psrankreq = ms(ms.Length - 2)
+        Else
+            psrankreq = PlerSendrankReq
+        End If
         PlerSendrankReq = psrankreq
 
         ' Applied before the database write, so it takes effect even if the update fails.

@@ -125,7 +125,9 @@ Module SkinThemes
         CalteLor.ClientSize = New Size(250, 311) ' default portrait
         ' Loaded on every call, whatever CoverChanged is. Image.FromFile keeps the file locked
         ' while the image is in use, so theme PNGs cannot be replaced while they are shown.
+        Dim oldSettingsImage As Image = CalteLor.SettingsPanel.BackgroundImage
         CalteLor.SettingsPanel.BackgroundImage = Image.FromFile(SelectedTheme & "LoginPanel.png") ' Setting panel portrait
+        If oldSettingsImage IsNot Nothing Then oldSettingsImage.Dispose()
 
         'Login Button - default 
         CalteLor.LoginBtn.BackgroundImage = imgfile_MsLeave
@@ -186,7 +188,7 @@ Module SkinThemes
         DailySpin.ChargeLbl.ForeColor = Color.FromArgb(QColor3)
         DailySpin.ExtraSpinChargePrg.ForeColor = Color.FromArgb(QColor7)
         DailySpin.ExtraSpinChargePrg.BackColor = Color.FromArgb(QColor8)
-        DailySpin.btnSpin.ForeColor = Color.FromArgb(QColor2)
+        DailySpin.btnSpin.ForeColor = Color.FromArgb(QColor3)
         DailySpin.btnSpin.BackColor = Color.FromArgb(QColor2)
 
     End Sub

@@ -6,6 +6,8 @@ Imports System.IO
 ''' </summary>
 Public Class ThemesForm
 
+    Private themeApplyFailed As Boolean
+
     Private Sub ThemesForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' The colors are stored under the theme in DefaultThemeLbl, so the button names that
@@ -334,6 +336,7 @@ Public Class ThemesForm
         ' The theme is stored before the user answers, so choosing No still applies it at the next
         ' start.
         ApplyChangeTheme(ThemesComboBx.Text)
+        If themeApplyFailed Then Exit Sub
 
         Dim MsgResult = MessageBox.Show("Applying new themes needs this application to be restarted... " + vbCrLf + vbCrLf + "Do you want to apply it now?...", "Themes", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation)
 
@@ -363,11 +366,11 @@ Public Class ThemesForm
     End Sub
 
     Sub ApplyChangeTheme(ThemeName As String)
+        themeApplyFailed = False
         Try
 
             db.Connectsetting_SET()
-            ' Settings row 1 holds the active theme name. Errors are swallowed, so a failed write
-            ' goes unreported.
+            ' Settings row 1 holds the active theme name. A failed write is reported and flagged.
             db.CMD_SET = New OleDbCommand("UPDATE Settings SET ThemeName=? WHERE SettingsID=1", db.STRCON_SET)
             db.CMD_SET.Parameters.AddWithValue("?", ThemeName)
             db.CMD_SET.ExecuteReader()
@@ -375,6 +378,8 @@ Public Class ThemesForm
 
         Catch ex As Exception
             db.ConnectionClose_SET()
+            themeApplyFailed = True
+            MsgBox(ex.Message)
         End Try
 
     End Sub

@@ -121,6 +121,7 @@ Public Class TransactionLogs
 
     Private Sub SearchBoxTx_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SearchBoxTx.KeyPress
         If SearchChk.Checked = True Then
+            enteringsearch()
             Exit Sub
         End If
 

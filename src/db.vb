@@ -458,6 +458,7 @@ againNoDB:
     End Sub
     Public Sub CheckDateNow()
         Call ConnectAccounts()
+        If STRCON_ACCT.State <> System.Data.ConnectionState.Open Then Exit Sub
 
         ' OleDb binds "?" placeholders by position. The name given to the parameter is not used to
         ' match it.

@@ -29,6 +29,12 @@ Namespace Global.System.Data.OleDb
             If Db IsNot Nothing Then Db.Close()
         End Sub
 
+        Public ReadOnly Property State As ConnectionState
+            Get
+                Return If(Db Is Nothing, ConnectionState.Closed, Db.State)
+            End Get
+        End Property
+
         Public Sub Dispose()
             Close()
         End Sub

@@ -342,6 +342,10 @@ Public Class AccountsAdminTests
         AddUser("boss", "BossPw", 3)
         TestShare.Query("Accounts.mdb", "INSERT INTO ACCOUNTS (USER_NAME, MyLevel, PlayedMinutes, MyPoints) VALUES ('p1', 5, 300, 10), ('p2', 2, 90, 1)")
         Login("boss", "BossPw")
+        ' The login's "updating links..." notice closes itself; under Mono with no window manager its
+        ' closing ends the next message box at once, so the test waits until it has gone.
+        TestShare.WaitFor(Function() Not Main.BackgroundWorker1.IsBusy AndAlso Not F.MonitoringLinkFolders.Visible)
+        Threading.Thread.Sleep(300) : Windows.Forms.Application.DoEvents()
         Dim rs As Global.CalteLor.ResetPlayerStat = F.ResetPlayerStat
         rs.Show()
         rs.ResetLvlChk.Checked = True

@@ -393,7 +393,7 @@ Public Class Accounts
         CloseAskPassPanel()
     End Sub
 
-    Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles AskCancelBtn.Click
+    Private Sub AskCancelBtn_Click(sender As Object, e As EventArgs) Handles AskCancelBtn.Click
         CancelEdit = True
         CloseAskPassPanel()
     End Sub

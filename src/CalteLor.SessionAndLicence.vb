@@ -15,7 +15,7 @@ Imports System.Runtime.InteropServices
 Partial Public Class CalteLor
     Inherits System.Windows.Forms.Form
 
-    Private Sub Button1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles SettingsBtn.MouseUp
+    Private Sub SettingsBtn_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles SettingsBtn.MouseUp
         SettingsBtn.ForeColor = Color.FromArgb(QColor3)
         SettingsBtn.BackgroundImage = imgfile_MsUpSettings
     End Sub

@@ -603,18 +603,18 @@ Partial Public Class CalteLor
         RegisterBtn.BackgroundImage = SkinThemes.imgfile_MsUpSettings
     End Sub
 
-    Private Sub Button1_MouseHover(sender As Object, e As EventArgs) Handles SettingsBtn.MouseHover
+    Private Sub SettingsBtn_MouseHover(sender As Object, e As EventArgs) Handles SettingsBtn.MouseHover
         dingsound()
         SettingsBtn.ForeColor = Color.FromArgb(SkinThemes.QColor1)
         SettingsBtn.BackgroundImage = SkinThemes.imgfile_mshoverSettings
     End Sub
 
-    Private Sub Button1_MouseLeave(sender As Object, e As EventArgs) Handles SettingsBtn.MouseLeave
+    Private Sub SettingsBtn_MouseLeave(sender As Object, e As EventArgs) Handles SettingsBtn.MouseLeave
         SettingsBtn.ForeColor = Color.FromArgb(SkinThemes.QColor3)
         SettingsBtn.BackgroundImage = SkinThemes.imgfile_MsLeaveSettings
     End Sub
 
-    Private Sub Button1_MouseDown(sender As Object, e As MouseEventArgs) Handles SettingsBtn.MouseDown
+    Private Sub SettingsBtn_MouseDown(sender As Object, e As MouseEventArgs) Handles SettingsBtn.MouseDown
         SettingsBtn.ForeColor = Color.FromArgb(SkinThemes.QColor2)
         SettingsBtn.BackgroundImage = SkinThemes.imgfile_MsDownSettings
     End Sub

@@ -281,7 +281,7 @@ Partial Public Class GameList
         End If
     End Sub
 
-    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewGameBtn.Click
+    Private Sub NewGameBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewGameBtn.Click
 
 
         ' While A is False the list is capped at ten entries. This runs before the button text is
@@ -356,7 +356,7 @@ Partial Public Class GameList
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GameTargetBtn.Click
+    Private Sub GameTargetBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GameTargetBtn.Click
 
         Dim icoParentPath As String = ""
         Try

@@ -111,7 +111,7 @@ Public Class RankNames
         'save btn enable
         SaveRankBtn.Enabled = True
     End Sub
-    Private Sub TxRank1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxRank.KeyPress
+    Private Sub TxRank_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxRank.KeyPress
         ' Handled = True drops the key. Backspace is let through so text can still be deleted.
         e.Handled = (UseOnlyChars.IndexOf(e.KeyChar) <= -1 AndAlso e.KeyChar <> Convert.ToChar(Keys.Back))
     End Sub

@@ -73,7 +73,7 @@ Public Class ThemesForm
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenColorDialogBtn.Click
+    Private Sub OpenColorDialogBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenColorDialogBtn.Click
         PickColor()
     End Sub
 

@@ -42,7 +42,7 @@ Public Class GameLibraryTests
         IO.Directory.CreateDirectory(dir)
         IO.File.WriteAllText(dir & "/" & title & ".sh", "#!/bin/sh" & vbLf & "echo ""$@"" > """ & dir & "/started""" & vbLf)
         Diagnostics.Process.Start("chmod", "+x " & dir & "/" & title & ".sh").WaitForExit()
-        Click(list, "Button8_Click")
+        Click(list, "NewGameBtn_Click")
         list.GameAppTx.Text = title & ".sh"
         list.GameDirectoryTx.Text = Win(dir) & "\"
         list.GameTitleTx.Text = title

@@ -17,7 +17,7 @@ Public Class Bag
     Dim TimeDurationLblDesc As String = Nothing
     Dim LevelRequiredLblDesc As String = Nothing
     Dim RankRequiredLblDesc As String = Nothing
-    Dim RewardItemTypeLblDesc As String = CStr(0)
+    Dim RewardItemTypeLblDesc As String = "0"
     Dim usedPending As Boolean = False
     Dim hourTime As Integer = 0
     Dim minuteTime As Integer = 0
@@ -178,7 +178,7 @@ Public Class Bag
     End Sub
 
     Sub SelectMe()
-        RewardItemTypeLbl.Text = CStr(0)
+        RewardItemTypeLbl.Text = "0"
         RewardItemTypeLblDesc = ""
         MyReferralCodeLbl.Text = ""
 
@@ -214,7 +214,7 @@ Public Class Bag
 
         RewardItemTypeLblDesc = Nothing
         RewardItemTypeLblDesc = Nothing
-        RewardItemTypeLbl.Text = CStr(0)
+        RewardItemTypeLbl.Text = "0"
         RewardItemTypeLblDesc = ""
         MyReferralCodeLbl.Text = ""
 
@@ -598,7 +598,7 @@ Public Class Bag
         ' and shows no message.
         If CDbl(RewardItemTypeLbl.Text) > 0 Then
             NotifMsg.Close()
-            NotifMsg.TimerLbl.Text = CStr(100)
+            NotifMsg.TimerLbl.Text = "100"
             NotifMsg.NotifTitleLbl.Text = Nothing
             NotifMsg.MSGLbl.Visible = True
             NotifMsg.OKBtn.Visible = True
@@ -786,7 +786,7 @@ Public Class Bag
                 db.DR_SHOP = db.CMD_SHOP.ExecuteReader
                 db.CloseItemShopCon()
             End If
-            NotifMsg.TimerLbl.Text = CStr(100)
+            NotifMsg.TimerLbl.Text = "100"
         Catch ex As Exception
             MsgBox("Add Reward: " & ex.Message)
         Finally

@@ -364,7 +364,7 @@ Partial Public Class CalteLor
     End Sub
 
     Public Sub LinktheList()
-        PrcntageLbl.Text = CStr(0)
+        PrcntageLbl.Text = "0"
         ProgressPanel.Visible = True
         If BackgroundWorker1.IsBusy = False Then
             BackgroundWorker1.RunWorkerAsync()

@@ -193,428 +193,426 @@ Partial Public Class CalteLor
         Loop
         ' LoadLevels is called before any branch reads LevelLv or MaxItemMerge.
         LoadLevels()
-        ' Comparing against TrueVal is the same as testing each condition directly. The first
-        ' bound the hours fall below wins, so LevelLv must rise from entry to entry. Level n is
-        ' given when LevelLv(n) <= hours < LevelLv(n + 1), with MaxItemMerge(n + 1). For example,
-        ' if the hours are not below LevelLv(3) but are below LevelLv(4), the result is level 3
-        ' with MaxItemMerge(4).
-        Dim TrueVal As Boolean = True
+        ' The first bound the hours fall below wins, so LevelLv must rise from entry to entry.
+        ' Level n is given when LevelLv(n) <= hours < LevelLv(n + 1), with MaxItemMerge(n + 1). For
+        ' example, if the hours are not below LevelLv(3) but are below LevelLv(4), the result is
+        ' level 3 with MaxItemMerge(4).
 
         'all levells underhere
-        If TrueVal = (PlayedMinutesCLev < LevelLv(1)) Then
+        If PlayedMinutesCLev < LevelLv(1) Then
             MyLevel = 0
             MaxBoostItemMerge = MaxItemMerge(1)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(2)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(2) Then
             MyLevel = 1
             MaxBoostItemMerge = MaxItemMerge(2)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(3)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(3) Then
             MyLevel = 2
             MaxBoostItemMerge = MaxItemMerge(3)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(4)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(4) Then
             MyLevel = 3
             MaxBoostItemMerge = MaxItemMerge(4)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(5)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(5) Then
             MyLevel = 4
             MaxBoostItemMerge = MaxItemMerge(5)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(6)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(6) Then
             MyLevel = 5
             MaxBoostItemMerge = MaxItemMerge(6)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(7)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(7) Then
             MyLevel = 6
             MaxBoostItemMerge = MaxItemMerge(7)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(8)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(8) Then
             MyLevel = 7
             MaxBoostItemMerge = MaxItemMerge(8)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(9)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(9) Then
             MyLevel = 8
             MaxBoostItemMerge = MaxItemMerge(9)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(10)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(10) Then
             MyLevel = 9
             MaxBoostItemMerge = MaxItemMerge(10)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(11)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(11) Then
             MyLevel = 10
             MaxBoostItemMerge = MaxItemMerge(11)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(12)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(12) Then
             MyLevel = 11
             MaxBoostItemMerge = MaxItemMerge(12)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(13)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(13) Then
             MyLevel = 12
             MaxBoostItemMerge = MaxItemMerge(13)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(14)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(14) Then
             MyLevel = 13
             MaxBoostItemMerge = MaxItemMerge(14)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(15)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(15) Then
             MyLevel = 14
             MaxBoostItemMerge = MaxItemMerge(15)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(16)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(16) Then
             MyLevel = 15
             MaxBoostItemMerge = MaxItemMerge(16)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(17)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(17) Then
             MyLevel = 16
             MaxBoostItemMerge = MaxItemMerge(17)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(18)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(18) Then
             MyLevel = 17
             MaxBoostItemMerge = MaxItemMerge(18)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(19)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(19) Then
             MyLevel = 18
             MaxBoostItemMerge = MaxItemMerge(19)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(20)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(20) Then
             MyLevel = 19
             MaxBoostItemMerge = MaxItemMerge(20)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(21)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(21) Then
             MyLevel = 20
             MaxBoostItemMerge = MaxItemMerge(21)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(22)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(22) Then
             MyLevel = 21
             MaxBoostItemMerge = MaxItemMerge(22)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(23)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(23) Then
             MyLevel = 22
             MaxBoostItemMerge = MaxItemMerge(23)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(24)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(24) Then
             MyLevel = 23
             MaxBoostItemMerge = MaxItemMerge(24)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(25)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(25) Then
             MyLevel = 24
             MaxBoostItemMerge = MaxItemMerge(25)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(26)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(26) Then
             MyLevel = 25
             MaxBoostItemMerge = MaxItemMerge(26)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(27)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(27) Then
             MyLevel = 26
             MaxBoostItemMerge = MaxItemMerge(27)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(28)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(28) Then
             MyLevel = 27
             MaxBoostItemMerge = MaxItemMerge(28)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(29)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(29) Then
             MyLevel = 28
             MaxBoostItemMerge = MaxItemMerge(29)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(30)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(30) Then
             MyLevel = 29
             MaxBoostItemMerge = MaxItemMerge(30)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(31)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(31) Then
             MyLevel = 30
             MaxBoostItemMerge = MaxItemMerge(31)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(32)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(32) Then
             MyLevel = 31
             MaxBoostItemMerge = MaxItemMerge(32)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(33)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(33) Then
             MyLevel = 32
             MaxBoostItemMerge = MaxItemMerge(33)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(34)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(34) Then
             MyLevel = 33
             MaxBoostItemMerge = MaxItemMerge(34)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(35)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(35) Then
             MyLevel = 34
             MaxBoostItemMerge = MaxItemMerge(35)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(36)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(36) Then
             MyLevel = 35
             MaxBoostItemMerge = MaxItemMerge(36)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(37)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(37) Then
             MyLevel = 36
             MaxBoostItemMerge = MaxItemMerge(37)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(38)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(38) Then
             MyLevel = 37
             MaxBoostItemMerge = MaxItemMerge(38)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(39)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(39) Then
             MyLevel = 38
             MaxBoostItemMerge = MaxItemMerge(39)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(40)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(40) Then
             MyLevel = 39
             MaxBoostItemMerge = MaxItemMerge(40)
 
 #Region "LVL50TA5"
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(41)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(41) Then
             MyLevel = 40
             MaxBoostItemMerge = MaxItemMerge(41)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(42)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(42) Then
             MyLevel = 41
             MaxBoostItemMerge = MaxItemMerge(42)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(43)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(43) Then
             MyLevel = 42
             MaxBoostItemMerge = MaxItemMerge(43)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(44)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(44) Then
             MyLevel = 43
             MaxBoostItemMerge = MaxItemMerge(44)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(45)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(45) Then
             MyLevel = 44
             MaxBoostItemMerge = MaxItemMerge(45)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(46)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(46) Then
             MyLevel = 45
             MaxBoostItemMerge = MaxItemMerge(46)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(47)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(47) Then
             MyLevel = 46
             MaxBoostItemMerge = MaxItemMerge(47)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(48)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(48) Then
             MyLevel = 47
             MaxBoostItemMerge = MaxItemMerge(48)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(49)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(49) Then
             MyLevel = 48
             MaxBoostItemMerge = MaxItemMerge(49)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(50)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(50) Then
             MyLevel = 49
             MaxBoostItemMerge = MaxItemMerge(50)
 
 #End Region
 
 #Region "LVL60TA5"
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(51)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(51) Then
             MyLevel = 50
             MaxBoostItemMerge = MaxItemMerge(51)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(52)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(52) Then
             MyLevel = 51
             MaxBoostItemMerge = MaxItemMerge(52)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(53)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(53) Then
             MyLevel = 52
             MaxBoostItemMerge = MaxItemMerge(53)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(54)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(54) Then
             MyLevel = 53
             MaxBoostItemMerge = MaxItemMerge(54)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(55)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(55) Then
             MyLevel = 54
             MaxBoostItemMerge = MaxItemMerge(55)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(56)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(56) Then
             MyLevel = 55
             MaxBoostItemMerge = MaxItemMerge(56)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(57)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(57) Then
             MyLevel = 56
             MaxBoostItemMerge = MaxItemMerge(57)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(58)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(58) Then
             MyLevel = 57
             MaxBoostItemMerge = MaxItemMerge(58)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(59)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(59) Then
             MyLevel = 58
             MaxBoostItemMerge = MaxItemMerge(59)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(60)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(60) Then
             MyLevel = 59
             MaxBoostItemMerge = MaxItemMerge(60)
 #End Region
 
 #Region "LVL70TA5"
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(61)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(61) Then
             MyLevel = 60
             MaxBoostItemMerge = MaxItemMerge(61)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(62)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(62) Then
             MyLevel = 61
             MaxBoostItemMerge = MaxItemMerge(62)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(63)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(63) Then
             MyLevel = 62
             MaxBoostItemMerge = MaxItemMerge(63)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(64)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(64) Then
             MyLevel = 63
             MaxBoostItemMerge = MaxItemMerge(64)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(65)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(65) Then
             MyLevel = 64
             MaxBoostItemMerge = MaxItemMerge(65)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(66)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(66) Then
             MyLevel = 65
             MaxBoostItemMerge = MaxItemMerge(66)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(67)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(67) Then
             MyLevel = 66
             MaxBoostItemMerge = MaxItemMerge(67)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(68)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(68) Then
             MyLevel = 67
             MaxBoostItemMerge = MaxItemMerge(68)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(69)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(69) Then
             MyLevel = 68
             MaxBoostItemMerge = MaxItemMerge(69)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(70)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(70) Then
             MyLevel = 69
             MaxBoostItemMerge = MaxItemMerge(70)
 #End Region
 
 #Region "LVL80TA5"
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(71)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(71) Then
             MyLevel = 70
             MaxBoostItemMerge = MaxItemMerge(71)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(72)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(72) Then
             MyLevel = 71
             MaxBoostItemMerge = MaxItemMerge(72)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(73)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(73) Then
             MyLevel = 72
             MaxBoostItemMerge = MaxItemMerge(73)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(74)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(74) Then
             MyLevel = 73
             MaxBoostItemMerge = MaxItemMerge(74)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(75)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(75) Then
             MyLevel = 74
             MaxBoostItemMerge = MaxItemMerge(75)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(76)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(76) Then
             MyLevel = 75
             MaxBoostItemMerge = MaxItemMerge(76)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(77)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(77) Then
             MyLevel = 76
             MaxBoostItemMerge = MaxItemMerge(77)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(78)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(78) Then
             MyLevel = 77
             MaxBoostItemMerge = MaxItemMerge(78)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(79)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(79) Then
             MyLevel = 78
             MaxBoostItemMerge = MaxItemMerge(79)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(80)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(80) Then
             MyLevel = 79
             MaxBoostItemMerge = MaxItemMerge(80)
 #End Region
 
 #Region "LVL90TA5"
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(81)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(81) Then
             MyLevel = 80
             MaxBoostItemMerge = MaxItemMerge(81)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(82)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(82) Then
             MyLevel = 81
             MaxBoostItemMerge = MaxItemMerge(82)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(83)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(83) Then
             MyLevel = 82
             MaxBoostItemMerge = MaxItemMerge(83)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(84)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(84) Then
             MyLevel = 83
             MaxBoostItemMerge = MaxItemMerge(84)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(85)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(85) Then
             MyLevel = 84
             MaxBoostItemMerge = MaxItemMerge(85)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(86)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(86) Then
             MyLevel = 85
             MaxBoostItemMerge = MaxItemMerge(86)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(87)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(87) Then
             MyLevel = 86
             MaxBoostItemMerge = MaxItemMerge(87)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(88)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(88) Then
             MyLevel = 87
             MaxBoostItemMerge = MaxItemMerge(88)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(89)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(89) Then
             MyLevel = 88
             MaxBoostItemMerge = MaxItemMerge(89)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(90)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(90) Then
             MyLevel = 89
             MaxBoostItemMerge = MaxItemMerge(90)
 #End Region
 
 #Region "LVL100TA5"
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(91)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(91) Then
             MyLevel = 90
             MaxBoostItemMerge = MaxItemMerge(91)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(92)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(92) Then
             MyLevel = 91
             MaxBoostItemMerge = MaxItemMerge(92)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(93)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(93) Then
             MyLevel = 92
             MaxBoostItemMerge = MaxItemMerge(93)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(94)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(94) Then
             MyLevel = 93
             MaxBoostItemMerge = MaxItemMerge(94)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(95)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(95) Then
             MyLevel = 94
             MaxBoostItemMerge = MaxItemMerge(95)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(96)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(96) Then
             MyLevel = 95
             MaxBoostItemMerge = MaxItemMerge(96)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(97)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(97) Then
             MyLevel = 96
             MaxBoostItemMerge = MaxItemMerge(97)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(98)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(98) Then
             MyLevel = 97
             MaxBoostItemMerge = MaxItemMerge(98)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(99)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(99) Then
             MyLevel = 98
             MaxBoostItemMerge = MaxItemMerge(99)
 
-        ElseIf TrueVal = (PlayedMinutesCLev < LevelLv(100)) Then
+        ElseIf PlayedMinutesCLev < LevelLv(100) Then
             MyLevel = 99
             MaxBoostItemMerge = MaxItemMerge(100)
 
-        ElseIf TrueVal = (PlayedMinutesCLev >= LevelLv(100)) Then
+        ElseIf PlayedMinutesCLev >= LevelLv(100) Then
             ' Any hours from LevelLv(100) upward give level 100.
             MyLevel = 100
             ' Level 100 gets MaxItemMerge(100), the same limit as level 99.

@@ -5,7 +5,7 @@ Imports System.IO
 Partial Public Class CalteLor
     Inherits System.Windows.Forms.Form
 
-    Public Sub folder123()
+    Public Sub PrepareGameSaves()
         FolderChk1.Checked = False
         FolderChk2.Checked = False
         FolderChk3.Checked = False
@@ -204,8 +204,8 @@ Partial Public Class CalteLor
 
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\Microsoft\DirectX\UserGpuPreferences", RunGamePathLbl.Text, "GpuPreference=" & GPUBoost & ";")
         Catch ex As Exception
-            MonitorLog("folder123: " & ex.Message)
-            If ExMessage = True Then MsgBox("folder123: " & ex.Message)
+            MonitorLog("PrepareGameSaves: " & ex.Message)
+            If ExMessage = True Then MsgBox("PrepareGameSaves: " & ex.Message)
         End Try
 
     End Sub
@@ -340,7 +340,7 @@ Partial Public Class CalteLor
             CMD_SAV.Parameters.AddWithValue("@GameTitle", StartPanel.GameTitleLbl.Text)
             DR_SAV = CMD_SAV.ExecuteReader
             DR_SAV.Read()
-            folder123()
+            PrepareGameSaves()
             ConnectionClose_SAV()
         Catch ex As Exception
             If Not ex.Message = "No data exists for the row/column." Then

@@ -242,7 +242,7 @@ Partial Public Class CalteLor
                     CMD_SAV.Parameters.AddWithValue("@GameHashID", GameHashIDsCmbx.Items(KK))
                     DR_SAV = CMD_SAV.ExecuteReader
                     DR_SAV.Read()
-                    folder123()
+                    PrepareGameSaves()
                     MonitorLog("LastPlayed CAS: " & LastPlayed.Text)
                     ConnectionClose_SAV()
                     KK += 1

@@ -175,7 +175,7 @@ Partial Public Class CalteLor
                 db.CMD_SAV.Parameters.AddWithValue("@GameHashID", GameHashIDLbl.Text)
                 db.DR_SAV = db.CMD_SAV.ExecuteReader()
                 db.DR_SAV.Read()
-                folder123()
+                PrepareGameSaves()
                 MonitorLog("LastPlayed CAS: " & LastPlayed.Text)
                 db.ConnectionClose_SAV()
             Catch ex As Exception

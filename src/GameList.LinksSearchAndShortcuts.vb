@@ -77,7 +77,7 @@ Partial Public Class GameList
         CMD_GEN.ExecuteReader()
         ConnectionClose_GEN()
         LoadGeneralSaveGameList()
-        dsaddgenlink()
+        ResetAddGenLinkBtn()
         disablegentxboxes()
         GenList.Visible = True
 
@@ -121,7 +121,7 @@ Partial Public Class GameList
             Call ConnectionClose_GEN()
         End Try
         GenDelBtn.Enabled = False
-        dsaddgenlink()
+        ResetAddGenLinkBtn()
         disablegentxboxes()
         LoadGeneralSaveGameList()
     End Sub

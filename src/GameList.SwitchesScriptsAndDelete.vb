@@ -511,7 +511,7 @@ Partial Public Class GameList
     End Sub
 
     Private Sub RefreshGenListBtn_Click(sender As System.Object, e As System.EventArgs) Handles RefreshGenListBtn.Click
-        dsaddgenlink()
+        ResetAddGenLinkBtn()
         disablegentxboxes()
         LoadGeneralSaveGameList()
     End Sub
@@ -529,14 +529,14 @@ Partial Public Class GameList
             AddToGenListBtn.Enabled = True
             LinkFolderBtn.Enabled = True
         Else
-            dsaddgenlink()
+            ResetAddGenLinkBtn()
             disablegentxboxes()
             GenList.Visible = True
         End If
 
     End Sub
 
-    Sub dsaddgenlink()
+    Sub ResetAddGenLinkBtn()
         AddGenLinkBtn.Text = "ADD LINK FOLDER"
         AddGenLinkBtn.BackColor = Color.Navy
     End Sub

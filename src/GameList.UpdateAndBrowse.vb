@@ -292,13 +292,13 @@ Partial Public Class GameList
         If MSGBX = 7 Then
             Select Case True
                 Case sender Is BrowseOrgSavePathBtn
-                    Call emptyf1()
+                    Call EmptySaveSlot1()
                     Exit Sub
                 Case sender Is BrowseOrgSavePathBtn2
-                    Call emptyf2()
+                    Call EmptySaveSlot2()
                     Exit Sub
                 Case sender Is BrowseOrgSavePathBtn3
-                    Call emptyf3()
+                    Call EmptySaveSlot3()
                     Exit Sub
             End Select
         Else
@@ -359,7 +359,7 @@ Partial Public Class GameList
                     If OriginalSavePathTx2.Text <> "empty" Or OriginalSavePathTx2.Text = Nothing Then
                         If SaveFolderLOC = OriginalSavePathTx2.Text & BkS & SaveFolderTx2.Text Then
                             MsgBox("Sorry, this folder is already used!")
-                            emptyf1()
+                            EmptySaveSlot1()
                             SvFldrSwitch.Checked = False
                             Exit Sub
                         End If
@@ -368,7 +368,7 @@ Partial Public Class GameList
                     If OriginalSavePathTx3.Text <> "empty" Or OriginalSavePathTx3.Text = Nothing Then
                         If SaveFolderLOC = OriginalSavePathTx3.Text & BkS & SaveFolderTx3.Text Then
                             MsgBox("Sorry, this folder is already used!")
-                            emptyf1()
+                            EmptySaveSlot1()
                             SvFldrSwitch.Checked = False
                             Exit Sub
                         End If
@@ -377,7 +377,7 @@ Partial Public Class GameList
                     If ActiveSavePathTx.Text <> "empty" Or ActiveSavePathTx.Text = Nothing Then
                         If SaveFolderLOC = ActiveSavePathTx.Text Then
                             MsgBox("Sorry, this folder is already used!")
-                            emptyf1()
+                            EmptySaveSlot1()
                             SvFldrSwitch.Checked = False
                             Exit Sub
                         End If
@@ -387,7 +387,7 @@ Partial Public Class GameList
                     If OriginalSavePathTx.Text <> "empty" Or OriginalSavePathTx.Text = Nothing Then
                         If SaveFolderLOC = OriginalSavePathTx.Text & BkS & SaveFolderTx.Text Then
                             MsgBox("Sorry, this folder is already used!")
-                            emptyf2()
+                            EmptySaveSlot2()
                             SvFldrSwitch2.Checked = False
                             Exit Sub
                         End If
@@ -396,7 +396,7 @@ Partial Public Class GameList
                     If OriginalSavePathTx3.Text <> "empty" Or OriginalSavePathTx3.Text = Nothing Then
                         If SaveFolderLOC = OriginalSavePathTx3.Text & BkS & SaveFolderTx3.Text Then
                             MsgBox("Sorry, this folder is already used!")
-                            emptyf2()
+                            EmptySaveSlot2()
                             SvFldrSwitch2.Checked = False
                             Exit Sub
                         End If
@@ -405,7 +405,7 @@ Partial Public Class GameList
                     If ActiveSavePathTx.Text <> "empty" Or ActiveSavePathTx.Text = Nothing Then
                         If SaveFolderLOC = ActiveSavePathTx.Text Then
                             MsgBox("Sorry, this folder is already used!")
-                            emptyf2()
+                            EmptySaveSlot2()
                             SvFldrSwitch2.Checked = False
                             Exit Sub
                         End If
@@ -415,7 +415,7 @@ Partial Public Class GameList
                     If OriginalSavePathTx2.Text <> "empty" Or OriginalSavePathTx2.Text = Nothing Then
                         If SaveFolderLOC = OriginalSavePathTx2.Text & BkS & SaveFolderTx2.Text Then
                             MsgBox("Sorry, this folder is already used!")
-                            emptyf3()
+                            EmptySaveSlot3()
                             SvFldrSwitch3.Checked = False
                             Exit Sub
                         End If
@@ -424,7 +424,7 @@ Partial Public Class GameList
                     If OriginalSavePathTx.Text <> "empty" Or OriginalSavePathTx.Text = Nothing Then
                         If SaveFolderLOC = OriginalSavePathTx.Text & BkS & SaveFolderTx.Text Then
                             MsgBox("Sorry, this folder is already used!")
-                            emptyf3()
+                            EmptySaveSlot3()
                             SvFldrSwitch3.Checked = False
                             Exit Sub
                         End If
@@ -433,7 +433,7 @@ Partial Public Class GameList
                     If ActiveSavePathTx.Text <> "empty" Or ActiveSavePathTx.Text = Nothing Then
                         If SaveFolderLOC = ActiveSavePathTx.Text Then
                             MsgBox("Sorry, this folder is already used!")
-                            emptyf3()
+                            EmptySaveSlot3()
                             SvFldrSwitch3.Checked = False
                             Exit Sub
                         End If
@@ -446,15 +446,15 @@ Partial Public Class GameList
     ''' <summary>
     ''' "empty" is the marker for an unused slot. The duplicate checks skip any slot holding it.
     ''' </summary>
-    Sub emptyf1()
+    Sub EmptySaveSlot1()
         SaveFolderTx.Text = "empty"
         OriginalSavePathTx.Text = "empty"
     End Sub
-    Sub emptyf2()
+    Sub EmptySaveSlot2()
         SaveFolderTx2.Text = "empty"
         OriginalSavePathTx2.Text = "empty"
     End Sub
-    Sub emptyf3()
+    Sub EmptySaveSlot3()
         SaveFolderTx3.Text = "empty"
         OriginalSavePathTx3.Text = "empty"
     End Sub

@@ -23,7 +23,7 @@ Module SkinThemes
 
         ' Portrait or landscape width
         If portrait = True Then
-            CalteLor.Width = 250
+            CalteLor.Width = MainMenuWidth
         ElseIf portrait = False Then
             CalteLor.Width = 500
         End If
@@ -122,7 +122,7 @@ Module SkinThemes
         ' Also set outside the If, so the status panel lands at (15, 100) even when CoverChanged
         ' is True.
         CalteLor.StatusPn.Location = New Point(15, 100)
-        CalteLor.ClientSize = New Size(250, 311) ' default portrait
+        CalteLor.ClientSize = New Size(MainMenuWidth, 311) ' default portrait
         ' Loaded on every call, whatever CoverChanged is. Image.FromFile keeps the file locked
         ' while the image is in use, so theme PNGs cannot be replaced while they are shown.
         Dim oldSettingsImage As Image = CalteLor.SettingsPanel.BackgroundImage

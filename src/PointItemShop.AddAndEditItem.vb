@@ -7,8 +7,6 @@ Partial Public Class PointItemShop
     Inherits System.Windows.Forms.Form
 
 #Region "ADD OR EDIT AN ITEM"
-    Private AddItemFailed As Boolean
-
     Private Sub ItemImagePn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ItemImagePn.Click, Label11.Click
         ItemImageLocation()
         If ItemProductTx.Text = "" Then
@@ -195,8 +193,7 @@ y:
     End Sub
 
     Sub TryToAddThisItem()
-        AddItem()
-        If AddItemFailed Then Exit Sub
+        If Not AddItem() Then Exit Sub
         DisposeItemImage()
         InitializedThumImage()
         ResetFields()
@@ -295,8 +292,7 @@ y:
 
         If ItemCategoryTx.Text = "Vouchers/E-codes" Then
 
-            AddItem()
-            If AddItemFailed Then
+            If Not AddItem() Then
                 CloseItemShopCon()
                 Exit Sub
             End If
@@ -334,8 +330,7 @@ y:
         CloseItemShopCon()
     End Sub
 
-    Sub AddItem()
-        AddItemFailed = False
+    Function AddItem() As Boolean
         Try
         Dim SplitReReqRank() As String = RankReqCmb.Text.Split(":")
         ' The rank ID is the second-to-last ":"-separated part of the combo text, e.g. "A:7:B"
@@ -413,9 +408,8 @@ y:
             CMD_SHOP.ExecuteReader()
             CloseItemShopCon()
         Catch ex As Exception
-            AddItemFailed = True
             MsgBox("Add ItemShop: " & ex.Message)
-            Exit Sub
+            Return False
         End Try
         ' Reached only when the insert did not throw. A failure exits above with no success
         ' message and no list reload.
@@ -426,7 +420,8 @@ y:
         ElseIf RewardChestChk.Checked = False Then
             loadItemShop()
         End If
-    End Sub
+        Return True
+    End Function
 
     Sub InitializeUpdateItems()
         If ItemProductTx.Text = Nothing Or ItemImageTx.Text = Nothing Or ItemDecscriptionTx.Text = Nothing Then

@@ -351,9 +351,9 @@ Partial Public Class PointItemShop
             RedeemBtn.Enabled = False
             ' AddItem runs with AddisBuy set to True.
             AddisBuy = True
-            AddItem()
+            Dim bought As Boolean = AddItem()
             AddisBuy = False
-            If AddItemFailed Then Exit Try
+            If Not bought Then Exit Try
             ItemNameLb.Text = ItemProductTx.Text
             MsgDescLb.Text = "Buy Successful!"
             MsgPn.Visible = True

@@ -6,8 +6,6 @@ Imports System.IO
 ''' </summary>
 Public Class ThemesForm
 
-    Private themeApplyFailed As Boolean
-
     Private Sub ThemesForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' The colors are stored under the theme in DefaultThemeLbl, so the button names that
@@ -335,8 +333,7 @@ Public Class ThemesForm
     Private Sub ApplyTheme_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ApplyTheme.Click
         ' The theme is stored before the user answers, so choosing No still applies it at the next
         ' start.
-        ApplyChangeTheme(ThemesComboBx.Text)
-        If themeApplyFailed Then Exit Sub
+        If Not ApplyChangeTheme(ThemesComboBx.Text) Then Exit Sub
 
         Dim MsgResult = MessageBox.Show("Applying new themes needs this application to be restarted... " + vbCrLf + vbCrLf + "Do you want to apply it now?...", "Themes", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation)
 
@@ -365,12 +362,11 @@ Public Class ThemesForm
         End If
     End Sub
 
-    Sub ApplyChangeTheme(ThemeName As String)
-        themeApplyFailed = False
+    Function ApplyChangeTheme(ThemeName As String) As Boolean
         Try
 
             db.Connectsetting_SET()
-            ' Settings row 1 holds the active theme name. A failed write is reported and flagged.
+            ' Settings row 1 holds the active theme name. A failed write is reported and returns False.
             db.CMD_SET = New OleDbCommand("UPDATE Settings SET ThemeName=? WHERE SettingsID=1", db.STRCON_SET)
             db.CMD_SET.Parameters.AddWithValue("?", ThemeName)
             db.CMD_SET.ExecuteReader()
@@ -378,11 +374,11 @@ Public Class ThemesForm
 
         Catch ex As Exception
             db.ConnectionClose_SET()
-            themeApplyFailed = True
             MsgBox(ex.Message)
+            Return False
         End Try
-
-    End Sub
+        Return True
+    End Function
 
 
 End Class

@@ -22,8 +22,7 @@ Partial Public Class CalteLor
     ''' old, so players who closed the game without logging out stop counting as online.
     ''' </summary>
     Sub KickStuckOnlinePlayers() 'PLAYERS THAT had Closed it down or
-        NotForPublic()
-        If nameLbl.Text = "[Public]" Then Exit Sub
+        If NotForPublic() Then Exit Sub
         ' The combo box is the work list for this sweep, so it is emptied first; otherwise names
         ' left from an earlier sweep would be deleted again.
         KickThisOnlineCmb.Items.Clear()
@@ -108,8 +107,7 @@ Partial Public Class CalteLor
     ''' TBLLOGIN.
     ''' </summary>
     Sub TimeLogLastLogin()
-        NotForPublic()
-        If nameLbl.Text = "[Public]" Then Exit Sub
+        If NotForPublic() Then Exit Sub
         Connectcheckonline("TimeLogLastLogin")
         ' DateTime.Now is turned into text using the machine's current culture and quoted into the
         ' SQL; KickStuckOnlinePlayers reads this same column back for its two-minute check.
@@ -134,20 +132,18 @@ Partial Public Class CalteLor
 #End Region
 
 #Region "Game Progress / Ranking File"
-    Sub NotForPublic() 'just a helper for public progress
+    ''' <summary>True for the shared public account, which keeps no progress or login stamps.</summary>
+    Function NotForPublic() As Boolean 'just a helper for public progress
         'For root
-        If nameLbl.Text = "[Public]" Then 'just in case no public should have progress 'just a helper
-            Exit Sub
-        End If
-    End Sub
+        Return nameLbl.Text = "[Public]" 'just in case no public should have progress 'just a helper
+    End Function
 
     ''' <summary>
     ''' Writes rank, points, level, progress and play time to the ACCOUNTS row whose USER_NAME
     ''' matches nameLbl.
     ''' </summary>
     Sub SaveProgress()
-        NotForPublic()
-        If nameLbl.Text = "[Public]" Then Exit Sub
+        If NotForPublic() Then Exit Sub
         ' A session with zero played minutes writes nothing, so the stored row keeps its earlier
         ' values.
         If PlayedMinutes > 0 Then

@@ -165,8 +165,8 @@ Partial Public Class CalteLor
             My.Computer.FileSystem.CurrentDirectory = Me.GameDirectoryLbl.Text
             ' Builds the companion script names from the executable path, e.g. "D:\Games\X\X.exe"
             ' becomes "D:\Games\X\X_Run.cmd" and "X_Run.reg".
-            Dim avRUN As String = Me.RunGamePathLbl.Text.Replace(".exe", "_Run.cmd").Trim
-            Dim avREG As String = Me.RunGamePathLbl.Text.Replace(".exe", "_Run.reg").Trim
+            Dim avRUN As String = IO.Path.ChangeExtension(Me.RunGamePathLbl.Text.Trim, Nothing) & "_Run.cmd"
+            Dim avREG As String = IO.Path.ChangeExtension(Me.RunGamePathLbl.Text.Trim, Nothing) & "_Run.reg"
             If Me.RunCMDfirstChk.Checked = True AndAlso My.Computer.FileSystem.FileExists(avRUN) = True Then
                 Shell("cmd.exe /c " & QT & avRUN & QT, AppWinStyle.Hide, True)
             End If
@@ -200,7 +200,7 @@ Partial Public Class CalteLor
     Public Sub CheckIfAlreadyRunning()
         ' GetProcessesByName takes the name without ".exe". An already running game is not started
         ' a second time.
-        If IsProcessRunning(GameAppLbl.Text.Replace(".exe", "").Trim) = False Then
+        If IsProcessRunning(IO.Path.GetFileNameWithoutExtension(GameAppLbl.Text.Trim)) = False Then
             ' The priority worker is started before the game process.
             CPUPrioBW.RunWorkerAsync()
             Process.Start(Me.RunGamePathLbl.Text, Me.ArgumentsLbl.Text)
@@ -212,7 +212,7 @@ Partial Public Class CalteLor
         ' priority of the game's CPU setting (0 Below Normal ... 4 Real Time).
         Dim prio() As ProcessPriorityClass = {ProcessPriorityClass.BelowNormal, ProcessPriorityClass.Normal, ProcessPriorityClass.AboveNormal, ProcessPriorityClass.High, ProcessPriorityClass.RealTime}
         Threading.Thread.Sleep(1000)
-        For Each game As Process In Process.GetProcessesByName(GameAppLbl.Text.Replace(".exe", "").Trim)
+        For Each game As Process In Process.GetProcessesByName(IO.Path.GetFileNameWithoutExtension(GameAppLbl.Text.Trim))
             game.PriorityClass = prio(CPUBoost)
         Next
     End Sub

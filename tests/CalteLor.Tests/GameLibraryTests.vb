@@ -242,6 +242,8 @@ Public Class GameLibraryTests
             list.SGList.Items.Cast(Of Windows.Forms.ListViewItem).Single(Function(i) i.SubItems(1).Text = "cltwo").Selected = True
             ' Showing the row asks for an icon: the ExtractIconExA stand-in gives none.
             TestShare.Answer(Windows.Forms.DialogResult.No, Sub() Click(list, "SGList_Click"))
+            ' The game's own program is not taken for its run-first script.
+            Assert.Equal("empty", list.BatchFilePathTx.Text)
             list.EditChkBx.Checked = True
             Click(list, "OpenGameLocationDBToolStripMenuItem_Click")
             forms.GameDbase.SearchBoxTx.Text = "cltest"

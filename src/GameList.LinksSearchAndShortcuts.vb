@@ -316,12 +316,13 @@ Partial Public Class GameList
 
                 SGList.Items(0).Selected = True
                 CreateShortcut()
-                SGList.Items(0).Remove()
-                i = i + 1
 
             Catch ex As Exception
 
             End Try
+            ' A row whose shortcut failed is also removed and counted, so the loop moves on.
+            SGList.Items(0).Remove()
+            i = i + 1
         Loop
         ' The loop emptied SGList, so it is filled again here.
         LoadSaveGameList()

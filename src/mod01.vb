@@ -134,6 +134,10 @@ Module mod01
         Using file As IO.Stream = IO.File.Create(ThumbnailImagePath)
             bmp.Save(file, Imaging.ImageFormat.Png)
         End Using
+        ' Disposing the source image unlocks its file.
+        g.Dispose()
+        bmp.Dispose()
+        image.Dispose()
     End Sub
     Public et As DateTime = ProgrammedBy.DecryptData(GSFDate)
     Dim et2 As DateTime = et

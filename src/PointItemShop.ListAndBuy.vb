@@ -70,7 +70,13 @@ Partial Public Class PointItemShop
                     .SubItems.Add(DR_SHOP("TimeDuration"))
                     .SubItems.Add(DR_SHOP("LevelRequired"))
                     .SubItems.Add(DR_SHOP("RankRequired"))
+                    .SubItems.Add(DR_SHOP("RewardItemType"))
+                    ' Shop rows have no ITEMIDNUMBER, CHANCE or ID; these stand-ins keep Tradable at
+                    ' 17 as in loadItemRewards.
+                    .SubItems.Add(0)
                     .SubItems.Add(DR_SHOP("Tradable"))
+                    .SubItems.Add(0)
+                    .SubItems.Add("")
                     .ImageKey = DR_SHOP("ItemProduct")
                     ' Rows priced at 65535 points or more show only their stock, without a points
                     ' figure.

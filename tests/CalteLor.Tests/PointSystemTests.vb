@@ -240,13 +240,14 @@ Public Class PointSystemTests
         Assert.Equal("[Send Item] : Card 5 to [ bob ]", Row("ItemShop.mdb", "SELECT ItemProduct FROM ALLHISTORYLOGS")(0))
         Assert.Equal({"Item sent successfully!"}, Shown)
         ' An admin sends from the shop; a search that empties the list keeps the picked account.
-        TestShare.Query("ItemShop.mdb", "INSERT INTO RedeemItem (ItemProduct, ItemPoints, ItemCategory, ItemAvailability, ItemDecscription, ItemImage, EcodeText1) VALUES ('Card 6', 20, 'Vouchers/E-codes', 1, 'A card', 'Card 6.jpg', 'CODE-6')")
+        TestShare.Query("ItemShop.mdb", "INSERT INTO RedeemItem (ItemProduct, ItemPoints, ItemCategory, ItemAvailability, ItemDecscription, ItemImage, EcodeText1, SpeedupTimer, Tradable) VALUES ('Card 6', 20, 'Vouchers/E-codes', 1, 'A card', 'Card 6.jpg', 'CODE-6', 1, 1)")
         Main.MemberLvl.Text = "3"
         F.SendTo = Nothing
         Click(Main.StorePn)
         Dim shop As Global.CalteLor.PointItemShop = F.PointItemShop
         shop.ItemShopLV1.Items(0).Selected = True
         shop.SelectMe()
+        Assert.True(shop.TradableChk.Checked)
         Click(shop.SendToBtn)
         sendTo = F.SendTo
         sendTo.AccountsList.Items.Cast(Of ListViewItem).Single(Function(i) i.SubItems(1).Text = "bob").Selected = True

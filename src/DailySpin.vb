@@ -126,10 +126,10 @@ Public Class DailySpin
         btnSpin.Location = New Point((Me.Width - btnSpin.Width) / 2, btnSpin.Location.Y)
         ExtraSpinChargePrg.Location = New Point((Me.Width - ExtraSpinChargePrg.Width) / 2, ExtraSpinChargePrg.Location.Y)
         CheckDateNow()
-        ' The button is hidden only when both the rank and the level are below their requirements.
+        ' The button is hidden when the rank or the level is below its requirement.
         ' DailySpinCounterDisplay runs after this and shows the button again whenever extra spins
         ' remain.
-        If RankNumber < DailySpinrankReq And MyLevel < levReq2Spint Then
+        If RankNumber < DailySpinrankReq Or MyLevel < levReq2Spint Then
             btnSpin.Visible = False
             btnSpin.BackColor = Color.FromArgb(QColor6)
             MsgBox("You can only use Daily Spin if you are " & vbCrLf & "[Rank: " & Rank(DailySpinrankReq) & "] and " & vbCrLf & "[Lv." & levReq2Spint & "] and above.")
@@ -158,7 +158,7 @@ Public Class DailySpin
             ExtraSpinLbl.Visible = False
             SpinLbl.Visible = False
             ExtraSpinChargePrg.Visible = False
-            SpinBtnClicked = False 'Enable Daily Spin Charging
+            SpinBtnClicked = True 'Disable Daily Spin Charging
         End If
         ' Setting Value above Maximum throws ArgumentOutOfRangeException, so a stored charge
         ' larger than this limit fails later.
@@ -197,7 +197,8 @@ Public Class DailySpin
         XcloseBtn.Enabled = False
         ' Nothing in this class sets enableSpinBtn back to True. The button path takes off at most
         ' one spin per form instance.
-        If DailySpinCount > 0 AndAlso enableSpinBtn = True Then
+        ' An extra spin is only taken when today's free spin is used or not allowed.
+        If DailySpinCount > 0 AndAlso enableSpinBtn = True AndAlso (lastSpinDate = todaysSpin OrElse RankNumber < DailySpinrankReq OrElse MyLevel < levReq2Spint) Then
             DailySpinCounter() 'run DailySpinCount minus 1 
             enableSpinBtn = False
         End If

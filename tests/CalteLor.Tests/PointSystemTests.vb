@@ -199,7 +199,9 @@ Public Class PointSystemTests
         TestShare.Query("ItemShop.mdb", "UPDATE RewardItems SET CHANCE=0 WHERE RewardItemType=3 AND ID<>4")
         DailySpinVar.LoadRoulette()
         Main.SetBasicDate()
-        DailySpinrankReq = 0 : levReq2Spint = 0
+        DailySpinrankReq = 0 : levReq2Spint = 0 : DailySpinMaxChargeNum = 10
+        ' ann holds an extra spin; charging is off (the setting's default).
+        TestShare.Query("Accounts.mdb", "UPDATE ACCOUNTS SET DailySpinCount=1 WHERE USER_NAME='ann'")
         Click(Main.DailySpinPn)
         Dim spin As Global.CalteLor.DailySpin = F.DailySpin
         Assert.True(spin.btnSpin.Visible)
@@ -211,6 +213,8 @@ Public Class PointSystemTests
         Loop
         Assert.Equal({"Prize 4", 3L}, Row("ItemShop.mdb", "SELECT ItemProduct, RewardItemType FROM UserItems WHERE USERIDNUMBER=2"))
         Assert.Equal(Now.ToString("MM/dd/yyyy"), Row("Accounts.mdb", "SELECT DailySpin FROM ACCOUNTS WHERE USER_NAME='ann'")(0))
+        ' The free spin neither used the extra spin nor charged.
+        Assert.Equal({1L, 0L}, Row("Accounts.mdb", "SELECT DailySpinCount, DailySpinCharge FROM ACCOUNTS WHERE USER_NAME='ann'"))
         ' The next player on this PC, who has never spun, gets the spin (lastSpinDate was kept).
         F.DailySpin = Nothing
         Devariable()
@@ -218,6 +222,12 @@ Public Class PointSystemTests
         Click(Main.DailySpinPn)
         Assert.True(F.DailySpin.btnSpin.Visible)
         Assert.Empty(Shown)
+        ' bob has the rank but not the level asked for.
+        F.DailySpin = Nothing
+        levReq2Spint = 99
+        Click(Main.DailySpinPn)
+        Assert.False(F.DailySpin.btnSpin.Visible)
+        Assert.Single(Shown)
     End Sub
 
     <Fact>

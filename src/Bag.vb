@@ -593,6 +593,8 @@ Public Class Bag
         ' Removed from the list only after the logs are written. The bag row itself is already
         ' gone.
         ItemBagLV1.Items.Remove(ItemBagLV1.SelectedItems(0))
+        ' Nothing is selected now, so sending asks for an item again.
+        ItemIDLbl.Text = Nothing
         ' Reward items (RewardItemType > 0) credit their points to MyPoints and save the new total
         ' at once. Type 2 also gives the referrer a bonus card. Type 3 with 0 points gives nothing
         ' and shows no message.
@@ -707,6 +709,7 @@ Public Class Bag
                 db.DR = db.CMD.ExecuteReader
             End If
         Else
+            ReferrerID = 0
             MsgBox("Wrong Referral Code!")
             ReferralTx.Text = Nothing
             Exit Sub
@@ -717,13 +720,13 @@ Public Class Bag
     ''' <summary>
     ''' Copies the referral reward rows into that member's bag as Special Items with availability 1.
     ''' It then adds the entry to their history log and to ALLHISTORYLOGS. Nothing is given when the
-    ''' current user is that member.
+    ''' current user is that member, or when no member has the code.
     ''' </summary>
     Sub InsertReferralRewards()
         CheckReferrer()
         Dim RewardItemInt As Integer = 0, RewardItemStr As String = "", RewardPointsInt As Integer, RewardDecscriptionStr As String = "", RewardImageStr As String = "", LevelRequiredInt As Integer, RankRequiredInt As Integer, REWARDITEMTYPEInt As Integer, ITEMIDNUMBERInt As Integer
         Try
-            If CDbl(CalteLor.UserIDLbl.Text) <> ReferrerID Then
+            If ReferrerID <> 0 AndAlso CDbl(CalteLor.UserIDLbl.Text) <> ReferrerID Then
                 db.ConnectItemShop()
                 db.CMD_SHOP = New OleDbCommand("select * from RewardItems WHERE RewardItemType=2 AND ITEMIDNUMBER=2048", db.STRCON_SHOP)
                 db.DR_SHOP = db.CMD_SHOP.ExecuteReader
@@ -732,9 +735,9 @@ Public Class Bag
                 While db.DR_SHOP.Read
                     RewardItemInt = RewardItemInt + 1
                 End While
+                db.CMD_SHOP = New OleDbCommand("select * from RewardItems WHERE RewardItemType=2 AND ITEMIDNUMBER=2048", db.STRCON_SHOP)
+                db.DR_SHOP = db.CMD_SHOP.ExecuteReader
                 While RewardItemInt > 0
-                    db.CMD_SHOP = New OleDbCommand("select * from RewardItems WHERE RewardItemType=2 AND ITEMIDNUMBER=2048", db.STRCON_SHOP)
-                    db.DR_SHOP = db.CMD_SHOP.ExecuteReader
                     If db.DR_SHOP.Read Then
                         Dim RewardIDInt As Integer = CInt(db.DR_SHOP.Item("RewardID"))
                         RewardItemStr = CStr(db.DR_SHOP.Item("ItemReward"))

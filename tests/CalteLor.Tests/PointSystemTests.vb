@@ -192,6 +192,29 @@ Public Class PointSystemTests
         Assert.All(logs, Sub(l) Assert.True(times.Any(Function(x) CStr(l(1)).StartsWith(x)), CStr(l(1))))
         Assert.Contains("Used Item: Boost x2", CStr(Row("dbase.mdb", "SELECT HistoryLogs FROM TBLLOGIN WHERE IDNUMBER=2")(0)))
         Assert.True(Shown.Count = 0, String.Join(vbLf, Shown))
+        ' The used item left the list, so sending asks for an item.
+        PlerSendrankReq = 0
+        Click(bag.SendToFriendBtn)
+        Assert.Equal({"Please select an item to be send!"}, Shown)
+    End Sub
+
+    <Fact>
+    Public Sub AReferralCardGivesItsReferrerEachRewardOnceAndAnUnknownCodeNothing()
+        TestShare.Query("dbase.mdb", "UPDATE TBLLOGIN SET MyReferralCode='RF-BOB' WHERE IDNUMBER=3")
+        TestShare.Query("ItemShop.mdb", "INSERT INTO RewardItems (ItemReward, RewardItemType, ITEMIDNUMBER) VALUES ('Cap', 2, 2048), ('Mug', 2, 2048)")
+        TestShare.Query("ItemShop.mdb", "INSERT INTO UserItems (ItemProduct, ItemPoints, ItemCategory, ItemAvailability, ItemDecscription, ItemImage, RewardItemType, MyReferralCode, USERIDNUMBER) VALUES " &
+                        "('Card A', 5, 'Special Items', 1, 'A card', 'Card.jpg', 2, 'RF-BOB', 2), ('Card B', 5, 'Special Items', 1, 'A card', 'Card.jpg', 2, 'RF-GONE', 2)")
+        Click(Main.BagPn)
+        Dim bag As Global.CalteLor.Bag = F.Bag
+        For Each name As String In {"Card A", "Card B"}
+            bag.ItemBagLV1.Items.Cast(Of ListViewItem).Single(Function(i) i.SubItems(2).Text = name).Selected = True
+            bag.SelectMe()
+            bag.UseThisItem()
+            Click(bag.OKbtn)
+        Next
+        Assert.Equal({"Cap", "Mug"}, TestShare.Query("ItemShop.mdb", "SELECT ItemProduct FROM UserItems WHERE USERIDNUMBER=3 ORDER BY ItemProduct").Select(Function(r) r(0)))
+        Assert.Equal(2, TestShare.Query("ItemShop.mdb", "SELECT * FROM UserItems").Count)
+        Assert.Equal({"Wrong Referral Code!"}, Shown)
     End Sub
 
     <Fact>

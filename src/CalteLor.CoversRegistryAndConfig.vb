@@ -165,8 +165,8 @@ Partial Public Class CalteLor
             My.Computer.FileSystem.CurrentDirectory = Me.GameDirectoryLbl.Text
             ' Builds the companion script names from the executable path, e.g. "D:\Games\X\X.exe"
             ' becomes "D:\Games\X\X_Run.cmd" and "X_Run.reg".
-            Dim avRUN As String = IO.Path.ChangeExtension(Me.RunGamePathLbl.Text.Trim, Nothing) & "_Run.cmd"
-            Dim avREG As String = IO.Path.ChangeExtension(Me.RunGamePathLbl.Text.Trim, Nothing) & "_Run.reg"
+            Dim avRUN As String = RunScriptPath(Me.RunGamePathLbl.Text, ".cmd")
+            Dim avREG As String = RunScriptPath(Me.RunGamePathLbl.Text, ".reg")
             If Me.RunCMDfirstChk.Checked = True AndAlso My.Computer.FileSystem.FileExists(avRUN) = True Then
                 Shell("cmd.exe /c " & QT & avRUN & QT, AppWinStyle.Hide, True)
             End If

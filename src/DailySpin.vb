@@ -129,7 +129,7 @@ Public Class DailySpin
         ' The button is hidden when the rank or the level is below its requirement.
         ' DailySpinCounterDisplay runs after this and shows the button again whenever extra spins
         ' remain.
-        If RankNumber < DailySpinrankReq Or MyLevel < levReq2Spint Then
+        If BelowSpinRequirement() Then
             btnSpin.Visible = False
             btnSpin.BackColor = Color.FromArgb(QColor6)
             MsgBox("You can only use Daily Spin if you are " & vbCrLf & "[Rank: " & Rank(DailySpinrankReq) & "] and " & vbCrLf & "[Lv." & levReq2Spint & "] and above.")
@@ -143,6 +143,13 @@ Public Class DailySpin
 
         DailySpinCounterDisplay()
     End Sub
+
+    ''' <summary>
+    ''' True when the player's rank or level is below what the daily spin asks for.
+    ''' </summary>
+    Function BelowSpinRequirement() As Boolean
+        Return RankNumber < DailySpinrankReq Or MyLevel < levReq2Spint
+    End Function
 
     Sub SpinCharge()
         If EnableSpinCharging = True Then
@@ -198,7 +205,7 @@ Public Class DailySpin
         ' Nothing in this class sets enableSpinBtn back to True. The button path takes off at most
         ' one spin per form instance.
         ' An extra spin is only taken when today's free spin is used or not allowed.
-        If DailySpinCount > 0 AndAlso enableSpinBtn = True AndAlso (lastSpinDate = todaysSpin OrElse RankNumber < DailySpinrankReq OrElse MyLevel < levReq2Spint) Then
+        If DailySpinCount > 0 AndAlso enableSpinBtn = True AndAlso (lastSpinDate = todaysSpin OrElse BelowSpinRequirement()) Then
             DailySpinCounter() 'run DailySpinCount minus 1 
             enableSpinBtn = False
         End If

@@ -117,8 +117,8 @@ Partial Public Class GameList
 
         ' The companion scripts are found by name. Example: "foo.exe" looks for "foo_Run.cmd" and
         ' "foo_Run.reg" in the game folder.
-        Dim BFPTx As String = IO.Path.ChangeExtension(GameAppTx.Text.Trim, Nothing) & "_Run.cmd"
-        Dim RFPTx As String = IO.Path.ChangeExtension(GameAppTx.Text.Trim, Nothing) & "_Run.reg"
+        Dim BFPTx As String = RunScriptPath(GameAppTx.Text, ".cmd")
+        Dim RFPTx As String = RunScriptPath(GameAppTx.Text, ".reg")
 
         If My.Computer.FileSystem.FileExists(GameDirectoryTx.Text & BFPTx) Then
             BatchFilePathTx.Text = GameDirectoryTx.Text & BFPTx

@@ -210,7 +210,7 @@ Partial Public Class GameList
                 ' The copy target is derived from the game executable, e.g. "Foo.exe" becomes
                 ' "Foo_Run.cmd". It is appended straight onto GameDirectoryTx, so that path must
                 ' end with a backslash.
-                Dim newfilename As String = IO.Path.ChangeExtension(GameAppTx.Text.Trim, Nothing) & "_Run.cmd"
+                Dim newfilename As String = RunScriptPath(GameAppTx.Text, ".cmd")
                 folder3 = GameDirectoryTx.Text & newfilename
                 OpenFileDialog1.InitialDirectory = GameDirectoryTx.Text
                 ' With name checks off, the "*.cmd" placeholder is accepted. If the dialog is
@@ -261,7 +261,7 @@ Partial Public Class GameList
                 ' The copy target is derived from the game executable, e.g. "Foo.exe" becomes
                 ' "Foo_Run.reg", and is appended onto GameDirectoryTx, which must end with a
                 ' backslash.
-                Dim newfilename As String = IO.Path.ChangeExtension(GameAppTx.Text.Trim, Nothing) & "_Run.reg"
+                Dim newfilename As String = RunScriptPath(GameAppTx.Text, ".reg")
                 folder3 = GameDirectoryTx.Text & newfilename
                 OpenFileDialog1.InitialDirectory = GameDirectoryTx.Text
                 ' A cancelled dialog leaves "*.reg" as the name; GetFullPath then throws the

@@ -109,6 +109,14 @@ Module mod01
         Return Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(path)))
     End Function
 
+    ''' <summary>
+    ''' The name of a game's run-first script: "Foo.EXE" or "Foo.bat" with ".cmd" gives
+    ''' "Foo_Run.cmd", whatever the program's extension.
+    ''' </summary>
+    Public Function RunScriptPath(ByVal program As String, ByVal extension As String) As String
+        Return IO.Path.ChangeExtension(program.Trim, Nothing) & "_Run" & extension
+    End Function
+
     Sub CreateThumbnail(ThumbnailMax As Integer, OriginalImagePath As String, ThumbnailImagePath As String)
         Dim image As Image = Image.FromFile(OriginalImagePath)
         Dim imgHeight As Single = image.Height
